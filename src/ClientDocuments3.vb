@@ -1,0 +1,49 @@
+' Sends the staff member's document choice to its generating routine, or closes the form. Proceed
+' runs the routine for the checked radio button. Close creates the main window, shows and hides
+' it, then closes this form.
+Imports System.Data.OleDb
+Partial Public Class ClientDocuments3
+    Inherits System.Windows.Forms.Form
+    Dim sharedState As BrowserReportForm.SharedStateBn
+    Dim Customers_DocumentLoc As String
+    Dim cnnMain As OleDbConnection
+    Dim cmdMain As OleDbCommand
+    Dim rdrMain As OleDbDataReader
+    Dim PrevFom As String
+    Dim wdapp As Word.Application
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim fnew As New MainMDI
+
+        fnew.Show()
+        fnew.Hide()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The three radio buttons share grpDocumentOption, so at most one branch runs. With none
+    ''' checked, nothing happens.
+    ''' </summary>
+    Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim trueBool As Boolean = True
+
+        If radbAnalysis.Checked = trueBool Then
+
+            AnalysisReport()
+
+        End If
+        If radbProposal.Checked = trueBool Then
+
+            ProposalCreation()
+
+        End If
+        If radbPresentation.Checked = trueBool Then
+
+            PresentationCreation()
+
+        End If
+
+    End Sub
+
+End Class

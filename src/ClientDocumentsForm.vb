@@ -1,0 +1,45 @@
+' Runs the generator for whichever document type is picked by radio button, and closes this window
+' after creating a new main window.
+Imports System.Data.OleDb
+Imports System.Security.Principal.WindowsIdentity
+Imports System.Object
+Imports System.Data.SqlClient
+Imports ADODB
+
+Partial Public Class ClientDocumentsForm
+    Private _browserState As WebBrowserForm.BrowserState
+    Private _strclient As String
+    Private _sqlconnection As OleDbConnection
+    Private _sqlcommand As OleDbCommand
+    Private _sqlreader As OleDbDataReader
+    Private _strfilepath As String
+    Private _Word As Word.Application
+
+#Region "Close Form"
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim C As New MainMDI
+        C.Show()
+        ' The new main window is shown and then hidden at once, so it exists but stays invisible
+        ' when this form closes.
+        C.Hide()
+        Me.Close()
+    End Sub
+#End Region
+
+#Region "Click Button"
+    Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim flag As Boolean = True
+        ' All three radio buttons sit in one group box, so at most one generator runs; with none
+        ' checked, nothing happens.
+        If radbAnalysis.Checked = flag Then
+            AnalysisReport()
+        End If
+        If radbProposal.Checked = flag Then
+            ProposalCreation()
+        End If
+        If radbPresentation.Checked = flag Then
+            PresentationCreation()
+        End If
+    End Sub
+#End Region
+End Class

@@ -1,0 +1,102 @@
+Option Strict Off
+Option Explicit On 
+
+Partial Class DataTabFormThree
+    Inherits System.Windows.Forms.Form
+
+    Private ComboBox1 As System.Windows.Forms.ComboBox
+    Private TextBox1 As System.Windows.Forms.TextBox
+    Private TextBox2 As System.Windows.Forms.TextBox
+    Private TextBox3 As System.Windows.Forms.TextBox
+    Private TextBox4 As System.Windows.Forms.TextBox
+    Private ComboBox2 As System.Windows.Forms.ComboBox
+    Private Label1 As System.Windows.Forms.Label
+    Private Label2 As System.Windows.Forms.Label
+    Private Label3 As System.Windows.Forms.Label
+    Private Label4 As System.Windows.Forms.Label
+    Private Label5 As System.Windows.Forms.Label
+    Private Label6 As System.Windows.Forms.Label
+    Private GroupBox1 As System.Windows.Forms.GroupBox
+    Private Label7 As System.Windows.Forms.Label
+    Private Label8 As System.Windows.Forms.Label
+    Private Label9 As System.Windows.Forms.Label
+    Private GroupBox2 As System.Windows.Forms.GroupBox
+    Private Panel1 As System.Windows.Forms.Panel
+    Private TabPage1 As System.Windows.Forms.TabPage
+    Private Label10 As System.Windows.Forms.Label
+    Private Label11 As System.Windows.Forms.Label
+    Private Label12 As System.Windows.Forms.Label
+    Private GroupBox3 As System.Windows.Forms.GroupBox
+    Private Label13 As System.Windows.Forms.Label
+    Private Label14 As System.Windows.Forms.Label
+    Private Label15 As System.Windows.Forms.Label
+    Private GroupBox4 As System.Windows.Forms.GroupBox
+    Private Label16 As System.Windows.Forms.Label
+    Private Label17 As System.Windows.Forms.Label
+    Private Label18 As System.Windows.Forms.Label
+    Private GroupBox5 As System.Windows.Forms.GroupBox
+    Private Label19 As System.Windows.Forms.Label
+    Private Label20 As System.Windows.Forms.Label
+    Private GroupBox6 As System.Windows.Forms.GroupBox
+    Private Panel2 As System.Windows.Forms.Panel
+    Private Label21 As System.Windows.Forms.Label
+    Private TextBox5 As System.Windows.Forms.TextBox
+    Private Label22 As System.Windows.Forms.Label
+    Private TextBox6 As System.Windows.Forms.TextBox
+    Private Label23 As System.Windows.Forms.Label
+    Private TextBox7 As System.Windows.Forms.TextBox
+    Private Panel3 As System.Windows.Forms.Panel
+    Private TextBox8 As System.Windows.Forms.TextBox
+    Private TabPage2 As System.Windows.Forms.TabPage
+    Private TextBox9 As System.Windows.Forms.TextBox
+    Private TabControl1 As System.Windows.Forms.TabControl
+    Private TextBox10 As System.Windows.Forms.TextBox
+    Private Button1 As System.Windows.Forms.Button
+    Private TextBox11 As System.Windows.Forms.TextBox
+    Private Button2 As System.Windows.Forms.Button
+    Private Label24 As System.Windows.Forms.Label
+    Private Label25 As System.Windows.Forms.Label
+    Private Label26 As System.Windows.Forms.Label
+    Private Label27 As System.Windows.Forms.Label
+    Private Label28 As System.Windows.Forms.Label
+    Private CheckBox1 As System.Windows.Forms.CheckBox
+    Private Label29 As System.Windows.Forms.Label
+    Private Label30 As System.Windows.Forms.Label
+    Private CheckBox2 As System.Windows.Forms.CheckBox
+    Private Label31 As System.Windows.Forms.Label
+    Private CheckBox3 As System.Windows.Forms.CheckBox
+    Private TextBox12 As System.Windows.Forms.TextBox
+    Private CheckBox4 As System.Windows.Forms.CheckBox
+    Private TextBox13 As System.Windows.Forms.TextBox
+    Private CheckBox5 As System.Windows.Forms.CheckBox
+    Private Label32 As System.Windows.Forms.Label
+    Private Label33 As System.Windows.Forms.Label
+    Private Label34 As System.Windows.Forms.Label
+    Private Label35 As System.Windows.Forms.Label
+    Private Label36 As System.Windows.Forms.Label
+    Private TabPage3 As System.Windows.Forms.TabPage
+    Private ComboBox3 As System.Windows.Forms.ComboBox
+    Private TextBox14 As System.Windows.Forms.TextBox
+    Private TextBox15 As System.Windows.Forms.TextBox
+    Private ComboBox4 As System.Windows.Forms.ComboBox
+    Private ComboBox5 As System.Windows.Forms.ComboBox
+    Private ComboBox6 As System.Windows.Forms.ComboBox
+    Private ComboBox7 As System.Windows.Forms.ComboBox
+    Private ComboBox8 As System.Windows.Forms.ComboBox
+    Private ComboBox9 As System.Windows.Forms.ComboBox
+    Private ComboBox10 As System.Windows.Forms.ComboBox
+    Private ComboBox11 As System.Windows.Forms.ComboBox
+    Private ComboBox12 As System.Windows.Forms.ComboBox
+    Private ComboBox13 As System.Windows.Forms.ComboBox
+    Private ComboBox14 As System.Windows.Forms.ComboBox
+    Private CheckBox6 As System.Windows.Forms.CheckBox
+    Private ComboBox15 As System.Windows.Forms.ComboBox
+    Private ComboBox16 As System.Windows.Forms.ComboBox
+    Private ComboBox17 As System.Windows.Forms.ComboBox
+    Private ComboBox18 As System.Windows.Forms.ComboBox
+    Private ComboBox19 As System.Windows.Forms.ComboBox
+    Private ComboBox20 As System.Windows.Forms.ComboBox
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+End Class

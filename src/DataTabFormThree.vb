@@ -1,0 +1,22 @@
+' Keeps per-form database handles for OLE DB and ADODB, plus search, id and tracking values.
+Option Strict Off
+Option Explicit On 
+Imports ADODB
+Imports VB = Microsoft.VisualBasic
+Imports System.Data.OleDb
+Imports VBIDE
+
+Partial Class DataTabFormThree
+    Dim searchfield As String
+    Dim con As OleDbConnection
+    Dim cmd As OleDbCommand
+    Dim dr1 As OleDbDataReader
+    Dim fieldname As String
+    Dim track2 As BrowserForm3.Settings
+    Dim idholder2 As Long
+    ''' <summary>
+    ''' Declared as an ADODB connection, while cn3 below is the recordset; use them by type.
+    ''' </summary>
+    Dim rs3 As ADODB.Connection
+    Dim cn3 As ADODB.Recordset
+End Class

@@ -1,0 +1,53 @@
+' Turns the Proceed click into one document-generation call, chosen by the checked radio button.
+' Close shows and then hides a newly created main window before closing this form.
+Imports System.data
+Imports Microsoft.visualbasic
+Imports System.Data.oledb
+
+Partial Public Class DocumentOptionsForm
+    Inherits System.Windows.Forms.Form
+
+
+    Dim editMode As RecordEditForm2.EditState
+    Dim strClientKey As String
+    Dim sqlConnection1 As OleDbConnection
+    Dim sqlCommand1 As OleDbCommand
+    Dim sqlDataReader1 As OleDbDataReader
+    Dim strSearch As String
+    Dim WordApp As Word.Application
+
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+
+        ' A new main window instance is created on every Close rather than reusing an existing
+        ' one.
+        Dim FormFrm As New MainMDI()
+
+        FormFrm.Show()
+
+        FormFrm.Hide()
+
+        Me.Close()
+
+    End Sub
+
+    Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim bln As Boolean
+        bln = True
+
+        ' The three radio buttons share one group box, so at most one of these calls runs. With
+        ' none checked, Proceed does nothing.
+        If radbAnalysis.Checked = bln Then
+            AnalysisReport()
+        End If
+        If radbProposal.Checked = bln Then
+            ProposalCreation()
+        End If
+        If radbPresentation.Checked = bln Then
+            PresentationCreation()
+        End If
+
+
+    End Sub
+End Class

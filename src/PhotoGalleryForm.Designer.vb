@@ -1,0 +1,10 @@
+Partial Class PhotoGalleryForm
+    Private PictureBox1 As System.Windows.Forms.PictureBox
+    Private PictureBox2 As System.Windows.Forms.PictureBox
+    Private PictureBox3 As System.Windows.Forms.PictureBox
+    Private PictureBox4 As System.Windows.Forms.PictureBox
+    Private PictureBox5 As System.Windows.Forms.PictureBox
+    Private PictureBox6 As System.Windows.Forms.PictureBox
+
+    Private components As System.ComponentModel.IContainer
+End Class

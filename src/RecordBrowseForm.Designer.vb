@@ -1,0 +1,12 @@
+Partial Class RecordBrowseForm
+    Inherits System.Windows.Forms.Form
+
+    'Cần thiết cho Trình thiết kế Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    Private ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Private ListView1 As System.Windows.Forms.ListView
+    Private Label1 As System.Windows.Forms.Label
+    Private Button1 As System.Windows.Forms.Button
+    Private Button2 As System.Windows.Forms.Button
+End Class

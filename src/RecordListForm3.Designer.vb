@@ -1,0 +1,9 @@
+Partial Class RecordListForm3
+	Private Button1 As System.Windows.Forms.Button
+	Private ColumnHeader1 As System.Windows.Forms.ColumnHeader
+	Private Button2 As System.Windows.Forms.Button
+	Private ListView1 As System.Windows.Forms.ListView
+	Private Label1 As System.Windows.Forms.Label
+
+	Private components As System.ComponentModel.IContainer
+End Class

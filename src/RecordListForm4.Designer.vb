@@ -1,0 +1,13 @@
+Partial Class RecordListForm4
+
+#Region " Windows Form Designer generated code "
+    Private components As System.ComponentModel.IContainer
+
+    Private ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Private ListView1 As System.Windows.Forms.ListView
+    Private Label1 As System.Windows.Forms.Label
+    Private Button1 As System.Windows.Forms.Button
+    Private Button2 As System.Windows.Forms.Button
+#End Region
+
+End Class
