@@ -3,11 +3,8 @@
 Option Strict Off
 Option Explicit On 
 
-Imports Microsoft.VisualBasic.Compatibility
 Imports System.Data.OleDb
-Imports SHDocVw.WebBrowser
 Imports Microsoft.Office.Interop.Word
-Imports Microsoft.Office.Interop.Word.WdSaveFormat
 Imports Microsoft.Office.Interop
 
 Partial Public Class BrowserForm

@@ -3,7 +3,6 @@
 Option Strict Off
 Option Explicit On 
 
-Imports Microsoft.VisualBasic.Compatibility
 Imports System.Data.OleDb
 Imports Microsoft.Office.Interop.Word
 Partial Public Class BrowserReportForm

@@ -88,7 +88,7 @@ Public Class ClientDocuments
     ''' tblProductUsageAndCompAnalysis, adds Excel formulas for the total and each product's share,
     ''' then leaves Excel visible for the user.
     ''' </summary>
-    Private Sub AnalysisReport()
+    Friend Sub AnalysisReport()
 
         'declaring variables for excel, worksheet, and workbook
         Dim xlApp As Excel.Application
@@ -264,7 +264,7 @@ Public Class ClientDocuments
     ''' Copies the template's text into a new Word document, then replaces its tags with client,
     ''' sales rep, issue, solution, product and date text.
     ''' </summary>
-    Private Sub ProposalCreation()
+    Friend Sub ProposalCreation()
 
         ' Compared against each check box's Checked value below; True means the product goes into
         ' the proposal.
@@ -477,6 +477,41 @@ Public Class ClientDocuments
 
         End Try
 
+    End Sub
+
+    ''' <summary>
+    ''' Builds a presentation for review: a title slide for the client, then the selected issues
+    ''' and solutions, each on its own slide, and leaves PowerPoint visible for the user.
+    ''' </summary>
+    Friend Sub PresentationCreation()
+        Dim pptApp As PowerPoint.Application
+        Dim pptPresentation As PowerPoint.Presentation
+        Try
+            pptApp = CreateObject("PowerPoint.Application")
+            pptPresentation = pptApp.Presentations.Add()
+            pptPresentation.Slides.Add("Presentation for Review", StartApplication.ShareClass.SharedValue)
+
+            clientConnection.Open()
+            For Each strSqlStatement In New String() {"SELECT Expectation FROM tblClientExpectations WHERE selected = True AND Client_ID = ?", "SELECT solution FROM tblClientSolutions WHERE selected = True AND Client_ID = ?"}
+                clientCommand = New OleDbCommand(strSqlStatement, clientConnection)
+                clientCommand.Parameters.AddWithValue("?", StartApplication.ShareClass.SharedClientID)
+                clientDataReader = clientCommand.ExecuteReader()
+                Dim strSlideText As String = ""
+                Do While clientDataReader.Read = True
+                    strSlideText = strSlideText + clientDataReader.Item(0) + Chr(13)
+                Loop
+                clientDataReader.Close()
+                pptPresentation.Slides.Add(IIf(strSqlStatement.Contains("Expectation"), "Issues Discussed", "Suggested Solutions"), strSlideText)
+            Next
+            clientConnection.Close()
+
+            pptApp.Visible = True
+            pptPresentation = Nothing
+            pptApp = Nothing
+        Catch ex As Exception
+            clientConnection.Close()
+            MsgBox(Err.Description)
+        End Try
     End Sub
 
     'this procedure find and replace product description if this product is selected by user

@@ -46,4 +46,16 @@ Partial Public Class ClientDocuments3
 
     End Sub
 
+
+    Private Sub AnalysisReport()
+        DocumentsFor(Me).AnalysisReport()
+    End Sub
+
+    Private Sub ProposalCreation()
+        DocumentsFor(Me).ProposalCreation()
+    End Sub
+
+    Private Sub PresentationCreation()
+        DocumentsFor(Me).PresentationCreation()
+    End Sub
 End Class

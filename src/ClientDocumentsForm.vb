@@ -42,4 +42,16 @@ Partial Public Class ClientDocumentsForm
         End If
     End Sub
 #End Region
+
+    Private Sub AnalysisReport()
+        DocumentsFor(Me).AnalysisReport()
+    End Sub
+
+    Private Sub ProposalCreation()
+        DocumentsFor(Me).ProposalCreation()
+    End Sub
+
+    Private Sub PresentationCreation()
+        DocumentsFor(Me).PresentationCreation()
+    End Sub
 End Class

@@ -6,7 +6,6 @@
 ' the base class. Friend WithEvents fields expose the combo boxes, text boxes, labels, panels,
 ' group boxes and tab pages that the form's event handlers work with.
 Imports System.Data.SqlClient
-Imports Microsoft.Office.Core
 Imports Microsoft.Office.Interop
 Imports System.Data.OleDb
 

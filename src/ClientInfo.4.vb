@@ -42,7 +42,7 @@ Partial Public Class ClientInfo
     ''' that name, and then the usage row for that ID. Each reader is closed before the next command
     ''' runs.
     ''' </summary>
-    Private Sub ShowRecord(ByVal strCustName As String)
+    Friend Sub ShowRecord(ByVal strCustName As String)
         Try
             clientConnection.Open()
             'First retrieve the data from the Client into a Data Reader

@@ -237,4 +237,10 @@ Partial Public Class ClientInfo2
 		End If
 
 	End Sub
+
+    Private Sub ShowRecord(ByVal strCustName As String)
+        Dim reader As New ClientInfo
+        reader.ShowRecord(strCustName)
+        CopyControls(reader, Me)
+    End Sub
 End Class

@@ -225,4 +225,10 @@ Public Class ClientInfoForm
             e.Cancel = True
         End If
     End Sub
+
+    Private Sub ShowRecord(ByVal strCustName As String)
+        Dim reader As New ClientInfo
+        reader.ShowRecord(strCustName)
+        CopyControls(reader, Me)
+    End Sub
 End Class

@@ -206,4 +206,10 @@ Partial Public Class ClientInfoForm2
 			eventArgs.Cancel = True
 		End If
 	End Sub
+
+    Private Sub ShowRecord(ByVal strCustName As String)
+        Dim reader As New ClientInfo
+        reader.ShowRecord(strCustName)
+        CopyControls(reader, Me)
+    End Sub
 End Class

@@ -272,4 +272,10 @@ Partial Public Class ClientInfoForm3
             e.Cancel = True
         End If
     End Sub
+
+    Private Sub ShowRecord(ByVal strCustName As String)
+        Dim reader As New ClientInfo
+        reader.ShowRecord(strCustName)
+        CopyControls(reader, Me)
+    End Sub
 End Class

@@ -6,7 +6,7 @@ Option Strict Off
 Option Explicit On
 
 Imports VB = Microsoft.VisualBasic
-Imports StartApplication
+Imports Project1.StartApplication
 Public Class ClientSolutions
 
     Public Sub New()
@@ -66,5 +66,26 @@ Public Class ClientSolutions
             MsgBox(Err.Description)
         End Try
 
+    End Sub
+
+    ''' <summary>
+    ''' Save: writes each row's tick back to selected for this client.
+    ''' </summary>
+    Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            clientConnection.Open()
+            For Each item As ListViewItem In lstvSolutions.Items
+                clientCommand = New OleDb.OleDbCommand("UPDATE tblClientSolutions SET selected = ? WHERE Client_ID = ? AND solution = ?", clientConnection)
+                clientCommand.Parameters.AddWithValue("?", item.Checked)
+                clientCommand.Parameters.AddWithValue("?", varClientID)
+                clientCommand.Parameters.AddWithValue("?", item.Text)
+                clientCommand.ExecuteNonQuery()
+            Next
+            clientConnection.Close()
+            MsgBox("Record Saved Successfully.", 64, "Record Saved")
+        Catch
+            clientConnection.Close()
+            MsgBox(Err.Description)
+        End Try
     End Sub
 End Class

@@ -15,7 +15,7 @@ Public Class DataEditForm
 	''' <summary>
 	''' Typed as the Settings type reached through BrowserForm3.
 	''' </summary>
-	Dim rs1 As BrowserForm3.Settings
+	Dim rs1 As WebReportForm.ReportSettings
 	Dim iNo As Long
 	Dim Cn As ADODB.Connection
 	Dim rs As ADODB.Recordset

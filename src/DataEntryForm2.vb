@@ -15,7 +15,7 @@ Public Class DataEntryForm2
 	''' <summary>
 	''' Dim at class level declares a private field, just like the Private declarations above.
 	''' </summary>
-	Dim rs1 As BrowserForm3.Settings
+	Dim rs1 As WebReportForm.ReportSettings
 	Dim iNo As Long
 	Dim Cn As ADODB.Connection
 	Dim rs As ADODB.Recordset

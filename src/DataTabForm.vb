@@ -5,7 +5,6 @@ Option Explicit On
 Imports ADODB
 Imports VB = Microsoft.VisualBasic
 Imports System.Data.OleDb
-Imports VBIDE
 
 Partial Class DataTabForm
     ''' <summary>
@@ -16,7 +15,7 @@ Partial Class DataTabForm
     Dim cmd As OleDbCommand
     Dim dr1 As OleDbDataReader
     Dim fieldname As String
-    Dim track2 As BrowserForm3.Settings
+    Dim track2 As WebReportForm.ReportSettings
     Dim idholder2 As Long
     Dim rs3 As ADODB.Connection
     Dim cn3 As ADODB.Recordset

@@ -4,7 +4,6 @@ Option Explicit On
 Imports ADODB
 Imports VB = Microsoft.VisualBasic
 Imports System.Data.OleDb
-Imports VBIDE
 
 Partial Class DataTabFormThree
     Dim searchfield As String
@@ -12,7 +11,7 @@ Partial Class DataTabFormThree
     Dim cmd As OleDbCommand
     Dim dr1 As OleDbDataReader
     Dim fieldname As String
-    Dim track2 As BrowserForm3.Settings
+    Dim track2 As WebReportForm.ReportSettings
     Dim idholder2 As Long
     ''' <summary>
     ''' Declared as an ADODB connection, while cn3 below is the recordset; use them by type.

@@ -5,7 +5,6 @@ Option Explicit On
 Imports ADODB
 Imports VB = Microsoft.VisualBasic
 Imports System.Data.OleDb
-Imports VBIDE
 
 Partial Class DataTabFormTwo
     Dim searchfield As String
@@ -13,7 +12,7 @@ Partial Class DataTabFormTwo
     Dim cmd As OleDbCommand
     Dim dr1 As OleDbDataReader
     Dim fieldname As String
-    Dim track2 As BrowserForm3.Settings
+    Dim track2 As WebReportForm.ReportSettings
     ''' <summary>
     ''' Long is a 64-bit integer in .NET.
     ''' </summary>

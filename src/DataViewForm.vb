@@ -12,7 +12,7 @@ Public Class DataViewForm
 	Private objDataReader As System.Data.OleDb.OleDbDataReader
 	'用于定义 SQL 更新命令
 	Private strsqlupd As String
-	Dim rs1 As BrowserForm3.Settings
+	Dim rs1 As WebReportForm.ReportSettings
 	''' <summary>
 	''' Long is 64-bit, so iNo can hold values beyond Integer range.
 	''' </summary>

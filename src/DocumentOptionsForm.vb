@@ -50,4 +50,16 @@ Partial Public Class DocumentOptionsForm
 
 
     End Sub
+
+    Private Sub AnalysisReport()
+        DocumentsFor(Me).AnalysisReport()
+    End Sub
+
+    Private Sub ProposalCreation()
+        DocumentsFor(Me).ProposalCreation()
+    End Sub
+
+    Private Sub PresentationCreation()
+        DocumentsFor(Me).PresentationCreation()
+    End Sub
 End Class

@@ -7,7 +7,7 @@ Public Class RecordEditForm3
 	Private command As System.Data.OleDb.OleDbCommand
 	Private reader As System.Data.OleDb.OleDbDataReader
 	Private strSql As String
-	Private appSettings As BrowserForm3.Settings
+	Private appSettings As WebReportForm.ReportSettings
 	''' <summary>
 	''' A Visual Basic Long is 64-bit, wider than the Integer range.
 	''' </summary>

@@ -10,7 +10,7 @@ Public Class RecordSearchForm2
 	Private command As System.Data.OleDb.OleDbCommand
 	Private reader As System.Data.OleDb.OleDbDataReader
 	Private strSql As String
-	Private appSettings As BrowserForm3.Settings
+	Private appSettings As WebReportForm.ReportSettings
 	Private recordNumber As Long
 	Private adoConnection As ADODB.Connection
 	Private adoRecordset As ADODB.Recordset

@@ -10,7 +10,7 @@ Public Class RecordViewForm
 	''' <summary>
 	''' Uses the same BrowserForm3.Settings type as the edit and search forms.
 	''' </summary>
-	Private appSettings As BrowserForm3.Settings
+	Private appSettings As WebReportForm.ReportSettings
 	Private recordNumber As Long
 	Private adoConnection As ADODB.Connection
 	Private adoRecordset As ADODB.Recordset

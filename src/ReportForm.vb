@@ -3,7 +3,6 @@
 Option Strict Off
 Option Explicit On 
 Imports System.Data.OleDb
-Imports stdole
 Imports ADODB
 
 

@@ -1,11 +1,11 @@
 ' Declares the form's fields: an OleDb connection, command and reader, the xuat string, a Word
-' application reference, and a PageBrowserForm.SessionState value.
+' application reference, and a BrowserForm2.SharedState value.
 Imports System.Data.OleDb
 
 Public Class WordExportForm
     Inherits System.Windows.Forms.Form
 
-    Dim state As PageBrowserForm.SessionState
+    Dim state As BrowserForm2.SharedState
 
     Dim dbname As String
     Dim cn As OleDbConnection
