@@ -491,19 +491,8 @@ Public Class ClientDocuments
             pptPresentation = pptApp.Presentations.Add()
             pptPresentation.Slides.Add("Presentation for Review", StartApplication.ShareClass.SharedValue)
 
-            clientConnection.Open()
-            For Each strSqlStatement In New String() {"SELECT Expectation FROM tblClientExpectations WHERE selected = True AND Client_ID = ?", "SELECT solution FROM tblClientSolutions WHERE selected = True AND Client_ID = ?"}
-                clientCommand = New OleDbCommand(strSqlStatement, clientConnection)
-                clientCommand.Parameters.AddWithValue("?", StartApplication.ShareClass.SharedClientID)
-                clientDataReader = clientCommand.ExecuteReader()
-                Dim strSlideText As String = ""
-                Do While clientDataReader.Read = True
-                    strSlideText = strSlideText + clientDataReader.Item(0) + Chr(13)
-                Loop
-                clientDataReader.Close()
-                pptPresentation.Slides.Add(IIf(strSqlStatement.Contains("Expectation"), "Issues Discussed", "Suggested Solutions"), strSlideText)
-            Next
-            clientConnection.Close()
+            pptPresentation.Slides.Add("Issues Discussed", SelectedLines("SELECT Expectation FROM tblClientExpectations WHERE selected = True AND Client_ID = ?"))
+            pptPresentation.Slides.Add("Suggested Solutions", SelectedLines("SELECT solution FROM tblClientSolutions WHERE selected = True AND Client_ID = ?"))
 
             pptApp.Visible = True
             pptPresentation = Nothing
@@ -513,6 +502,22 @@ Public Class ClientDocuments
             MsgBox(Err.Description)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' The first column of each row that sql selects for the current client, one per line.
+    ''' </summary>
+    Private Function SelectedLines(ByVal sql As String) As String
+        SelectedLines = ""
+        clientConnection.Open()
+        clientCommand = New OleDbCommand(sql, clientConnection)
+        clientCommand.Parameters.AddWithValue("?", StartApplication.ShareClass.SharedClientID)
+        clientDataReader = clientCommand.ExecuteReader()
+        Do While clientDataReader.Read = True
+            SelectedLines = SelectedLines + clientDataReader.Item(0) + Chr(13)
+        Loop
+        clientDataReader.Close()
+        clientConnection.Close()
+    End Function
 
     'this procedure find and replace product description if this product is selected by user
     Public Sub findandreplace(ByVal findtext As String, ByVal replacementText As String)

@@ -67,7 +67,7 @@ Namespace Global.ADODB
 
         Default Public ReadOnly Property Item(ByVal name As String) As Field
             Get
-                Return New Field(current, name)
+                Return Fields(name)
             End Get
         End Property
 

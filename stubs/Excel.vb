@@ -99,7 +99,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
         End Function
 
         Public Function Columns(ByVal address As String) As Range
-            Return New Range(Me, address)
+            Return Range(address)
         End Function
     End Class
 
