@@ -44,28 +44,33 @@ Namespace Global.System.Data.OleDb
             Inner = New SqliteCommand(commandText, connection.Inner)
         End Sub
 
-        ' OLE DB binds its ? markers by position, whatever name a parameter is given.
-        Public ReadOnly Property Parameters() As SqliteParameterCollection
+        ' OLE DB binds its ? markers by position, whatever name a parameter is given, so names
+        ' (often all "?") are dropped and each value is bound in the order it was added.
+        Public ReadOnly Property Parameters() As OleDbParameterCollection
             Get
-                Return Inner.Parameters
+                Return New OleDbParameterCollection(Inner.Parameters)
             End Get
         End Property
 
-        Private Sub BindByPosition()
-            For Each parameter As SqliteParameter In Inner.Parameters
-                parameter.ParameterName = Nothing
-            Next
-        End Sub
-
         Public Function ExecuteReader() As OleDbDataReader
-            BindByPosition()
             Return New OleDbDataReader(Inner.ExecuteReader())
         End Function
 
         Public Function ExecuteNonQuery() As Integer
-            BindByPosition()
             Return Inner.ExecuteNonQuery()
         End Function
+    End Class
+
+    Public Class OleDbParameterCollection
+        Private ReadOnly parameters As SqliteParameterCollection
+
+        Public Sub New(ByVal parameters As SqliteParameterCollection)
+            Me.parameters = parameters
+        End Sub
+
+        Public Sub AddWithValue(ByVal name As String, ByVal value As Object)
+            parameters.Add(New SqliteParameter With {.Value = value})
+        End Sub
     End Class
 
     Public Class OleDbDataReader

@@ -1,18 +1,179 @@
-' Runs the tests through the program's own forms; a failed check ends the run with exit code 1.
+' Runs the tests through the program's own forms, opened from MainMDI as a user would; a failed
+' check ends the run with exit code 1. Each message box the code shows is answered from a queue
+' (OK when it is empty) and its caption is kept, so a test can tell which message came up.
 Module Tests
+
+    Dim frame As Project1.MainMDI
+    ReadOnly answers As New Queue(Of DialogResult)
+    ReadOnly captions As New List(Of String)
 
     Sub Check(ByVal ok As Boolean, ByVal what As String)
         Console.WriteLine(If(ok, "ok   ", "FAIL ") & what)
         If Not ok Then Environment.Exit(1)
     End Sub
 
+    Sub AnswerBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                captions.Add(f.Text)
+                f.DialogResult = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
+                Exit For
+            End If
+        Next
+    End Sub
+
+    ' Whether a message box with this caption came up since the previous call.
+    Function Shown(ByVal caption As String) As Boolean
+        Shown = captions.Contains(caption)
+        captions.Clear()
+    End Function
+
+    Function Ctl(ByVal form As Form, ByVal name As String) As Object
+        Return form.Controls.Find(name, True)(0)
+    End Function
+
+    ' Raises the control's Click event, as a mouse click on it does.
+    Sub Click(ByVal form As Form, ByVal name As String)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl(form, name), New Object() {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ' Clicks one of MainMDI's picture buttons and returns the child screen it opened, if any.
+    Function Open(ByVal button As String) As Form
+        Dim before As Integer = frame.MdiChildren.Length
+        Click(frame, button)
+        Return If(frame.MdiChildren.Length > before, frame.MdiChildren(frame.MdiChildren.Length - 1), Nothing)
+    End Function
+
+    Function Scalar(ByVal sql As String) As Object
+        Using db As New Mono.Data.Sqlite.SqliteConnection("Data Source=C:\EasySelling\EasySelling.mdb")
+            db.Open()
+            Return New Mono.Data.Sqlite.SqliteCommand(sql, db).ExecuteScalar()
+        End Using
+    End Function
+
     Sub Main()
-        Dim frame As New Project1.MainMDI
+        Dim boxTimer As New Timer With {.Interval = 50}
+        AddHandler boxTimer.Tick, AddressOf AnswerBoxes
+        boxTimer.Start()
+        frame = New Project1.MainMDI
         frame.Show()
         Application.DoEvents()
         Check(frame.MdiChildren.Length = 1 AndAlso TypeOf frame.MdiChildren(0) Is Project1.StartApplication, "MainMDI shows StartApplication as its MDI child")
         Check(IO.File.Exists("C:\EasySelling\EasySelling.mdb"), "the database is created from the schema on first start")
+        Dim start As Form = frame.MdiChildren(0)
+        Check(Ctl(start, "Panel2").Controls(0).Text.Contains("<html"), "the help tab shows help.html")
+
+        SalesRep(start)
+        Customer(start)
+        IssuesAndSolutions()
+        Documents()
+        Delete(start)
         frame.Close()
+    End Sub
+
+    Sub SalesRep(ByVal start As Form)
+        Dim tabs As TabControl = Ctl(start, "TabStart")
+        tabs.SelectedIndex = 1
+        Click(start, "TabStart")
+        Check(Shown("Welcome to EasySelling"), "the About You tab welcomes a first-time user")
+        Click(start, "btnUpdate")
+        Check(Shown("Information Missing") AndAlso Scalar("SELECT count(*) FROM tblSalesRep") = 0, "the sales rep's save refuses an empty name")
+        For Each field As String In {"editName:Rita Rep", "editPhoneNumber:555-0100", "editEmailAddress:rita@example.com", "editCompany:Paper Co", "editAddress_Line1:1 Mill Road", "editCity:Springfield"}
+            Ctl(start, field.Split(":"c)(0)).Text = field.Split(":"c)(1)
+        Next
+        Click(start, "btnUpdate")
+        Check(Shown("Record Saved") AndAlso Scalar("SELECT SalesRep_Name FROM tblSalesRep") = "Rita Rep" AndAlso Scalar("SELECT First_Time FROM tblInstallDecide") = "N", "the sales rep's details are saved and the first run is over")
+        Ctl(start, "editCity").Text = "Shelbyville"
+        Click(start, "TabStart")
+        Dim welcome As Boolean = Shown("Welcome to EasySelling")
+        Click(start, "btnUpdate")
+        Check(Not welcome AndAlso Shown("Record Saved") AndAlso Scalar("SELECT count(*) FROM tblSalesRep") = 1 AndAlso Scalar("SELECT city FROM tblSalesRep") = "Shelbyville", "a later save edits the sales rep's row without a welcome")
+        tabs.SelectedIndex = 0
+    End Sub
+
+    Sub Customer(ByVal start As Form)
+        Dim info As Form = Open("PictureBox2")
+        Ctl(info, "editClientName").Text = "Acme"
+        Ctl(info, "editCity").Text = "Ogdenville"
+        CType(Ctl(info, "chkbComPaper"), CheckBox).Checked = True
+        Ctl(info, "cmbComPaperOrderValue").Text = "250"
+        Ctl(info, "cmbComPaperCurrPro").Text = "Rival Inc"
+        Click(info, "btnUpdate")
+        Check(Shown("New Record Saved") AndAlso Scalar("SELECT ComPaperOrdValue FROM tblProductUsageAndCompAnalysis") = 250 AndAlso Scalar("SELECT count(*) FROM tblClientExpectations") = 3 AndAlso Scalar("SELECT count(*) FROM tblClientSolutions") = 3, "a new customer is saved with its usage, expectation and solution rows")
+        info.Close()
+
+        Dim list As ListBox = Ctl(start, "lstExistingCustomers")
+        Click(start, "btnRefreshList")
+        Check(list.Items.Count = 1 AndAlso list.Items(0) = "Acme", "the refreshed customer list shows the new customer")
+        list.SelectedIndex = 0
+        Check(Project1.StartApplication.ShareClass.SharedValue = "Acme" AndAlso Project1.StartApplication.ShareClass.SharedClientID = Scalar("SELECT Client_ID FROM tblClients"), "selecting a customer shares its name and ID")
+
+        info = Open("PictureBox2")
+        Check(Ctl(info, "editCity").Text = "Ogdenville" AndAlso Ctl(info, "cmbComPaperOrderValue").Text = "250", "the selected customer's record is shown")
+        Ctl(info, "editCity").Text = "North Haverbrook"
+        Click(info, "btnUpdate")
+        info.Close()
+        info = Open("PictureBox2")
+        Check(Shown("Record Saved") AndAlso Ctl(info, "editCity").Text = "North Haverbrook", "an edited customer is saved and shown again")
+        info.Close()
+    End Sub
+
+    Sub IssuesAndSolutions()
+        For Each screen As String In {"PictureBox3:lstvIssues", "PictureBox4:lstvSolutions"}
+            Dim parts() As String = screen.Split(":"c)
+            Dim form As Form = Open(parts(0))
+            Dim list As ListView = Ctl(form, parts(1))
+            list.Items(0).Checked = True
+            list.Items(2).Checked = True
+            Click(form, "btnUpdate")
+            form.Close()
+            form = Open(parts(0))
+            list = Ctl(form, parts(1))
+            Check(Shown("Record Saved") AndAlso list.Items.Count = 3 AndAlso list.Items(0).Checked AndAlso Not list.Items(1).Checked AndAlso list.Items(2).Checked, parts(1) & ": two ticked rows are saved and shown ticked again")
+            form.Close()
+        Next
+    End Sub
+
+    Sub Documents()
+        Dim docs As Form = Open("PictureBox5")
+        CType(Ctl(docs, "radbAnalysis"), RadioButton).Checked = True
+        Click(docs, "btnUpdate")
+        Dim book As String = IO.File.ReadAllText("Book1.txt")
+        Check(book.Contains("Customer: Acme") AndAlso book.Contains("250") AndAlso book.Contains("Rival Inc"), "the analysis workbook holds the customer's order values and providers")
+
+        CType(Ctl(docs, "radbProposal"), RadioButton).Checked = True
+        CType(Ctl(docs, "chkbCompPaper"), CheckBox).Checked = True
+        Click(docs, "btnUpdate")
+        Dim proposal As String = IO.File.ReadAllText(IO.Directory.GetFiles(".", "Document*.txt").Max())
+        Dim issue As String = Scalar("SELECT Expectation FROM tblClientExpectations WHERE selected")
+        Check(proposal.Contains("Acme") AndAlso proposal.Contains("North Haverbrook") AndAlso proposal.Contains("Rita Rep") AndAlso proposal.Contains(issue) AndAlso proposal.Contains("Computer Paper") AndAlso Not proposal.Contains("<<"), "the proposal's tags are replaced by the customer's, rep's, issues' and products' text")
+
+        CType(Ctl(docs, "radbPresentation"), RadioButton).Checked = True
+        Click(docs, "btnUpdate")
+        Dim slides As String = IO.File.ReadAllText("Presentation1.txt")
+        Check(slides.Contains("Acme") AndAlso slides.Contains(issue) AndAlso slides.Contains(Scalar("SELECT solution FROM tblClientSolutions WHERE selected")), "the presentation holds the customer and its selected issues and solutions")
+        docs.Close()
+    End Sub
+
+    Sub Delete(ByVal start As Form)
+        Dim list As ListBox = Ctl(start, "lstExistingCustomers")
+        Click(start, "btnDeselectAll")
+        Check(list.SelectedIndex = -1 AndAlso Open("PictureBox3") Is Nothing AndAlso Shown("No Customer Selected"), "with no customer selected the issues screen does not open")
+        Dim info As Form = Open("PictureBox2")
+        Ctl(info, "editClientName").Text = "Acme"
+        Click(info, "btnUpdate")
+        Check(Shown("Duplicate Record") AndAlso Scalar("SELECT count(*) FROM tblClients") = 1, "a customer's name cannot be added twice")
+        info.Close()
+        Click(start, "btnDeleteCust")
+        Check(Shown("No Customer Selected") AndAlso Scalar("SELECT count(*) FROM tblClients") = 1, "delete asks for a customer first")
+        list.SelectedIndex = 0
+        answers.Enqueue(DialogResult.No)
+        Click(start, "btnDeleteCust")
+        Check(Scalar("SELECT count(*) FROM tblClients") = 1, "a delete that is not confirmed keeps the customer")
+        answers.Enqueue(DialogResult.Yes)
+        Click(start, "btnDeleteCust")
+        Check(list.Items.Count = 0 AndAlso Scalar("SELECT (SELECT count(*) FROM tblClients) + (SELECT count(*) FROM tblClientExpectations) + (SELECT count(*) FROM tblClientSolutions) + (SELECT count(*) FROM tblProductUsageAndCompAnalysis)") = 0, "a confirmed delete removes the customer and its rows")
     End Sub
 
 End Module
