@@ -32,10 +32,14 @@ Module Tests
         Return form.Controls.Find(name, True)(0)
     End Function
 
-    ' Raises the control's Click event, as a mouse click on it does.
-    Sub Click(ByVal form As Form, ByVal name As String)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl(form, name), New Object() {EventArgs.Empty})
+    ' Raises a control's event through its On... method, as the user's action on it does.
+    Sub Raise(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {args})
         Application.DoEvents()
+    End Sub
+
+    Sub Click(ByVal form As Form, ByVal name As String)
+        Raise(Ctl(form, name), "OnClick", EventArgs.Empty)
     End Sub
 
     ' Clicks one of MainMDI's picture buttons and returns the child screen it opened, if any.
@@ -99,6 +103,11 @@ Module Tests
         CType(Ctl(info, "chkbComPaper"), CheckBox).Checked = True
         Ctl(info, "cmbComPaperOrderValue").Text = "250"
         Ctl(info, "cmbComPaperCurrPro").Text = "Rival Inc"
+        Dim leaving As New ComponentModel.CancelEventArgs
+        Ctl(info, "cmbAnnualTurnOver").Text = "lots"
+        Raise(Ctl(info, "cmbAnnualTurnOver"), "OnValidating", leaving)
+        Check(leaving.Cancel AndAlso Shown("Incorrect DataType"), "a turnover that is not a number keeps the focus")
+        Ctl(info, "cmbAnnualTurnOver").Text = "1000"
         Click(info, "btnUpdate")
         Check(Shown("New Record Saved") AndAlso Scalar("SELECT ComPaperOrdValue FROM tblProductUsageAndCompAnalysis") = 250 AndAlso Scalar("SELECT count(*) FROM tblClientExpectations") = 3 AndAlso Scalar("SELECT count(*) FROM tblClientSolutions") = 3, "a new customer is saved with its usage, expectation and solution rows")
         info.Close()
