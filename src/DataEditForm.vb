@@ -13,7 +13,7 @@ Public Class DataEditForm
 	'用于定义 SQL 更新命令
 	Private strsqlupd As String
 	''' <summary>
-	''' Typed as the Settings type reached through BrowserForm3.
+	''' Typed as WebReportForm.ReportSettings.
 	''' </summary>
 	Dim rs1 As WebReportForm.ReportSettings
 	Dim iNo As Long

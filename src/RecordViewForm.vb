@@ -8,7 +8,7 @@ Public Class RecordViewForm
 	Private reader As System.Data.OleDb.OleDbDataReader
 	Private strSql As String
 	''' <summary>
-	''' Uses the same BrowserForm3.Settings type as the edit and search forms.
+	''' Uses the same WebReportForm.ReportSettings type as the edit and search forms.
 	''' </summary>
 	Private appSettings As WebReportForm.ReportSettings
 	Private recordNumber As Long
