@@ -77,20 +77,6 @@ Public Class ClientIssues
     ''' Save: writes each row's tick back to selected for this client.
     ''' </summary>
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
-        Try
-            clientConnection.Open()
-            For Each item As ListViewItem In lstvIssues.Items
-                clientCommand = New OleDb.OleDbCommand("UPDATE tblClientExpectations SET selected = ? WHERE Client_ID = ? AND Expectation = ?", clientConnection)
-                clientCommand.Parameters.AddWithValue("?", item.Checked)
-                clientCommand.Parameters.AddWithValue("?", varClientID)
-                clientCommand.Parameters.AddWithValue("?", item.Text)
-                clientCommand.ExecuteNonQuery()
-            Next
-            clientConnection.Close()
-            MsgBox("Record Saved Successfully.", 64, "Record Saved")
-        Catch
-            clientConnection.Close()
-            MsgBox(Err.Description)
-        End Try
+        SaveTicks(clientConnection, lstvIssues, "UPDATE tblClientExpectations SET selected = ? WHERE Client_ID = ? AND Expectation = ?", varClientID)
     End Sub
 End Class

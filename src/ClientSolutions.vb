@@ -72,20 +72,6 @@ Public Class ClientSolutions
     ''' Save: writes each row's tick back to selected for this client.
     ''' </summary>
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Try
-            clientConnection.Open()
-            For Each item As ListViewItem In lstvSolutions.Items
-                clientCommand = New OleDb.OleDbCommand("UPDATE tblClientSolutions SET selected = ? WHERE Client_ID = ? AND solution = ?", clientConnection)
-                clientCommand.Parameters.AddWithValue("?", item.Checked)
-                clientCommand.Parameters.AddWithValue("?", varClientID)
-                clientCommand.Parameters.AddWithValue("?", item.Text)
-                clientCommand.ExecuteNonQuery()
-            Next
-            clientConnection.Close()
-            MsgBox("Record Saved Successfully.", 64, "Record Saved")
-        Catch
-            clientConnection.Close()
-            MsgBox(Err.Description)
-        End Try
+        SaveTicks(clientConnection, lstvSolutions, "UPDATE tblClientSolutions SET selected = ? WHERE Client_ID = ? AND solution = ?", varClientID)
     End Sub
 End Class

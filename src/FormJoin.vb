@@ -1,5 +1,6 @@
 ' Lets the variant forms, whose controls carry the same names as ClientInfo's and
-' ClientDocuments', run the record reader and the document builders of those two forms.
+' ClientDocuments', run the record reader and the document builders of those two forms; and
+' holds the Save that ClientIssues and ClientSolutions share.
 Module FormJoin
 
     ' Copies the text and tick of each control of source to the control of the same name in target.
@@ -19,5 +20,25 @@ Module FormJoin
         DocumentsFor = New ClientDocuments
         CopyControls(form, DocumentsFor)
     End Function
+
+    ' Writes each item's tick in list back to selected for clientID; sql updates one row by tick,
+    ' client and item text.
+    Sub SaveTicks(ByVal connection As OleDb.OleDbConnection, ByVal list As ListView, ByVal sql As String, ByVal clientID As Long)
+        Try
+            connection.Open()
+            For Each item As ListViewItem In list.Items
+                Dim command As New OleDb.OleDbCommand(sql, connection)
+                command.Parameters.AddWithValue("?", item.Checked)
+                command.Parameters.AddWithValue("?", clientID)
+                command.Parameters.AddWithValue("?", item.Text)
+                command.ExecuteNonQuery()
+            Next
+            connection.Close()
+            MsgBox("Record Saved Successfully.", 64, "Record Saved")
+        Catch
+            connection.Close()
+            MsgBox(Err.Description)
+        End Try
+    End Sub
 
 End Module
