@@ -58,9 +58,9 @@ Public Class ClientDocuments
     Dim docApp As Word.Application
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim MainFormMDI As New MainMDI
+        Dim MainFormMDI As MainMDI = If(MdiParent, New MainMDI)
         MainFormMDI.Show()
-        MainFormMDI.Hide()
+        MainFormMDI.Activate()
         Me.Close()
     End Sub
 
@@ -254,7 +254,8 @@ Public Class ClientDocuments
 
         Catch ex As Exception
             ' Any database or Excel failure is reported here and ends the report at the step that
-            ' failed.
+            ' failed; closing the connection also closes an open reader.
+            clientConnection.Close()
             MsgBox(Err.Description)
 
         End Try
@@ -395,8 +396,8 @@ Public Class ClientDocuments
                 clientDataReader.Close()
                 clientConnection.Close()
 
-                ' Word accepts at most 255 characters in Find.Replacement.Text, so a long list
-                ' makes findandreplace raise an error, which the Catch below reports.
+                ' Word accepts at most 255 characters in Find.Replacement.Text, so findandreplace
+                ' types the text over each match instead.
                 findandreplace("<<ISSUESMENTIONED>>", strIssuesMentioned)
 
                 'connect with clientsolution table
@@ -473,6 +474,7 @@ Public Class ClientDocuments
         Catch ex As Exception
             ' A failure leaves the new document partly filled, with tags not yet reached still in
             ' place.
+            clientConnection.Close()
             MsgBox(Err.Description)
 
         End Try
@@ -543,8 +545,6 @@ Public Class ClientDocuments
         With docApp.Selection.Find
             'you need to find what
             .Text = findtext
-            'based on what user input you need to replace with this word
-            .Replacement.Text = replacementText
             .Forward = True
             ' With wrap set to continue, the search restarts from the top, so matches before the
             ' insertion point are still found.
@@ -570,7 +570,8 @@ Public Class ClientDocuments
             blnFound = find.Execute()
 
             ' Execute selects the match it finds; collapsing to the match's start and executing
-            ' with Replace:=1 then replaces just that match.
+            ' again selects just that match, and typing replaces it. Find.Replacement.Text would
+            ' take at most 255 characters.
             If blnFound = blnSelected Then
 
                 selection = docApp.Selection
@@ -586,7 +587,8 @@ Public Class ClientDocuments
                 End If
 
                 'replace this match
-                selection.Find.Execute(Replace:=1)
+                selection.Find.Execute()
+                selection.TypeText(replacementText)
 
                 'collapse to the other end so find and replace for the next match
                 If selection.Find.Forward = blnSelected Then

@@ -1,6 +1,6 @@
 ' Sends the staff member's document choice to its generating routine, or closes the form. Proceed
-' runs the routine for the checked radio button. Close creates the main window, shows and hides
-' it, then closes this form.
+' runs the routine for the checked radio button. Close shows and activates the main window that
+' holds this form, or a new one when there is none, then closes this form.
 Imports System.Data.OleDb
 Partial Public Class ClientDocuments3
     Inherits System.Windows.Forms.Form
@@ -13,10 +13,10 @@ Partial Public Class ClientDocuments3
     Dim wdapp As Word.Application
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim fnew As New MainMDI
+        Dim fnew As MainMDI = If(MdiParent, New MainMDI)
 
         fnew.Show()
-        fnew.Hide()
+        fnew.Activate()
         Me.Close()
     End Sub
 

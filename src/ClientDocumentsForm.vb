@@ -1,5 +1,5 @@
 ' Runs the generator for whichever document type is picked by radio button, and closes this window
-' after creating a new main window.
+' after showing the main window.
 Imports System.Data.OleDb
 Imports System.Security.Principal.WindowsIdentity
 Imports System.Object
@@ -17,11 +17,11 @@ Partial Public Class ClientDocumentsForm
 
 #Region "Close Form"
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim C As New MainMDI
+        ' The main window that holds this form, or a new one when there is none, is shown and
+        ' activated, so it stays visible when this form closes.
+        Dim C As MainMDI = If(MdiParent, New MainMDI)
         C.Show()
-        ' The new main window is shown and then hidden at once, so it exists but stays invisible
-        ' when this form closes.
-        C.Hide()
+        C.Activate()
         Me.Close()
     End Sub
 #End Region

@@ -16,12 +16,13 @@ Partial Public Class ClientInfo
 #End Region
 
     ''' <summary>
-    ''' Builds a new MainMDI, shows it and hides it at once, and then closes this form.
+    ''' Shows and activates the main window that holds this form, or a new one when there is
+    ''' none, and then closes this form.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim objMDI As New MainMDI
+        Dim objMDI As MainMDI = If(MdiParent, New MainMDI)
         objMDI.Show()
-        objMDI.Hide()
+        objMDI.Activate()
         Me.Close()
     End Sub
 
@@ -99,32 +100,32 @@ Partial Public Class ClientInfo
             Do While clientDataReader.Read
                 cmbIndustryType.Text = IIf(IsDBNull(clientDataReader.Item(1)), "", clientDataReader.Item(1))
 
-                chkbComPaper.Checked = IIf(IsDBNull(clientDataReader.Item(2)), "", clientDataReader.Item(2))
+                chkbComPaper.Checked = IIf(IsDBNull(clientDataReader.Item(2)), False, clientDataReader.Item(2))
                 cmbComPaperOrdFreq.Text = IIf(IsDBNull(clientDataReader.Item(3)), "", clientDataReader.Item(3))
                 cmbComPaperOrderValue.Text = IIf(IsDBNull(clientDataReader.Item(4)), "", clientDataReader.Item(4))
                 cmbComPaperCurrPro.Text = IIf(IsDBNull(clientDataReader.Item(5)), "", clientDataReader.Item(5))
 
-                chkbCopyPaper.Checked = IIf(IsDBNull(clientDataReader.Item(6)), "", clientDataReader.Item(6))
+                chkbCopyPaper.Checked = IIf(IsDBNull(clientDataReader.Item(6)), False, clientDataReader.Item(6))
                 cmbCopyPaperOrdFreq.Text = IIf(IsDBNull(clientDataReader.Item(7)), "", clientDataReader.Item(7))
                 cmbCopyPaperOrderValue.Text = IIf(IsDBNull(clientDataReader.Item(8)), "", clientDataReader.Item(8))
                 cmbCopyPaperCurrPro.Text = IIf(IsDBNull(clientDataReader.Item(9)), "", clientDataReader.Item(9))
 
-                chkbGelInkPen.Checked = IIf(IsDBNull(clientDataReader.Item(10)), "", clientDataReader.Item(10))
+                chkbGelInkPen.Checked = IIf(IsDBNull(clientDataReader.Item(10)), False, clientDataReader.Item(10))
                 cmbGelInkPenOrdFreq.Text = IIf(IsDBNull(clientDataReader.Item(11)), "", clientDataReader.Item(11))
                 cmbGelInkPenOrderValue.Text = IIf(IsDBNull(clientDataReader.Item(12)), "", clientDataReader.Item(12))
                 cmbGelInkPenCurrPro.Text = IIf(IsDBNull(clientDataReader.Item(13)), "", clientDataReader.Item(13))
 
-                chkbHighLighter.Checked = IIf(IsDBNull(clientDataReader.Item(14)), "", clientDataReader.Item(14))
+                chkbHighLighter.Checked = IIf(IsDBNull(clientDataReader.Item(14)), False, clientDataReader.Item(14))
                 cmbHighLighterOrdFreq.Text = IIf(IsDBNull(clientDataReader.Item(15)), "", clientDataReader.Item(15))
                 cmbHighLighterOrderValue.Text = IIf(IsDBNull(clientDataReader.Item(16)), "", clientDataReader.Item(16))
                 cmbHighLighterCurrPro.Text = IIf(IsDBNull(clientDataReader.Item(17)), "", clientDataReader.Item(17))
 
-                chkbScotchTape.Checked = IIf(IsDBNull(clientDataReader.Item(18)), "", clientDataReader.Item(18))
+                chkbScotchTape.Checked = IIf(IsDBNull(clientDataReader.Item(18)), False, clientDataReader.Item(18))
                 cmbScotchTapeOrdFreq.Text = IIf(IsDBNull(clientDataReader.Item(19)), "", clientDataReader.Item(19))
                 cmbScotchTapeOrderValue.Text = IIf(IsDBNull(clientDataReader.Item(20)), "", clientDataReader.Item(20))
                 cmbScotchTapeCurrPro.Text = IIf(IsDBNull(clientDataReader.Item(21)), "", clientDataReader.Item(21))
 
-                chkbGlueStic.Checked = IIf(IsDBNull(clientDataReader.Item(22)), "", clientDataReader.Item(22))
+                chkbGlueStic.Checked = IIf(IsDBNull(clientDataReader.Item(22)), False, clientDataReader.Item(22))
                 cmbGlueSticOrdFreq.Text = IIf(IsDBNull(clientDataReader.Item(23)), "", clientDataReader.Item(23))
                 cmbGlueSticOrderValue.Text = IIf(IsDBNull(clientDataReader.Item(24)), "", clientDataReader.Item(24))
                 cmbGlueSticCurrPro.Text = IIf(IsDBNull(clientDataReader.Item(25)), "", clientDataReader.Item(25))
@@ -140,15 +141,15 @@ Partial Public Class ClientInfo
             clientConnection.Close()
 
         Catch
-            ' Any failure in the three queries ends up here and shows only the error text; the
-            ' Close calls after the point of failure are skipped.
+            ' Any failure in the three queries ends up here; closing the connection also closes
+            ' an open reader.
+            clientConnection.Close()
             MsgBox(Err.Description)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Tries to open adoConn first; if that fails, only a message is shown and the add or edit call
-    ''' below still runs.
+    ''' Tries to open adoConn first; if that fails, a message is shown and nothing is saved.
     ''' </summary>
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
         Try
@@ -156,6 +157,7 @@ Partial Public Class ClientInfo
                            "Security Info=False")
         Catch
             MsgBox("Could not open database", MsgBoxStyle.Critical, "Problem with Database Open")
+            Exit Sub
         End Try
 
         ' A blank shared name means the form was opened for a new client, so the record is added;
@@ -169,7 +171,7 @@ Partial Public Class ClientInfo
     End Sub
     ''' <summary>
     ''' Returns False for a blank name or a name already in tblClients, and True only when the count
-    ''' is 0. Exit Function in the Catch returns the default False.
+    ''' is 0. Exit Function in the Catch returns the default False, after both connections are closed.
     ''' </summary>
     Private Function ValidateFields() As Boolean
         Try
@@ -183,11 +185,11 @@ Partial Public Class ClientInfo
             If Trim$(editClientName.Text) <> "" Then
                 Dim count As Integer = 0
                 clientConnection.Open()
-                ' Compares the untrimmed text, so only the blank check ignores spaces. For
-                ' example, "Acme " is checked as it stands, including the trailing space.
+                ' Compares the trimmed text, as the name is stored trimmed. For example, "Acme "
+                ' matches a stored "Acme".
                 strSqlStatement = "SELECT count(*) FROM tblClients WHERE Client_Name = ?"
                 clientCommand = New OleDbCommand(strSqlStatement, clientConnection)
-                clientCommand.Parameters.AddWithValue("?", editClientName.Text)
+                clientCommand.Parameters.AddWithValue("?", Trim$(editClientName.Text))
                 clientDataReader = clientCommand.ExecuteReader
                 Do While clientDataReader.Read
                     ' count(*) returns a single row, so this loop runs once and count takes that
@@ -211,6 +213,8 @@ Partial Public Class ClientInfo
             ' Reached only if neither If above returns a value.
             Return True
         Catch
+            clientConnection.Close()
+            adoConn.Close()
             MsgBox(Err.Description)
             Exit Function
         End Try

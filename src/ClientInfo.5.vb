@@ -12,8 +12,9 @@ Partial Public Class ClientInfo
     ''' <summary>
     ''' Saves only when ValidateFields returns True. The order of steps matters: the client row must
     ''' be committed before its Client_ID can be read back, and that ID feeds both the usage row and
-    ''' PrepareIssuesSolutions. Any exception jumps to the Catch, which shows the message and skips
-    ''' the later steps. Rows already written stay in the table.
+    ''' PrepareIssuesSolutions. Any exception jumps to the Catch, which drops an unsaved row, closes
+    ''' what is still open, shows the message and skips the later steps. Rows already written stay
+    ''' in the table.
     ''' </summary>
     Private Sub AddNewCustomer()
         Dim bNewClient As Boolean = True
@@ -50,11 +51,11 @@ Partial Public Class ClientInfo
                 ' lookup runs on clientConnection alone.
                 adoConn.Close()
                 clientConnection.Open()
-                ' The ID is found by matching the client name, as a positional ? parameter. The
-                ' name passed in is the untrimmed text, while the stored name was trimmed above.
+                ' The ID is found by matching the client name, as a positional ? parameter,
+                ' trimmed as it was stored above.
                 strSqlStatement = "SELECT Client_ID FROM tblClients WHERE Client_Name = ?"
                 clientCommand = New OleDbCommand(strSqlStatement, clientConnection)
-                clientCommand.Parameters.AddWithValue("@Client_Name", editClientName.Text)
+                clientCommand.Parameters.AddWithValue("@Client_Name", Trim(editClientName.Text))
                 clientDataReader = clientCommand.ExecuteReader
                 ' Each matching row overwrites clientID, so with duplicate names the last row read
                 ' wins. If no row matches, clientID keeps whatever value it held before.
@@ -80,36 +81,36 @@ Partial Public Class ClientInfo
                 ' value and current provider.
                 rsSalesRep.Fields("Is_ComputerPaper_Used").Value = chkbComPaper.Checked
                 rsSalesRep.Fields("ComPaperOrdFreq").Value = cmbComPaperOrdFreq.Text
-                ' The order value is converted to Decimal. When the product is unticked, its
-                ' checkbox handler has set the text to "0", which converts to 0. Text that cannot
-                ' be converted throws, and the Catch then ends the save with the usage row
-                ' unwritten.
-                rsSalesRep.Fields("ComPaperOrdValue").Value = IIf(IsDBNull(cmbComPaperOrderValue.Text), 0, Convert.ToDecimal(cmbComPaperOrderValue.Text))
+                ' The order value is converted to Decimal, and empty text is stored as 0. When the
+                ' product is unticked, its checkbox handler has set the text to "0", which converts
+                ' to 0. Text that cannot be converted throws, and the Catch then ends the save with
+                ' the usage row unwritten.
+                rsSalesRep.Fields("ComPaperOrdValue").Value = If(cmbComPaperOrderValue.Text = "", 0, Convert.ToDecimal(cmbComPaperOrderValue.Text))
                 rsSalesRep.Fields("ComPaperCurrProvider").Value = cmbComPaperCurrPro.Text
 
                 rsSalesRep.Fields("Is_CopyPaper_Used").Value = chkbCopyPaper.Checked
                 rsSalesRep.Fields("CopyPaperOrdFreq").Value = cmbCopyPaperOrdFreq.Text
-                rsSalesRep.Fields("CopyPaperOrdValue").Value = IIf(IsDBNull(cmbCopyPaperOrderValue.Text), 0, Convert.ToDecimal(cmbCopyPaperOrderValue.Text))
+                rsSalesRep.Fields("CopyPaperOrdValue").Value = If(cmbCopyPaperOrderValue.Text = "", 0, Convert.ToDecimal(cmbCopyPaperOrderValue.Text))
                 rsSalesRep.Fields("CopyPaperCurrProvider").Value = cmbCopyPaperCurrPro.Text
 
                 rsSalesRep.Fields("Is_GelInkPen_Used").Value = chkbGelInkPen.Checked
                 rsSalesRep.Fields("GelInkPenOrdFreq").Value = cmbGelInkPenOrdFreq.Text
-                rsSalesRep.Fields("GelInkPenOrdValue").Value = IIf(IsDBNull(cmbGelInkPenOrderValue.Text), 0, Convert.ToDecimal(cmbGelInkPenOrderValue.Text))
+                rsSalesRep.Fields("GelInkPenOrdValue").Value = If(cmbGelInkPenOrderValue.Text = "", 0, Convert.ToDecimal(cmbGelInkPenOrderValue.Text))
                 rsSalesRep.Fields("GelInkPenCurrProvider").Value = cmbGelInkPenCurrPro.Text
 
                 rsSalesRep.Fields("Is_HighLighter_Used").Value = chkbHighLighter.Checked
                 rsSalesRep.Fields("HighLighterOrdFreq").Value = cmbHighLighterOrdFreq.Text
-                rsSalesRep.Fields("HighLighterOrdValue").Value = IIf(IsDBNull(cmbHighLighterOrderValue.Text), 0, Convert.ToDecimal(cmbHighLighterOrderValue.Text))
+                rsSalesRep.Fields("HighLighterOrdValue").Value = If(cmbHighLighterOrderValue.Text = "", 0, Convert.ToDecimal(cmbHighLighterOrderValue.Text))
                 rsSalesRep.Fields("HighLighterCurrProvider").Value = cmbHighLighterCurrPro.Text
 
                 rsSalesRep.Fields("Is_ScotchTape_Used").Value = chkbScotchTape.Checked
                 rsSalesRep.Fields("ScotchTapeOrdFreq").Value = cmbScotchTapeOrdFreq.Text
-                rsSalesRep.Fields("ScotchTapeOrdValue").Value = IIf(IsDBNull(cmbScotchTapeOrderValue.Text), 0, Convert.ToDecimal(cmbScotchTapeOrderValue.Text))
+                rsSalesRep.Fields("ScotchTapeOrdValue").Value = If(cmbScotchTapeOrderValue.Text = "", 0, Convert.ToDecimal(cmbScotchTapeOrderValue.Text))
                 rsSalesRep.Fields("ScotchTapeCurrProvider").Value = cmbScotchTapeCurrPro.Text
 
                 rsSalesRep.Fields("Is_GlueStics_Used").Value = chkbGlueStic.Checked
                 rsSalesRep.Fields("GlueSticsOrdFreq").Value = cmbGlueSticOrdFreq.Text
-                rsSalesRep.Fields("GlueSticsOrdValue").Value = IIf(IsDBNull(cmbGlueSticOrderValue.Text), 0, Convert.ToDecimal(cmbGlueSticOrderValue.Text))
+                rsSalesRep.Fields("GlueSticsOrdValue").Value = If(cmbGlueSticOrderValue.Text = "", 0, Convert.ToDecimal(cmbGlueSticOrderValue.Text))
                 rsSalesRep.Fields("GlueSticsCurrProvider").Value = cmbGlueSticCurrPro.Text
 
                 rsSalesRep.Fields("General_Comments").Value = txtGeneralComments.Text
@@ -129,6 +130,9 @@ Partial Public Class ClientInfo
                 StartApplication.ShareClass.SharedClientID = 0
             End If
         Catch
+            If rsSalesRep.State = 1 Then rsSalesRep.CancelUpdate() : rsSalesRep.Close()
+            If adoConn.State = 1 Then adoConn.Close()
+            clientConnection.Close()
             MsgBox(Err.Description)
         End Try
     End Sub
@@ -136,7 +140,8 @@ Partial Public Class ClientInfo
     ''' Updates the client whose ID is already held in clientID, using adoConn, which must be open
     ''' on entry. No ValidateFields check runs here. Both recordsets are edited in place on their
     ''' current row, with no AddNew. If the filter matches no row, the first field assignment raises
-    ''' an error and the Catch shows it.
+    ''' an error, and the Catch drops the unsaved changes, closes the recordset and adoConn and
+    ''' shows it.
     ''' </summary>
     Private Sub EditCustomerRecord()
         Try
@@ -171,33 +176,33 @@ Partial Public Class ClientInfo
             rsSalesRep.Fields("Is_ComputerPaper_Used").Value = chkbComPaper.Checked
             rsSalesRep.Fields("ComPaperOrdFreq").Value = cmbComPaperOrdFreq.Text
             ' Uses the same Decimal conversion as when adding a client. An unticked product holds
-            ' "0" here.
-            rsSalesRep.Fields("ComPaperOrdValue").Value = IIf(IsDBNull(cmbComPaperOrderValue.Text), 0, Convert.ToDecimal(cmbComPaperOrderValue.Text))
+            ' "0" here, and empty text is stored as 0.
+            rsSalesRep.Fields("ComPaperOrdValue").Value = If(cmbComPaperOrderValue.Text = "", 0, Convert.ToDecimal(cmbComPaperOrderValue.Text))
             rsSalesRep.Fields("ComPaperCurrProvider").Value = cmbComPaperCurrPro.Text
 
             rsSalesRep.Fields("Is_CopyPaper_Used").Value = chkbCopyPaper.Checked
             rsSalesRep.Fields("CopyPaperOrdFreq").Value = cmbCopyPaperOrdFreq.Text
-            rsSalesRep.Fields("CopyPaperOrdValue").Value = IIf(IsDBNull(cmbCopyPaperOrderValue.Text), 0, Convert.ToDecimal(cmbCopyPaperOrderValue.Text))
+            rsSalesRep.Fields("CopyPaperOrdValue").Value = If(cmbCopyPaperOrderValue.Text = "", 0, Convert.ToDecimal(cmbCopyPaperOrderValue.Text))
             rsSalesRep.Fields("CopyPaperCurrProvider").Value = cmbCopyPaperCurrPro.Text
 
             rsSalesRep.Fields("Is_GelInkPen_Used").Value = chkbGelInkPen.Checked
             rsSalesRep.Fields("GelInkPenOrdFreq").Value = cmbGelInkPenOrdFreq.Text
-            rsSalesRep.Fields("GelInkPenOrdValue").Value = IIf(IsDBNull(cmbGelInkPenOrderValue.Text), 0, Convert.ToDecimal(cmbGelInkPenOrderValue.Text))
+            rsSalesRep.Fields("GelInkPenOrdValue").Value = If(cmbGelInkPenOrderValue.Text = "", 0, Convert.ToDecimal(cmbGelInkPenOrderValue.Text))
             rsSalesRep.Fields("GelInkPenCurrProvider").Value = cmbGelInkPenCurrPro.Text
 
             rsSalesRep.Fields("Is_HighLighter_Used").Value = chkbHighLighter.Checked
             rsSalesRep.Fields("HighLighterOrdFreq").Value = cmbHighLighterOrdFreq.Text
-            rsSalesRep.Fields("HighLighterOrdValue").Value = IIf(IsDBNull(cmbHighLighterOrderValue.Text), 0, Convert.ToDecimal(cmbHighLighterOrderValue.Text))
+            rsSalesRep.Fields("HighLighterOrdValue").Value = If(cmbHighLighterOrderValue.Text = "", 0, Convert.ToDecimal(cmbHighLighterOrderValue.Text))
             rsSalesRep.Fields("HighLighterCurrProvider").Value = cmbHighLighterCurrPro.Text
 
             rsSalesRep.Fields("Is_ScotchTape_Used").Value = chkbScotchTape.Checked
             rsSalesRep.Fields("ScotchTapeOrdFreq").Value = cmbScotchTapeOrdFreq.Text
-            rsSalesRep.Fields("ScotchTapeOrdValue").Value = IIf(IsDBNull(cmbScotchTapeOrderValue.Text), 0, Convert.ToDecimal(cmbScotchTapeOrderValue.Text))
+            rsSalesRep.Fields("ScotchTapeOrdValue").Value = If(cmbScotchTapeOrderValue.Text = "", 0, Convert.ToDecimal(cmbScotchTapeOrderValue.Text))
             rsSalesRep.Fields("ScotchTapeCurrProvider").Value = cmbScotchTapeCurrPro.Text
 
             rsSalesRep.Fields("Is_GlueStics_Used").Value = chkbGlueStic.Checked
             rsSalesRep.Fields("GlueSticsOrdFreq").Value = cmbGlueSticOrdFreq.Text
-            rsSalesRep.Fields("GlueSticsOrdValue").Value = IIf(IsDBNull(cmbGlueSticOrderValue.Text), 0, Convert.ToDecimal(cmbGlueSticOrderValue.Text))
+            rsSalesRep.Fields("GlueSticsOrdValue").Value = If(cmbGlueSticOrderValue.Text = "", 0, Convert.ToDecimal(cmbGlueSticOrderValue.Text))
             rsSalesRep.Fields("GlueSticsCurrProvider").Value = cmbGlueSticCurrPro.Text
 
             rsSalesRep.Fields("General_Comments").Value = txtGeneralComments.Text
@@ -205,17 +210,18 @@ Partial Public Class ClientInfo
             rsSalesRep.Fields("AnnualTurnOver").Value = cmbAnnualTurnOver.Text
             rsSalesRep.Update()
             rsSalesRep.Close()
-            ' adoConn is closed on success only; after an exception it is left as it was.
             adoConn.Close()
             MsgBox("Record Saved Successfully.", MsgBoxStyle.Information, "Record Saved")
         Catch
+            If rsSalesRep.State = 1 Then rsSalesRep.CancelUpdate() : rsSalesRep.Close()
+            adoConn.Close()
             MsgBox(Err.Description)
         End Try
     End Sub
     ''' <summary>
     ''' Gives a new client its own copy of every standard expectation and every standard solution,
-    ''' each marked as not selected. Each insert has its own Try, so a failure in the expectations
-    ''' insert still lets the solutions insert run.
+    ''' each marked as not selected. Each insert has its own Try, and each Catch closes the
+    ''' connection, so a failure in the expectations insert still lets the solutions insert run.
     ''' </summary>
     Private Sub PrepareIssuesSolutions()
         Dim bAddSolutions As Boolean = False
@@ -230,6 +236,7 @@ Partial Public Class ClientInfo
             clientCommand.ExecuteNonQuery()
             clientConnection.Close()
         Catch
+            clientConnection.Close()
             MsgBox(Err.Description)
         End Try
         Try
@@ -243,6 +250,7 @@ Partial Public Class ClientInfo
             clientCommand.ExecuteNonQuery()
             clientConnection.Close()
         Catch
+            clientConnection.Close()
             MsgBox(Err.Description)
         End Try
     End Sub
@@ -275,13 +283,12 @@ Partial Public Class ClientInfo
         End If
     End Sub
     ''' <summary>
-    ''' Warns when the text is not numeric and moves focus back to the combo. The event is not
-    ''' cancelled, so the user can still leave the field.
+    ''' Warns when the text is not numeric and cancels the event, so focus stays in the combo.
     ''' </summary>
     Private Sub cmbComPaperOrderValue_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cmbComPaperOrderValue.Validating
         If Not IsNumeric(cmbComPaperOrderValue.Text) Then
             MsgBox("Enter a Numeric Value", MsgBoxStyle.Critical, "Incorrect DataType")
-            cmbComPaperOrderValue.Focus()
+            e.Cancel = True
         End If
     End Sub
     ''' <summary>

@@ -19,13 +19,13 @@ Partial Public Class ClientInfo2
 	Private adoRecordset As ADODB.Recordset
 
 	''' <summary>
-	''' Button1 is the Close button. A new MainMDI is created, shown and then hidden before this
-	''' form closes, so this form only closes after that window exists.
+	''' Button1 is the Close button. The MainMDI that holds this form, or a new one when there is
+	''' none, is shown and activated before this form closes.
 	''' </summary>
 	Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim MainMdiForm As New MainMDI
+        Dim MainMdiForm As MainMDI = If(MdiParent, New MainMDI)
         MainMdiForm.Show()
-        MainMdiForm.Hide()
+        MainMdiForm.Activate()
         Me.Close()
 	End Sub
 	''' <summary>
@@ -67,13 +67,12 @@ Partial Public Class ClientInfo2
 	End Sub
 
 	''' <summary>
-	''' Unlike the other order-value handlers, this one does not set e.Cancel. It shows the message
-	''' and calls Focus on the box.
+	''' Like the other order-value handlers, this one shows the message and sets e.Cancel.
 	''' </summary>
 	Private Sub cmbComPaperOrderValue_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cmbComPaperOrderValue.Validating
         If Not IsNumeric(cmbComPaperOrderValue.Text) Then
             MsgBox("Enter a Numeric Value", MsgBoxStyle.Critical, "Incorrect DataType")
-            cmbComPaperOrderValue.Focus()
+            e.Cancel = True
         End If
 	End Sub
 

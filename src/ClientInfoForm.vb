@@ -3,8 +3,8 @@
 ' five product groups pairs a "uses" checkbox with order value, frequency and provider boxes,
 ' which that checkbox's handler enables together or clears and disables together. Validating
 ' handlers reject non-numeric order values, turnover and zip codes with a message box, mostly by
-' cancelling the focus change. The Close button shows and hides a new MainMDI before closing this
-' form.
+' cancelling the focus change. The Close button shows the MainMDI that holds this form, or a new
+' one, before closing this form.
 Option Explicit On
 Imports System.Data.OleDb
 Imports ADODB
@@ -26,13 +26,13 @@ Public Class ClientInfoForm
     End Sub
 
     ''' <summary>
-    ''' Creates a MainMDI, shows it and hides it again, then moves focus to the button and closes
-    ''' this form; nothing on the form is saved here.
+    ''' Shows and activates the MainMDI that holds this form, or a new one when there is none, then
+    ''' moves focus to the button and closes this form; nothing on the form is saved here.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim M As New MainMDI
+        Dim M As MainMDI = If(MdiParent, New MainMDI)
         M.Show()
-        M.Hide()
+        M.Activate()
         Button1.Focus()
         Me.Close()
     End Sub
@@ -75,13 +75,12 @@ Public Class ClientInfoForm
     End Sub
     ''' <summary>
     ''' IsNumeric fails on an empty box, so clearing it triggers the message, while "2500" or "12.5"
-    ''' pass. This check only moves focus back to the box and leaves e.Cancel unset, unlike the
-    ''' other value checks below.
+    ''' pass. Like the other value checks below, it sets e.Cancel so focus stays in the box.
     ''' </summary>
     Private Sub cmbComPaperOrderValue_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If IsNumeric(cmbComPaperOrderValue.Text) = False Then
             MsgBox("Enter a Numeric Value", 0 + 16, "Incorrect DataType")
-            cmbComPaperOrderValue.Focus()
+            e.Cancel = True
         End If
     End Sub
     Private Sub chkbCopyPaper_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

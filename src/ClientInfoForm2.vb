@@ -25,13 +25,13 @@ Partial Public Class ClientInfoForm2
 
 
 	''' <summary>
-	''' The new MainMDI is shown and then hidden at once, so its Load runs and its handle is created
-	''' while it stays invisible. Only then does this form close.
+	''' The MainMDI that holds this form, or a new one when there is none, is shown and activated.
+	''' Only then does this form close.
 	''' </summary>
 	Private Sub Button1_Click_Event(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
-		Dim F As New MainMDI
+		Dim F As MainMDI = If(MdiParent, New MainMDI)
 		F.Show()
-		F.Hide()
+		F.Activate()
 		Me.Close()
 	End Sub
 
@@ -68,13 +68,12 @@ Partial Public Class ClientInfoForm2
 		End If
 	End Sub
 	''' <summary>
-	''' Unlike the other order-value checks, this one never sets Cancel. It only shows the message
-	''' and calls Focus on the box.
+	''' Like the other order-value checks, this one shows the message and sets Cancel.
 	''' </summary>
 	Private Sub cmbComPaperOrderValue_Validating_Event(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs)
 		If Not IsNumeric(cmbComPaperOrderValue.Text) Then
 			MsgBox("Enter a Numeric Value", MsgBoxStyle.OKOnly + MsgBoxStyle.Critical, "Incorrect DataType")
-			cmbComPaperOrderValue.Focus()
+			eventArgs.Cancel = True
 		End If
 	End Sub
 	Private Sub chkbCopyPaper_CheckStateChanged_Event(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)

@@ -21,13 +21,13 @@ Partial Public Class ClientInfoForm3
     Dim mRecordset As ADODB.Recordset
 
     ''' <summary>
-    ''' Button1 carries the Close caption. Each click builds a new MainMDI, shows it, hides it at
-    ''' once and then closes this form, so the user never sees that instance.
+    ''' Button1 carries the Close caption. Each click shows and activates the MainMDI that holds
+    ''' this form, or a new one when there is none, and then closes this form.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim newcl As MainMDI = New MainMDI
+        Dim newcl As MainMDI = If(MdiParent, New MainMDI)
         newcl.Show()
-        newcl.Hide()
+        newcl.Activate()
         Me.Close()
 
     End Sub
@@ -71,13 +71,12 @@ Partial Public Class ClientInfoForm3
     'Purpose:   To check whether values entered in "cmbComPaperOrderValue" combobox is numeric 
     '***********************************************************************************************
     Private Sub cmbComPaperOrderValue_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
-        ' Unlike the other order-value checks, this one never sets e.Cancel. It warns and calls
-        ' Focus but leaves the event uncancelled. IsNumeric("") is False, so a cleared box also
-        ' triggers the warning.
+        ' Like the other order-value checks, this one warns and sets e.Cancel. IsNumeric("") is
+        ' False, so a cleared box also triggers the warning.
         If Not IsNumeric(Me.cmbComPaperOrderValue.Text) Then
             ' Style 16 is MsgBoxStyle.Critical, which shows the error icon with an OK button.
             MsgBox("Enter a Numeric Value", 16, "Incorrect DataType")
-            Me.cmbComPaperOrderValue.Focus()
+            e.Cancel = True
         End If
     End Sub
 

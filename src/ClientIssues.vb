@@ -27,10 +27,10 @@ Public Class ClientIssues
     Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwmilliseconds As Long)
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim varMainMDI As New MainMDI
+        Dim varMainMDI As MainMDI = If(MdiParent, New MainMDI)
 
         varMainMDI.Show()
-        varMainMDI.Hide()
+        varMainMDI.Activate()
         Me.Close()
     End Sub
 
@@ -69,6 +69,7 @@ Public Class ClientIssues
             clientDataReader.Close()
             clientConnection.Close()
         Catch ErrMsg As Exception
+            clientConnection.Close()
             MsgBox(Err.Description)
         End Try
     End Sub

@@ -24,9 +24,9 @@ Public Class ClientSolutions
     Private strSqlStatement As String
     Private varClientID As Long
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim objMainMDI As New MainMDI
+        Dim objMainMDI As MainMDI = If(MdiParent, New MainMDI)
         objMainMDI.Show()
-        objMainMDI.Hide()
+        objMainMDI.Activate()
         Close()
     End Sub
 
@@ -63,6 +63,7 @@ Public Class ClientSolutions
             clientDataReader.Close()
             clientConnection.Close()
         Catch
+            clientConnection.Close()
             MsgBox(Err.Description)
         End Try
 

@@ -1,5 +1,6 @@
 ' Turns the Proceed click into one document-generation call, chosen by the checked radio button.
-' Close shows and then hides a newly created main window before closing this form.
+' Close shows and activates the main window that holds this form, or a new one when there is none,
+' before closing this form.
 Imports System.data
 Imports Microsoft.visualbasic
 Imports System.Data.oledb
@@ -20,13 +21,13 @@ Partial Public Class DocumentOptionsForm
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
 
-        ' A new main window instance is created on every Close rather than reusing an existing
-        ' one.
-        Dim FormFrm As New MainMDI()
+        ' The main window that holds this form is reused; a new one is created only when there is
+        ' none.
+        Dim FormFrm As MainMDI = If(MdiParent, New MainMDI())
 
         FormFrm.Show()
 
-        FormFrm.Hide()
+        FormFrm.Activate()
 
         Me.Close()
 

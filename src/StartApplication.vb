@@ -4,7 +4,7 @@
 ' and the delete button relies on both. Every handler uses the one clientConnection, opening it
 ' and closing it again before it returns. The Save button adds a new tblSalesRep row or edits the
 ' existing one, depending on a Y/N flag that is read from tblInstallDecide when the "About You"
-' tab is clicked.
+' tab is selected.
 Public Class StartApplication
 
     Public Sub New()
@@ -34,7 +34,7 @@ Public Class StartApplication
     Dim strSqlStatement As String
     ''' <summary>
     ''' Holds "Y" or "N" from tblInstallDecide, and stays Nothing until the "About You" tab has been
-    ''' clicked at least once.
+    ''' selected at least once.
     ''' </summary>
     Dim checkFirstTime As String
 
@@ -127,8 +127,10 @@ Public Class StartApplication
                     ' Replaces the connection with a new one on the same string before the list is
                     ' reloaded.
                     clientConnection = New OleDb.OleDbConnection(ourConn)
-                    clientConnection.Open()
+                    ' Clearing the selected item runs the selection handler, which opens the
+                    ' connection itself, so the list is cleared before the connection is opened.
                     lstExistingCustomers.Items.Clear()
+                    clientConnection.Open()
                     'To refresh the List Box ,once an existing customer is deleted	
                     strSqlStatement = "SELECT Client_Name FROM tblClients"
                     clientCommand = New OleDb.OleDbCommand(strSqlStatement, clientConnection)
@@ -144,6 +146,7 @@ Public Class StartApplication
                 End If
             End If
         Catch
+            clientConnection.Close()
             MsgBox(Err.Description)
         End Try
     End Sub
@@ -170,8 +173,8 @@ Public Class StartApplication
         ' extended with AddNew.
         rs.Open("select * from tblSalesRep", cn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 
-        ' "N" edits the recordset's current row, which is the first one. Any other value,
-        ' including Nothing when the tab was never clicked, adds a new row.
+        ' "N" edits the recordset's current row, which is the first one. Any other value adds a
+        ' new row.
         If checkFirstTime = "N" Then
             If ValidateFields() = myOkFlag Then
                 rs("SalesRep_Name").Value = Trim(editName.Text)
@@ -215,6 +218,7 @@ Public Class StartApplication
                 clientCommand = New OleDb.OleDbCommand(strSqlStatement, clientConnection)
                 clientCommand.ExecuteNonQuery()
                 clientConnection.Close()
+                checkFirstTime = "N"
             End If
         End If
         rs.Close()
@@ -222,10 +226,10 @@ Public Class StartApplication
     End Sub
 
     ''' <summary>
-    ''' Runs on a click on the tab strip, and acts only when the "About You" page (index 1) is
-    ''' selected.
+    ''' Runs when a page of the tab strip is selected, by mouse or keyboard, and acts only when the
+    ''' "About You" page (index 1) is selected.
     ''' </summary>
-    Private Sub TabStart_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabStart.Click
+    Private Sub TabStart_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabStart.SelectedIndexChanged
         'This Message Box is to capture data from SalesRepresentative table only if and Only if he/she 
         'is a first time User.That is we are using EasySelling only on First Run
         If TabStart.SelectedIndex = 1 Then

@@ -1,7 +1,9 @@
 ' Stand-in for ADODB (ActiveX Data Objects, a COM library not to be had here): the Connection,
 ' Recordset and Field members that the forms call, reading and writing through the OleDb
 ' stand-in's SQLite connection. A recordset holds the rows of its query with the first one
-' current; AddNew makes a new row current, and Update writes the changed rows back.
+' current; AddNew makes a new row current, and Update writes the changed rows back. As in ADO,
+' opening a connection or recordset that is already open raises an error, and State is 1 while
+' it is open.
 Imports Mono.Data.Sqlite
 
 Namespace Global.ADODB
@@ -24,6 +26,7 @@ Namespace Global.ADODB
         Friend Database As OleDb.OleDbConnection
 
         Public Sub Open(ByVal connectionString As String)
+            If State = 1 Then Throw New InvalidOperationException("Operation is not allowed when the object is open.")
             Database = New OleDb.OleDbConnection(connectionString)
             Database.Open()
         End Sub
@@ -31,6 +34,12 @@ Namespace Global.ADODB
         Public Sub Close()
             Database.Close()
         End Sub
+
+        Public ReadOnly Property State() As Integer
+            Get
+                Return If(Database IsNot Nothing AndAlso Database.State = ConnectionState.Open, 1, 0)
+            End Get
+        End Property
     End Class
 
     Public Class Field
@@ -58,6 +67,7 @@ Namespace Global.ADODB
         Private current As DataRow
 
         Public Sub Open(ByVal source As String, ByVal activeConnection As Connection, ByVal cursorType As CursorTypeEnum, ByVal lockType As LockTypeEnum)
+            If State = 1 Then Throw New InvalidOperationException("Operation is not allowed when the object is open.")
             adapter = New SqliteDataAdapter(source, activeConnection.Database.Inner)
             Dim builder As New SqliteCommandBuilder(adapter)
             rows = New DataTable
@@ -85,6 +95,18 @@ Namespace Global.ADODB
         Public Sub Update()
             adapter.Update(rows)
         End Sub
+
+        ' Drops the changes and the added row that Update has not written.
+        Public Sub CancelUpdate()
+            rows.RejectChanges()
+            current = If(rows.Rows.Count > 0, rows.Rows(0), Nothing)
+        End Sub
+
+        Public ReadOnly Property State() As Integer
+            Get
+                Return If(rows Is Nothing, 0, 1)
+            End Get
+        End Property
 
         Public Sub Close()
             adapter.Dispose()

@@ -98,7 +98,7 @@ Namespace Global.Microsoft.Office.Interop.Word
         End Sub
 
         ' Replaces the selected text, which stays selected.
-        Friend Sub TypeText(ByVal text As String)
+        Public Sub TypeText(ByVal text As String)
             Document.Text = Document.Text.Substring(0, Start) & text & Document.Text.Substring([End])
             [End] = Start + text.Length
             If owner.Visible And Document.FileName IsNot Nothing Then IO.File.WriteAllText(Document.FileName, Document.Text)
@@ -146,7 +146,18 @@ Namespace Global.Microsoft.Office.Interop.Word
     End Class
 
     Public Class Replacement
-        Public Text As String
+        Private replaceWith As String
+
+        ' Word takes at most 255 characters here.
+        Public Property Text() As String
+            Get
+                Return replaceWith
+            End Get
+            Set(ByVal value As String)
+                If Len(value) > 255 Then Throw New ArgumentException("String parameter too long.")
+                replaceWith = value
+            End Set
+        End Property
 
         Public Sub ClearFormatting()
         End Sub

@@ -28,6 +28,12 @@ Module Tests
         captions.Clear()
     End Function
 
+    ' Whether every message box since the previous call had one of these captions.
+    Function OnlyShown(ByVal ParamArray allowed() As String) As Boolean
+        OnlyShown = captions.All(Function(caption) allowed.Contains(caption))
+        captions.Clear()
+    End Function
+
     Function Ctl(ByVal form As Form, ByVal name As String) As Object
         Return form.Controls.Find(name, True)(0)
     End Function
@@ -79,8 +85,7 @@ Module Tests
     Sub SalesRep(ByVal start As Form)
         Dim tabs As TabControl = Ctl(start, "TabStart")
         tabs.SelectedIndex = 1
-        Click(start, "TabStart")
-        Check(Shown("Welcome to EasySelling"), "the About You tab welcomes a first-time user")
+        Check(Shown("Welcome to EasySelling"), "the About You tab welcomes a first-time user, also when reached by keyboard")
         Click(start, "btnUpdate")
         Check(Shown("Information Missing") AndAlso Scalar("SELECT count(*) FROM tblSalesRep") = 0, "the sales rep's save refuses an empty name")
         For Each field As String In {"editName:Rita Rep", "editPhoneNumber:555-0100", "editEmailAddress:rita@example.com", "editCompany:Paper Co", "editAddress_Line1:1 Mill Road", "editCity:Springfield"}
@@ -89,10 +94,10 @@ Module Tests
         Click(start, "btnUpdate")
         Check(Shown("Record Saved") AndAlso Scalar("SELECT SalesRep_Name FROM tblSalesRep") = "Rita Rep" AndAlso Scalar("SELECT First_Time FROM tblInstallDecide") = "N", "the sales rep's details are saved and the first run is over")
         Ctl(start, "editCity").Text = "Shelbyville"
-        Click(start, "TabStart")
-        Dim welcome As Boolean = Shown("Welcome to EasySelling")
         Click(start, "btnUpdate")
-        Check(Not welcome AndAlso Shown("Record Saved") AndAlso Scalar("SELECT count(*) FROM tblSalesRep") = 1 AndAlso Scalar("SELECT city FROM tblSalesRep") = "Shelbyville", "a later save edits the sales rep's row without a welcome")
+        tabs.SelectedIndex = 0
+        tabs.SelectedIndex = 1
+        Check(Not Shown("Welcome to EasySelling") AndAlso Scalar("SELECT count(*) FROM tblSalesRep") = 1 AndAlso Scalar("SELECT city FROM tblSalesRep") = "Shelbyville", "a second save edits the sales rep's row, and a later visit has no welcome")
         tabs.SelectedIndex = 0
     End Sub
 
@@ -103,10 +108,14 @@ Module Tests
         CType(Ctl(info, "chkbComPaper"), CheckBox).Checked = True
         Ctl(info, "cmbComPaperOrderValue").Text = "250"
         Ctl(info, "cmbComPaperCurrPro").Text = "Rival Inc"
-        Dim leaving As New ComponentModel.CancelEventArgs
-        Ctl(info, "cmbAnnualTurnOver").Text = "lots"
-        Raise(Ctl(info, "cmbAnnualTurnOver"), "OnValidating", leaving)
-        Check(leaving.Cancel AndAlso Shown("Incorrect DataType"), "a turnover that is not a number keeps the focus")
+        For Each field As String In {"cmbAnnualTurnOver", "cmbComPaperOrderValue"}
+            Dim leaving As New ComponentModel.CancelEventArgs
+            Dim typed As String = Ctl(info, field).Text
+            Ctl(info, field).Text = "lots"
+            Raise(Ctl(info, field), "OnValidating", leaving)
+            Check(leaving.Cancel AndAlso Shown("Incorrect DataType"), field & ": a value that is not a number keeps the focus")
+            Ctl(info, field).Text = typed
+        Next
         Ctl(info, "cmbAnnualTurnOver").Text = "1000"
         Click(info, "btnUpdate")
         Check(Shown("New Record Saved") AndAlso Scalar("SELECT ComPaperOrdValue FROM tblProductUsageAndCompAnalysis") = 250 AndAlso Scalar("SELECT count(*) FROM tblClientExpectations") = 3 AndAlso Scalar("SELECT count(*) FROM tblClientSolutions") = 3, "a new customer is saved with its usage, expectation and solution rows")
@@ -118,13 +127,15 @@ Module Tests
         list.SelectedIndex = 0
         Check(Project1.StartApplication.ShareClass.SharedValue = "Acme" AndAlso Project1.StartApplication.ShareClass.SharedClientID = Scalar("SELECT Client_ID FROM tblClients"), "selecting a customer shares its name and ID")
 
+        Scalar("UPDATE tblProductUsageAndCompAnalysis SET Is_CopyPaper_Used = NULL, CopyPaperOrdValue = NULL")
+        captions.Clear()
         info = Open("PictureBox2")
-        Check(Ctl(info, "editCity").Text = "Ogdenville" AndAlso Ctl(info, "cmbComPaperOrderValue").Text = "250", "the selected customer's record is shown")
+        Check(OnlyShown() AndAlso Ctl(info, "editCity").Text = "Ogdenville" AndAlso Ctl(info, "cmbComPaperOrderValue").Text = "250" AndAlso Ctl(info, "cmbAnnualTurnOver").Text = "1000", "the selected customer's record is shown, empty product columns too")
         Ctl(info, "editCity").Text = "North Haverbrook"
         Click(info, "btnUpdate")
         info.Close()
         info = Open("PictureBox2")
-        Check(Shown("Record Saved") AndAlso Ctl(info, "editCity").Text = "North Haverbrook", "an edited customer is saved and shown again")
+        Check(Shown("Record Saved") AndAlso Ctl(info, "editCity").Text = "North Haverbrook" AndAlso Scalar("SELECT CopyPaperOrdValue FROM tblProductUsageAndCompAnalysis") = 0, "an edited customer is saved and shown again")
         info.Close()
     End Sub
 
@@ -151,38 +162,55 @@ Module Tests
         Dim book As String = IO.File.ReadAllText("Book1.txt")
         Check(book.Contains("Customer: Acme") AndAlso book.Contains("250") AndAlso book.Contains("Rival Inc"), "the analysis workbook holds the customer's order values and providers")
 
+        Scalar("UPDATE tblProductUsageAndCompAnalysis SET Type_Of_Industry = NULL")
+        Click(docs, "btnUpdate")
+        Scalar("UPDATE tblClientExpectations SET selected = 1, Expectation = Expectation || ' on every order from each of the customer''s offices, stores and warehouses'")
         CType(Ctl(docs, "radbProposal"), RadioButton).Checked = True
         CType(Ctl(docs, "chkbCompPaper"), CheckBox).Checked = True
         Click(docs, "btnUpdate")
         Dim proposal As String = IO.File.ReadAllText(IO.Directory.GetFiles(".", "Document*.txt").Max())
         Dim issue As String = Scalar("SELECT Expectation FROM tblClientExpectations WHERE selected")
-        Check(proposal.Contains("Acme") AndAlso proposal.Contains("North Haverbrook") AndAlso proposal.Contains("Rita Rep") AndAlso proposal.Contains(issue) AndAlso proposal.Contains("Computer Paper") AndAlso Not proposal.Contains("<<"), "the proposal's tags are replaced by the customer's, rep's, issues' and products' text")
+        Check(proposal.Contains("Acme") AndAlso proposal.Contains("North Haverbrook") AndAlso proposal.Contains("Rita Rep") AndAlso proposal.Contains(issue) AndAlso proposal.Contains("Computer Paper") AndAlso Not proposal.Contains("<<"), "after a failed analysis, the proposal's tags are replaced by the customer's, rep's, long issues' and products' text")
 
         CType(Ctl(docs, "radbPresentation"), RadioButton).Checked = True
         Click(docs, "btnUpdate")
         Dim slides As String = IO.File.ReadAllText("Presentation1.txt")
         Check(slides.Contains("Acme") AndAlso slides.Contains(issue) AndAlso slides.Contains(Scalar("SELECT solution FROM tblClientSolutions WHERE selected")), "the presentation holds the customer and its selected issues and solutions")
-        docs.Close()
+        Click(docs, "Button1")
+        Check(docs.IsDisposed AndAlso frame.Visible AndAlso Application.OpenForms.OfType(Of Project1.MainMDI).Count = 1, "Close returns to the one main window")
     End Sub
 
     Sub Delete(ByVal start As Form)
         Dim list As ListBox = Ctl(start, "lstExistingCustomers")
         Click(start, "btnDeselectAll")
         Check(list.SelectedIndex = -1 AndAlso Open("PictureBox3") Is Nothing AndAlso Shown("No Customer Selected"), "with no customer selected the issues screen does not open")
-        Dim info As Form = Open("PictureBox2")
-        Ctl(info, "editClientName").Text = "Acme"
-        Click(info, "btnUpdate")
-        Check(Shown("Duplicate Record") AndAlso Scalar("SELECT count(*) FROM tblClients") = 1, "a customer's name cannot be added twice")
-        info.Close()
         Click(start, "btnDeleteCust")
         Check(Shown("No Customer Selected") AndAlso Scalar("SELECT count(*) FROM tblClients") = 1, "delete asks for a customer first")
+        Dim info As Form = Open("PictureBox2")
+        Ctl(info, "editClientName").Text = "Acme "
+        Click(info, "btnUpdate")
+        Check(Shown("Duplicate Record") AndAlso Scalar("SELECT count(*) FROM tblClients") = 1, "a customer's name cannot be added twice, with a trailing space either")
+        Ctl(info, "editClientName").Text = "Beta "
+        Click(info, "btnUpdate")
+        Check(Shown("New Record Saved") AndAlso Scalar("SELECT count(*) FROM tblClientExpectations JOIN tblClients USING (Client_ID) WHERE Client_Name = 'Beta'") = 3, "a name typed with a trailing space gets its own rows")
+        info.Close()
+        Click(start, "btnRefreshList")
+        list.SelectedIndex = 1
+        Scalar("DELETE FROM tblProductUsageAndCompAnalysis WHERE Client_ID = " & Project1.StartApplication.ShareClass.SharedClientID)
+        info = Open("PictureBox2")
+        Click(info, "btnUpdate")
+        Click(info, "btnUpdate")
+        Check(Not captions.Contains("Problem with Database Open") AndAlso Not Shown("Record Saved"), "a failed edit can be tried again")
+        info.Close()
+        Dim acme As Long = Scalar("SELECT Client_ID FROM tblClients WHERE Client_Name = 'Acme'")
         list.SelectedIndex = 0
         answers.Enqueue(DialogResult.No)
         Click(start, "btnDeleteCust")
-        Check(Scalar("SELECT count(*) FROM tblClients") = 1, "a delete that is not confirmed keeps the customer")
+        Check(Scalar("SELECT count(*) FROM tblClients") = 2, "a delete that is not confirmed keeps the customer")
+        captions.Clear()
         answers.Enqueue(DialogResult.Yes)
         Click(start, "btnDeleteCust")
-        Check(list.Items.Count = 0 AndAlso Scalar("SELECT (SELECT count(*) FROM tblClients) + (SELECT count(*) FROM tblClientExpectations) + (SELECT count(*) FROM tblClientSolutions) + (SELECT count(*) FROM tblProductUsageAndCompAnalysis)") = 0, "a confirmed delete removes the customer and its rows")
+        Check(OnlyShown("Confirmation") AndAlso list.Items.Count = 1 AndAlso list.Items(0) = "Beta" AndAlso Scalar("SELECT (SELECT count(*) FROM tblClients WHERE Client_ID = " & acme & ") + (SELECT count(*) FROM tblClientExpectations WHERE Client_ID = " & acme & ") + (SELECT count(*) FROM tblClientSolutions WHERE Client_ID = " & acme & ") + (SELECT count(*) FROM tblProductUsageAndCompAnalysis WHERE Client_ID = " & acme & ")") = 0, "a confirmed delete removes the customer and its rows and lists the others")
     End Sub
 
 End Module
