@@ -1,147 +1,222 @@
-' Declares, as one part of a partial form class, the fields behind a client-record window. These
-' are the Windows Forms controls for contact details, remarks and the per-product supplier,
-' order-frequency and order-value choices, plus two separate data-access sets: one built on
-' ADO.NET OLE DB objects and one on ADODB COM objects. Every control field is Friend WithEvents,
-' so other parts of the class can attach handlers through Handles clauses. The data-access fields
-' live at class level, so a connection, reader or recordset opened in one member stays visible to
-' the others until it is closed or replaced.
+' Shows one client's profile from an Access database and starts saving it, depending on a client
+' name and ID shared through StartApplication.ShareClass. On load, a non-blank shared name with a
+' non-zero shared ID makes ShowRecord fill the contact boxes and the product-usage controls, and
+' the name box is then locked. Otherwise the form stays empty for a new entry. Update opens the
+' ADODB connection and calls AddNewCustomer when the shared name is blank, or EditCustomerRecord
+' when it is not. ValidateFields rejects a blank or already stored client name and closes that
+' ADODB connection whenever it fails. The OleDb connection, command, reader and SQL string are
+' form-level fields that every query overwrites, so they only ever hold the latest query.
 Imports System.Data.OleDb
+Imports ADODB
 
 Partial Public Class ClientInfo
     Inherits System.Windows.Forms.Form
-
 #Region " Windows Form Designer generated code "
 
-    ''' <summary>
-    ''' Stays Nothing until assigned; disposing the container releases every component added to it.
-    ''' </summary>
-    Private components As System.ComponentModel.IContainer
-
-    ''' <summary>
-    ''' Assigning another control to a WithEvents field moves any Handles-clause handlers from the
-    ''' old control to the new one, so replace these fields only deliberately.
-    ''' </summary>
-    Friend WithEvents cmbIndustryType As System.Windows.Forms.ComboBox
-    Friend WithEvents editContactPerson As System.Windows.Forms.TextBox
-    Friend WithEvents Label16 As System.Windows.Forms.Label
-    Friend WithEvents editClientName As System.Windows.Forms.TextBox
-    Friend WithEvents editAddressLine2 As System.Windows.Forms.TextBox
-    Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents editAddressLine1 As System.Windows.Forms.TextBox
-    Friend WithEvents Label15 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Each product check box pairs with the CurrPro, OrdFreq and OrderValue combo boxes of the
-    ''' same prefix, e.g. chkbGlueStic with cmbGlueSticCurrPro, cmbGlueSticOrdFreq and
-    ''' cmbGlueSticOrderValue.
-    ''' </summary>
-    Friend WithEvents chkbGlueStic As System.Windows.Forms.CheckBox
-    Friend WithEvents chkbScotchTape As System.Windows.Forms.CheckBox
-    Friend WithEvents chkbHighLighter As System.Windows.Forms.CheckBox
-    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents chkbGelInkPen As System.Windows.Forms.CheckBox
-    Friend WithEvents chkbCopyPaper As System.Windows.Forms.CheckBox
-    Friend WithEvents Label14 As System.Windows.Forms.Label
-    Friend WithEvents lblLabelFormDes As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents btnUpdate As System.Windows.Forms.Button
-    Friend WithEvents Label25 As System.Windows.Forms.Label
-    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
-    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
-    Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents Label24 As System.Windows.Forms.Label
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents lblClient_Name As System.Windows.Forms.Label
-    Friend WithEvents Label23 As System.Windows.Forms.Label
-    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
-    ''' <summary>
-    ''' chkbComPaper and its three cmbComPaper combo boxes form a sixth product set beside the five
-    ''' check boxes declared above.
-    ''' </summary>
-    Friend WithEvents chkbComPaper As System.Windows.Forms.CheckBox
-    Friend WithEvents cmbComPaperOrderValue As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbComPaperOrdFreq As System.Windows.Forms.ComboBox
-    Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents cmbComPaperCurrPro As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbCopyPaperOrderValue As System.Windows.Forms.ComboBox
-    Friend WithEvents Label10 As System.Windows.Forms.Label
-    Friend WithEvents cmbCopyPaperOrdFreq As System.Windows.Forms.ComboBox
-    Friend WithEvents Label22 As System.Windows.Forms.Label
-    Friend WithEvents Label21 As System.Windows.Forms.Label
-    Friend WithEvents Label20 As System.Windows.Forms.Label
-    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
-    Friend WithEvents Panel3 As System.Windows.Forms.Panel
-    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
-    Friend WithEvents Label13 As System.Windows.Forms.Label
-    Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents Label11 As System.Windows.Forms.Label
-    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
-    Friend WithEvents Label9 As System.Windows.Forms.Label
-    Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Friend WithEvents editZipCode As System.Windows.Forms.TextBox
-    Friend WithEvents editTitle As System.Windows.Forms.TextBox
-    Friend WithEvents editState As System.Windows.Forms.TextBox
-    Friend WithEvents editRemarks As System.Windows.Forms.TextBox
-    Friend WithEvents editPhoneNumber As System.Windows.Forms.TextBox
-    Friend WithEvents editFax As System.Windows.Forms.TextBox
-    Friend WithEvents editEmailAddress As System.Windows.Forms.TextBox
-    Friend WithEvents lblZipCode As System.Windows.Forms.Label
-    Friend WithEvents lblTitle As System.Windows.Forms.Label
-    Friend WithEvents lblState As System.Windows.Forms.Label
-    Friend WithEvents lblRemarks As System.Windows.Forms.Label
-    Friend WithEvents lblPhoneNumber As System.Windows.Forms.Label
-    Friend WithEvents lblFax As System.Windows.Forms.Label
-    Friend WithEvents lblEmailAddress As System.Windows.Forms.Label
-    Friend WithEvents editCity As System.Windows.Forms.TextBox
-    Friend WithEvents editCellPhoneNumber As System.Windows.Forms.TextBox
-    Friend WithEvents lblContact_Person As System.Windows.Forms.Label
-    Friend WithEvents lblCity As System.Windows.Forms.Label
-    Friend WithEvents lblCellPhoneNumber As System.Windows.Forms.Label
-    Friend WithEvents lblAddress_Line2 As System.Windows.Forms.Label
-    Friend WithEvents lblAddress_Line1 As System.Windows.Forms.Label
-    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
-    ''' <summary>
-    ''' The free-text boxes use a txt prefix while the contact boxes use edit, so a search by prefix
-    ''' must cover both.
-    ''' </summary>
-    Friend WithEvents txtPastExp As System.Windows.Forms.TextBox
-    Friend WithEvents txtGeneralComments As System.Windows.Forms.TextBox
-    Friend WithEvents cmbAnnualTurnOver As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbGlueSticOrdFreq As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbGlueSticCurrPro As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbGlueSticOrderValue As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbScotchTapeCurrPro As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbScotchTapeOrdFreq As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbScotchTapeOrderValue As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbHighLighterOrdFreq As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbHighLighterOrderValue As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbHighLighterCurrPro As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbGelInkPenCurrPro As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbGelInkPenOrdFreq As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbGelInkPenOrderValue As System.Windows.Forms.ComboBox
-    Friend WithEvents cmbCopyPaperCurrPro As System.Windows.Forms.ComboBox
 #End Region
 
-
-    Dim clientCommand As OleDb.OleDbCommand
-    Dim clientDataReader As OleDb.OleDbDataReader
     ''' <summary>
-    ''' As a field, the SQL text outlives each call, so every query should set it afresh rather than
-    ''' rely on what an earlier member left.
+    ''' Shows and activates the main window that holds this form, or a new one when there is
+    ''' none, and then closes this form.
     ''' </summary>
-    Dim strSqlStatement As String
-    '______________________________________________________________
-    ''' <summary>
-    ''' Long is 64-bit and holds 0 until assigned, so this field alone cannot tell 0 apart from an
-    ''' unset ID.
-    ''' </summary>
-    Dim clientID As Long
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim objMDI As MainMDI = If(MdiParent, New MainMDI)
+        objMDI.Show()
+        objMDI.Activate()
+        Me.Close()
+    End Sub
 
-    'Declerations for recordset
+    Private Sub ClientInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Uses Or, not OrElse, so both tests always run; a blank or all-space name, or an ID of 0,
+        ' leaves the form empty for a new client.
+        If Trim$(StartApplication.ShareClass.SharedValue) = "" Or StartApplication.ShareClass.SharedClientID = 0 Then
+            Exit Sub
+        Else
+            ShowRecord(StartApplication.ShareClass.SharedValue)
+            ' Locked for an existing record because every lookup here matches on Client_Name, so
+            ' editing the name would break the link to the stored row.
+            editClientName.Enabled = False
+        End If
+    End Sub
+    ''' <summary>
+    ''' Runs three queries in order on one connection: contact columns by name, the Client_ID for
+    ''' that name, and then the usage row for that ID. Each reader is closed before the next command
+    ''' runs.
+    ''' </summary>
+    Friend Sub ShowRecord(ByVal strCustName As String)
+        Try
+            clientConnection.Open()
+            'First retrieve the data from the Client into a Data Reader
+            'The Client ID is got and Products data linking to it are got
+            strSqlStatement = "SELECT * FROM tblClients WHERE Client_Name = ?"
+            clientCommand = New OleDbCommand(strSqlStatement, clientConnection)
+            clientCommand.Parameters.AddWithValue("?", strCustName)
+            clientDataReader = clientCommand.ExecuteReader
+
+            ' If several rows share the name, each pass overwrites the boxes, so the last row
+            ' wins; if none match, the boxes keep whatever text they had.
+            Do While clientDataReader.Read
+                ' Columns are read by position, so reordering the table's columns would shift
+                ' every field; index 0 is not read here. IIf evaluates both arguments and returns
+                ' Object, which is then turned into a String for Text.
+                editClientName.Text = IIf(IsDBNull(clientDataReader.Item(1)), "", clientDataReader.Item(1))
+                editContactPerson.Text = IIf(IsDBNull(clientDataReader.Item(2)), "", clientDataReader.Item(2))
+                editTitle.Text = IIf(IsDBNull(clientDataReader.Item(3)), "", clientDataReader.Item(3))
+                editAddressLine1.Text = IIf(IsDBNull(clientDataReader.Item(4)), "", clientDataReader.Item(4))
+                editAddressLine2.Text = IIf(IsDBNull(clientDataReader.Item(5)), "", clientDataReader.Item(5))
+                editCity.Text = IIf(IsDBNull(clientDataReader.Item(6)), "", clientDataReader.Item(6))
+                editState.Text = IIf(IsDBNull(clientDataReader.Item(7)), "", clientDataReader.Item(7))
+                editZipCode.Text = IIf(IsDBNull(clientDataReader.Item(8)), "", clientDataReader.Item(8))
+                editRemarks.Text = IIf(IsDBNull(clientDataReader.Item(9)), "", clientDataReader.Item(9))
+                editCellPhoneNumber.Text = IIf(IsDBNull(clientDataReader.Item(10)), "", clientDataReader.Item(10))
+                editPhoneNumber.Text = IIf(IsDBNull(clientDataReader.Item(11)), "", clientDataReader.Item(11))
+                editFax.Text = IIf(IsDBNull(clientDataReader.Item(12)), "", clientDataReader.Item(12))
+                editEmailAddress.Text = IIf(IsDBNull(clientDataReader.Item(13)), "", clientDataReader.Item(13))
+
+
+            Loop
+            clientDataReader.Close()
+
+            ''Get Client ID
+            strSqlStatement = "SELECT Client_ID FROM tblClients WHERE Client_Name = ?"
+            ' Fetches the ID with a second query on the same name; the loop keeps the last
+            ' Client_ID read if the name is not unique.
+            clientCommand = New OleDbCommand(strSqlStatement, clientConnection)
+            clientCommand.Parameters.AddWithValue("?", strCustName)
+            clientDataReader = clientCommand.ExecuteReader
+            Do While clientDataReader.Read
+                clientID = clientDataReader.Item(0)
+            Loop
+            clientDataReader.Close()
+
+            'Reading tblProductUsage based on the Client ID that was retrieved earlier
+            strSqlStatement = "SELECT * FROM tblProductUsageAndCompAnalysis WHERE Client_ID = " + CStr(clientID)
+            clientCommand = New OleDbCommand(strSqlStatement, clientConnection)
+            clientDataReader = clientCommand.ExecuteReader
+            ' Column layout: 1 is industry; 2 to 25 are six products of four columns each (checked
+            ' flag, order frequency, order value, current provider); 26 to 28 are general
+            ' comments, past experience and turnover. For example, glue sticks start at 2 + 5 × 4
+            ' = 22.
+            Do While clientDataReader.Read
+                cmbIndustryType.Text = IIf(IsDBNull(clientDataReader.Item(1)), "", clientDataReader.Item(1))
+
+                chkbComPaper.Checked = IIf(IsDBNull(clientDataReader.Item(2)), False, clientDataReader.Item(2))
+                cmbComPaperOrdFreq.Text = IIf(IsDBNull(clientDataReader.Item(3)), "", clientDataReader.Item(3))
+                cmbComPaperOrderValue.Text = IIf(IsDBNull(clientDataReader.Item(4)), "", clientDataReader.Item(4))
+                cmbComPaperCurrPro.Text = IIf(IsDBNull(clientDataReader.Item(5)), "", clientDataReader.Item(5))
+
+                chkbCopyPaper.Checked = IIf(IsDBNull(clientDataReader.Item(6)), False, clientDataReader.Item(6))
+                cmbCopyPaperOrdFreq.Text = IIf(IsDBNull(clientDataReader.Item(7)), "", clientDataReader.Item(7))
+                cmbCopyPaperOrderValue.Text = IIf(IsDBNull(clientDataReader.Item(8)), "", clientDataReader.Item(8))
+                cmbCopyPaperCurrPro.Text = IIf(IsDBNull(clientDataReader.Item(9)), "", clientDataReader.Item(9))
+
+                chkbGelInkPen.Checked = IIf(IsDBNull(clientDataReader.Item(10)), False, clientDataReader.Item(10))
+                cmbGelInkPenOrdFreq.Text = IIf(IsDBNull(clientDataReader.Item(11)), "", clientDataReader.Item(11))
+                cmbGelInkPenOrderValue.Text = IIf(IsDBNull(clientDataReader.Item(12)), "", clientDataReader.Item(12))
+                cmbGelInkPenCurrPro.Text = IIf(IsDBNull(clientDataReader.Item(13)), "", clientDataReader.Item(13))
+
+                chkbHighLighter.Checked = IIf(IsDBNull(clientDataReader.Item(14)), False, clientDataReader.Item(14))
+                cmbHighLighterOrdFreq.Text = IIf(IsDBNull(clientDataReader.Item(15)), "", clientDataReader.Item(15))
+                cmbHighLighterOrderValue.Text = IIf(IsDBNull(clientDataReader.Item(16)), "", clientDataReader.Item(16))
+                cmbHighLighterCurrPro.Text = IIf(IsDBNull(clientDataReader.Item(17)), "", clientDataReader.Item(17))
+
+                chkbScotchTape.Checked = IIf(IsDBNull(clientDataReader.Item(18)), False, clientDataReader.Item(18))
+                cmbScotchTapeOrdFreq.Text = IIf(IsDBNull(clientDataReader.Item(19)), "", clientDataReader.Item(19))
+                cmbScotchTapeOrderValue.Text = IIf(IsDBNull(clientDataReader.Item(20)), "", clientDataReader.Item(20))
+                cmbScotchTapeCurrPro.Text = IIf(IsDBNull(clientDataReader.Item(21)), "", clientDataReader.Item(21))
+
+                chkbGlueStic.Checked = IIf(IsDBNull(clientDataReader.Item(22)), False, clientDataReader.Item(22))
+                cmbGlueSticOrdFreq.Text = IIf(IsDBNull(clientDataReader.Item(23)), "", clientDataReader.Item(23))
+                cmbGlueSticOrderValue.Text = IIf(IsDBNull(clientDataReader.Item(24)), "", clientDataReader.Item(24))
+                cmbGlueSticCurrPro.Text = IIf(IsDBNull(clientDataReader.Item(25)), "", clientDataReader.Item(25))
+
+                ' The last three columns follow the product blocks, so adding a product block
+                ' would move these indexes.
+                txtGeneralComments.Text = IIf(IsDBNull(clientDataReader.Item(26)), "", clientDataReader.Item(26))
+                txtPastExp.Text = IIf(IsDBNull(clientDataReader.Item(27)), "", clientDataReader.Item(27))
+                cmbAnnualTurnOver.Text = IIf(IsDBNull(clientDataReader.Item(28)), "", clientDataReader.Item(28))
+
+            Loop
+            clientDataReader.Close()
+            clientConnection.Close()
+
+        Catch
+            ' Any failure in the three queries ends up here; closing the connection also closes
+            ' an open reader.
+            clientConnection.Close()
+            MsgBox(Err.Description)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Tries to open adoConn first; if that fails, a message is shown and nothing is saved.
+    ''' </summary>
+    Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
+        Try
+            adoConn.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\EasySelling\EasySelling.mdb;Persist " & _
+                           "Security Info=False")
+        Catch
+            MsgBox("Could not open database", MsgBoxStyle.Critical, "Problem with Database Open")
+            Exit Sub
+        End Try
+
+        ' A blank shared name means the form was opened for a new client, so the record is added;
+        ' otherwise the existing record is edited.
+        If Trim(StartApplication.ShareClass.SharedValue) = "" Then
+            AddNewCustomer()
+        Else
+            EditCustomerRecord()
+        End If
+
+    End Sub
+    ''' <summary>
+    ''' Returns False for a blank name or a name already in tblClients, and True only when the count
+    ''' is 0. Exit Function in the Catch returns the default False, after both connections are closed.
+    ''' </summary>
+    Private Function ValidateFields() As Boolean
+        Try
+            'Check to see if Customer name is present
+            If Trim$(editClientName.Text) = "" Then
+                MsgBox("Customer's Name cannot be empty.", MsgBoxStyle.Critical, "Information Missing")
+                editClientName.Focus()
+                adoConn.Close()
+                Return False
+            End If
+            If Trim$(editClientName.Text) <> "" Then
+                Dim count As Integer = 0
+                clientConnection.Open()
+                ' Compares the trimmed text, as the name is stored trimmed. For example, "Acme "
+                ' matches a stored "Acme".
+                strSqlStatement = "SELECT count(*) FROM tblClients WHERE Client_Name = ?"
+                clientCommand = New OleDbCommand(strSqlStatement, clientConnection)
+                clientCommand.Parameters.AddWithValue("?", Trim$(editClientName.Text))
+                clientDataReader = clientCommand.ExecuteReader
+                Do While clientDataReader.Read
+                    ' count(*) returns a single row, so this loop runs once and count takes that
+                    ' total.
+                    count = clientDataReader.Item(0)
+                Loop
+                clientDataReader.Close()
+                clientConnection.Close()
+                ' Any match blocks the save; for example, one stored row with the same name gives
+                ' count = 1 and False.
+                If count > 0 Then
+                    MsgBox("Record for This Customer Already Exists.", MsgBoxStyle.Critical, "Duplicate Record")
+                    editClientName.Focus()
+                    adoConn.Close()
+                    Return False
+                Else
+                    Return True
+                End If
+            End If
+
+            ' Reached only if neither If above returns a value.
+            Return True
+        Catch
+            clientConnection.Close()
+            adoConn.Close()
+            MsgBox(Err.Description)
+            Exit Function
+        End Try
+    End Function
 End Class
