@@ -267,9 +267,6 @@ Public Class ClientDocuments
     ''' </summary>
     Friend Sub ProposalCreation()
 
-        ' Compared against each check box's Checked value below; True means the product goes into
-        ' the proposal.
-        Dim blnSelected As Boolean = True
         Dim newDoc As Word.Document
         '*make a connection to the Word application.
 
@@ -432,27 +429,27 @@ Public Class ClientDocuments
                 ' For example, with Copy Paper and Glue Stic checked the text is the heading, an
                 ' empty paragraph, Copy Paper, then Glue Stic; with nothing checked only the
                 ' heading remains.
-                If chkbCompPaper.Checked = blnSelected Then
+                If chkbCompPaper.Checked Then
                     strProducts = strProducts & Chr(13) & "Computer Paper"
                 End If
 
-                If chkbCopyPaper.Checked = blnSelected Then
+                If chkbCopyPaper.Checked Then
                     strProducts = strProducts & Chr(13) & "Copy Paper"
                 End If
 
-                If chkbGelInkPen.Checked = blnSelected Then
+                If chkbGelInkPen.Checked Then
                     strProducts = strProducts & Chr(13) & "Gel Ink Pen"
                 End If
 
-                If chkbHighlighter.Checked = blnSelected Then
+                If chkbHighlighter.Checked Then
                     strProducts = strProducts & Chr(13) & "HighLighter"
                 End If
 
-                If chkbScotchTape.Checked = blnSelected Then
+                If chkbScotchTape.Checked Then
                     strProducts = strProducts & Chr(13) & "Scotch Tape"
                 End If
 
-                If chkbGlueStic.Checked = blnSelected Then
+                If chkbGlueStic.Checked Then
                     strProducts = strProducts & Chr(13) & "Glue Stic"
                 End If
 
@@ -527,7 +524,6 @@ Public Class ClientDocuments
         ' Replaces every occurrence of findtext in the active Word document. It finds a match,
         ' replaces that single match, moves past it, and repeats until a search finds nothing;
         ' docApp must already hold the Word instance.
-        Dim blnSelected As Boolean = True
         'following word variable
         Dim find As Word.Find
         Dim findagain As Integer
@@ -572,13 +568,13 @@ Public Class ClientDocuments
             ' Execute selects the match it finds; collapsing to the match's start and executing
             ' again selects just that match, and typing replaces it. Find.Replacement.Text would
             ' take at most 255 characters.
-            If blnFound = blnSelected Then
+            If blnFound Then
 
                 selection = docApp.Selection
 
                 ' collase selection depend on the direction of search  
                 ' true = collapse start and false = collapse end
-                If selection.Find.Forward = blnSelected Then
+                If selection.Find.Forward Then
 
                     selection.Collapse(1)
 
@@ -591,7 +587,7 @@ Public Class ClientDocuments
                 selection.TypeText(replacementText)
 
                 'collapse to the other end so find and replace for the next match
-                If selection.Find.Forward = blnSelected Then
+                If selection.Find.Forward Then
                     selection.Collapse(0)
                 Else
                     selection.Collapse(1)

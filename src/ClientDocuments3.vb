@@ -26,19 +26,18 @@ Partial Public Class ClientDocuments3
     ''' </summary>
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Dim trueBool As Boolean = True
 
-        If radbAnalysis.Checked = trueBool Then
+        If radbAnalysis.Checked Then
 
             AnalysisReport()
 
         End If
-        If radbProposal.Checked = trueBool Then
+        If radbProposal.Checked Then
 
             ProposalCreation()
 
         End If
-        If radbPresentation.Checked = trueBool Then
+        If radbPresentation.Checked Then
 
             PresentationCreation()
 

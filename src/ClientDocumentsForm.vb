@@ -28,16 +28,15 @@ Partial Public Class ClientDocumentsForm
 
 #Region "Click Button"
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim flag As Boolean = True
         ' All three radio buttons sit in one group box, so at most one generator runs; with none
         ' checked, nothing happens.
-        If radbAnalysis.Checked = flag Then
+        If radbAnalysis.Checked Then
             AnalysisReport()
         End If
-        If radbProposal.Checked = flag Then
+        If radbProposal.Checked Then
             ProposalCreation()
         End If
-        If radbPresentation.Checked = flag Then
+        If radbPresentation.Checked Then
             PresentationCreation()
         End If
     End Sub

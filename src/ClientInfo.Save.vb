@@ -17,9 +17,8 @@ Partial Public Class ClientInfo
     ''' in the table.
     ''' </summary>
     Private Sub AddNewCustomer()
-        Dim bNewClient As Boolean = True
         Try
-            If ValidateFields() = bNewClient Then
+            If ValidateFields() Then
                 strSqlStatement = "SELECT * FROM tblClients"
                 ' adoConn must already be open on entry. The dynamic cursor with optimistic
                 ' locking lets AddNew and Update append a row through the recordset.
@@ -224,13 +223,11 @@ Partial Public Class ClientInfo
     ''' connection, so a failure in the expectations insert still lets the solutions insert run.
     ''' </summary>
     Private Sub PrepareIssuesSolutions()
-        Dim bAddSolutions As Boolean = False
         Try
 
-            ' Concatenating the Boolean writes the literal False into the SQL, so every copied row
-            ' gets selected = False. The insert adds one row for each row in
+            ' Every copied row gets selected = False. The insert adds one row for each row in
             ' tblStandardExpectations.
-            strSqlStatement = "INSERT INTO tblClientExpectations SELECT " & clientID & " AS Client_ID," & bAddSolutions & " AS selected,Expectations AS Expectation FROM tblStandardExpectations"
+            strSqlStatement = "INSERT INTO tblClientExpectations SELECT " & clientID & " AS Client_ID,False AS selected,Expectations AS Expectation FROM tblStandardExpectations"
             clientConnection.Open()
             clientCommand = New OleDbCommand(strSqlStatement, clientConnection)
             clientCommand.ExecuteNonQuery()
@@ -243,7 +240,7 @@ Partial Public Class ClientInfo
 
             ' The same pattern applied to tblStandardSolutions, copying its Solutions column as
             ' Solution.
-            strSqlStatement = "INSERT INTO tblClientSolutions SELECT " & clientID & " AS Client_ID," & bAddSolutions & " AS selected,Solutions AS Solution FROM tblStandardSolutions"
+            strSqlStatement = "INSERT INTO tblClientSolutions SELECT " & clientID & " AS Client_ID,False AS selected,Solutions AS Solution FROM tblStandardSolutions"
             clientConnection.Open()
 
             clientCommand = New OleDbCommand(strSqlStatement, clientConnection)
@@ -266,8 +263,7 @@ Partial Public Class ClientInfo
     ''' holds value 0 and empty frequency and provider.
     ''' </summary>
     Private Sub chkbComPaper_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkbComPaper.CheckedChanged
-        Dim bCheckValue As Boolean = True
-        If chkbComPaper.Checked = bCheckValue Then
+        If chkbComPaper.Checked Then
             cmbComPaperOrderValue.Enabled = True
             cmbComPaperOrdFreq.Enabled = True
             cmbComPaperCurrPro.Enabled = True
@@ -295,8 +291,7 @@ Partial Public Class ClientInfo
     ''' Same enable-and-reset behaviour as the computer-paper checkbox, for the copy-paper fields.
     ''' </summary>
     Private Sub chkbCopyPaper_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkbCopyPaper.CheckedChanged
-        Dim bCheckValue As Boolean = True
-        If chkbCopyPaper.Checked = bCheckValue Then
+        If chkbCopyPaper.Checked Then
             cmbCopyPaperOrderValue.Enabled = True
             cmbCopyPaperOrdFreq.Enabled = True
             cmbCopyPaperCurrPro.Enabled = True
@@ -313,8 +308,7 @@ Partial Public Class ClientInfo
     ''' Same enable-and-reset behaviour, for the gel ink pen fields.
     ''' </summary>
     Private Sub chkbGelInkPen_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkbGelInkPen.CheckedChanged
-        Dim bCheckValue As Boolean = True
-        If chkbGelInkPen.Checked = bCheckValue Then
+        If chkbGelInkPen.Checked Then
             cmbGelInkPenOrderValue.Enabled = True
             cmbGelInkPenOrdFreq.Enabled = True
             cmbGelInkPenCurrPro.Enabled = True
@@ -331,8 +325,7 @@ Partial Public Class ClientInfo
     ''' Same enable-and-reset behaviour, for the highlighter fields.
     ''' </summary>
     Private Sub chkbHighLighter_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkbHighLighter.CheckedChanged
-        Dim bCheckValue As Boolean = True
-        If chkbHighLighter.Checked = bCheckValue Then
+        If chkbHighLighter.Checked Then
             cmbHighLighterOrderValue.Enabled = True
             cmbHighLighterOrdFreq.Enabled = True
             cmbHighLighterCurrPro.Enabled = True
@@ -349,8 +342,7 @@ Partial Public Class ClientInfo
     ''' Same enable-and-reset behaviour, for the tape fields.
     ''' </summary>
     Private Sub chkbScotchTape_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkbScotchTape.CheckedChanged
-        Dim bCheckValue As Boolean = True
-        If chkbScotchTape.Checked = bCheckValue Then
+        If chkbScotchTape.Checked Then
             cmbScotchTapeOrderValue.Enabled = True
             cmbScotchTapeOrdFreq.Enabled = True
             cmbScotchTapeCurrPro.Enabled = True
@@ -367,8 +359,7 @@ Partial Public Class ClientInfo
     ''' Same enable-and-reset behaviour, for the glue stick fields.
     ''' </summary>
     Private Sub chkbGlueStic_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkbGlueStic.CheckedChanged
-        Dim bCheckValue As Boolean = True
-        If chkbGlueStic.Checked = bCheckValue Then
+        If chkbGlueStic.Checked Then
             cmbGlueSticOrderValue.Enabled = True
             cmbGlueSticOrdFreq.Enabled = True
             cmbGlueSticCurrPro.Enabled = True

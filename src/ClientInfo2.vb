@@ -50,8 +50,7 @@ Partial Public Class ClientInfo2
 	''' are cleared to "".
 	''' </summary>
 	Private Sub chkbComPaper_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkbComPaper.CheckedChanged
-        Dim decision As Boolean = True
-        If chkbComPaper.Checked = decision Then
+        If chkbComPaper.Checked Then
             cmbComPaperOrderValue.Enabled = True
             cmbComPaperOrdFreq.Enabled = True
             cmbComPaperCurrPro.Enabled = True
@@ -80,8 +79,7 @@ Partial Public Class ClientInfo2
 	''' This handler follows the computer paper pattern for the copy paper group.
 	''' </summary>
 	Private Sub chkbCopyPaper_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkbCopyPaper.CheckedChanged
-        Dim decision As Boolean = True
-        If chkbCopyPaper.Checked = decision Then
+        If chkbCopyPaper.Checked Then
             cmbCopyPaperOrderValue.Enabled = True
             cmbCopyPaperOrdFreq.Enabled = True
             cmbCopyPaperCurrPro.Enabled = True
@@ -99,8 +97,7 @@ Partial Public Class ClientInfo2
 	''' This handler follows the same enable-or-reset pattern for the gel ink pen group.
 	''' </summary>
 	Private Sub chkbGelInkPen_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkbGelInkPen.CheckedChanged
-        Dim decision As Boolean = True
-        If chkbGelInkPen.Checked = decision Then
+        If chkbGelInkPen.Checked Then
             cmbGelInkPenOrderValue.Enabled = True
             cmbGelInkPenOrdFreq.Enabled = True
             cmbGelInkPenCurrPro.Enabled = True
@@ -118,8 +115,7 @@ Partial Public Class ClientInfo2
 	''' This handler follows the same enable-or-reset pattern for the highlighter group.
 	''' </summary>
 	Private Sub chkbHighLighter_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkbHighLighter.CheckedChanged
-        Dim decision As Boolean = True
-        If chkbHighLighter.Checked = decision Then
+        If chkbHighLighter.Checked Then
             cmbHighLighterOrderValue.Enabled = True
             cmbHighLighterOrdFreq.Enabled = True
             cmbHighLighterCurrPro.Enabled = True
@@ -136,8 +132,7 @@ Partial Public Class ClientInfo2
 	''' This handler follows the same enable-or-reset pattern for the scotch tape group.
 	''' </summary>
 	Private Sub chkbScotchTape_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkbScotchTape.CheckedChanged
-        Dim decision As Boolean = True
-        If chkbScotchTape.Checked = decision Then
+        If chkbScotchTape.Checked Then
             cmbScotchTapeOrderValue.Enabled = True
             cmbScotchTapeOrdFreq.Enabled = True
             cmbScotchTapeCurrPro.Enabled = True
@@ -154,8 +149,7 @@ Partial Public Class ClientInfo2
 	''' This handler follows the same enable-or-reset pattern for the glue stick group.
 	''' </summary>
 	Private Sub chkbGlueStic_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkbGlueStic.CheckedChanged
-        Dim decision As Boolean = True
-        If chkbGlueStic.Checked = decision Then
+        If chkbGlueStic.Checked Then
             cmbGlueSticOrderValue.Enabled = True
             cmbGlueSticOrdFreq.Enabled = True
             cmbGlueSticCurrPro.Enabled = True

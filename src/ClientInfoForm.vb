@@ -56,9 +56,7 @@ Public Class ClientInfoForm
     ''' and disables them, so an unused product never keeps stale figures.
     ''' </summary>
     Private Sub chkbComPaper_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim check As Boolean
-        check = True
-        If chkbComPaper.Checked = check Then
+        If chkbComPaper.Checked Then
             cmbComPaperOrderValue.Enabled = True
             cmbComPaperOrdFreq.Enabled = True
             cmbComPaperCurrPro.Enabled = True
@@ -84,9 +82,7 @@ Public Class ClientInfoForm
         End If
     End Sub
     Private Sub chkbCopyPaper_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim check As Boolean
-        check = True
-        If chkbCopyPaper.Checked = check Then
+        If chkbCopyPaper.Checked Then
             cmbCopyPaperOrderValue.Enabled = True
             cmbCopyPaperOrdFreq.Enabled = True
             cmbCopyPaperCurrPro.Enabled = True
@@ -100,9 +96,7 @@ Public Class ClientInfoForm
         End If
     End Sub
     Private Sub chkbGelInkPen_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim check As Boolean
-        check = True
-        If chkbGelInkPen.Checked = check Then
+        If chkbGelInkPen.Checked Then
             cmbGelInkPenOrderValue.Enabled = True
             cmbGelInkPenOrdFreq.Enabled = True
             cmbGelInkPenCurrPro.Enabled = True
@@ -116,9 +110,7 @@ Public Class ClientInfoForm
         End If
     End Sub
     Private Sub chkbHighLighter_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim check As Boolean
-        check = True
-        If chkbHighLighter.Checked = check Then
+        If chkbHighLighter.Checked Then
             cmbHighLighterOrderValue.Enabled = True
             cmbHighLighterOrdFreq.Enabled = True
             cmbHighLighterCurrPro.Enabled = True
@@ -132,9 +124,7 @@ Public Class ClientInfoForm
         End If
     End Sub
     Private Sub chkbScotchTape_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim check As Boolean
-        check = True
-        If chkbScotchTape.Checked = check Then
+        If chkbScotchTape.Checked Then
             cmbScotchTapeOrderValue.Enabled = True
             cmbScotchTapeOrdFreq.Enabled = True
             cmbScotchTapeCurrPro.Enabled = True
@@ -148,9 +138,7 @@ Public Class ClientInfoForm
         End If
     End Sub
     Private Sub chkbGlueStic_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim check As Boolean
-        check = True
-        If chkbGlueStic.Checked = check Then
+        If chkbGlueStic.Checked Then
             cmbGlueSticOrderValue.Enabled = True
             cmbGlueSticOrdFreq.Enabled = True
             cmbGlueSticCurrPro.Enabled = True

@@ -59,7 +59,7 @@ Partial Public Class ClientInfoForm2
 		Else
 			' This writes "0" rather than blank. IsNumeric("") is False, so a blank order value
 			' would fail the numeric check below.
-			cmbComPaperOrderValue.Text = CStr(0)
+			cmbComPaperOrderValue.Text = "0"
 			cmbComPaperOrdFreq.Text = ""
 			cmbComPaperCurrPro.Text = ""
 			cmbComPaperOrderValue.Enabled = False
@@ -82,7 +82,7 @@ Partial Public Class ClientInfoForm2
 			cmbCopyPaperOrdFreq.Enabled = True
 			cmbCopyPaperCurrPro.Enabled = True
 		Else
-			cmbCopyPaperOrderValue.Text = CStr(0)
+			cmbCopyPaperOrderValue.Text = "0"
 			cmbCopyPaperOrdFreq.Text = ""
 			cmbCopyPaperCurrPro.Text = ""
 			cmbCopyPaperOrderValue.Enabled = False
@@ -96,7 +96,7 @@ Partial Public Class ClientInfoForm2
 			cmbGelInkPenOrdFreq.Enabled = True
 			cmbGelInkPenCurrPro.Enabled = True
 		Else
-			cmbGelInkPenOrderValue.Text = CStr(0)
+			cmbGelInkPenOrderValue.Text = "0"
 			cmbGelInkPenOrdFreq.Text = ""
 			cmbGelInkPenCurrPro.Text = ""
 			cmbGelInkPenOrderValue.Enabled = False
@@ -110,7 +110,7 @@ Partial Public Class ClientInfoForm2
 			cmbHighLighterOrdFreq.Enabled = True
 			cmbHighLighterCurrPro.Enabled = True
 		Else
-			cmbHighLighterOrderValue.Text = CStr(0)
+			cmbHighLighterOrderValue.Text = "0"
 			cmbHighLighterOrdFreq.Text = ""
 			cmbHighLighterCurrPro.Text = ""
 			cmbHighLighterOrderValue.Enabled = False
@@ -124,7 +124,7 @@ Partial Public Class ClientInfoForm2
 			cmbScotchTapeOrdFreq.Enabled = True
 			cmbScotchTapeCurrPro.Enabled = True
 		Else
-			cmbScotchTapeOrderValue.Text = CStr(0)
+			cmbScotchTapeOrderValue.Text = "0"
 			cmbScotchTapeOrdFreq.Text = ""
 			cmbScotchTapeCurrPro.Text = ""
 			cmbScotchTapeOrderValue.Enabled = False
@@ -138,7 +138,7 @@ Partial Public Class ClientInfoForm2
 			cmbGlueSticOrdFreq.Enabled = True
 			cmbGlueSticCurrPro.Enabled = True
 		Else
-			cmbGlueSticOrderValue.Text = CStr(0)
+			cmbGlueSticOrderValue.Text = "0"
 			cmbGlueSticOrdFreq.Text = ""
 			cmbGlueSticCurrPro.Text = ""
 			cmbGlueSticOrderValue.Enabled = False

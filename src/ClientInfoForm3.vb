@@ -47,10 +47,8 @@ Partial Public Class ClientInfoForm3
     'Purpose:   To enable the comboboxes:  if chkbComPaper is selected or else disable the comboboxes
     '***********************************************************************************************
     Private Sub chkbComPaper_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' iResult is always True, so the test amounts to Checked alone. Click fires after the box
-        ' has toggled, so Checked already holds the new state.
-        Dim iResult As Boolean = True
-        If Me.chkbComPaper.Checked = iResult Then
+        ' Click fires after the box has toggled, so Checked already holds the new state.
+        If Me.chkbComPaper.Checked Then
             Me.cmbComPaperOrderValue.Enabled = True
             Me.cmbComPaperOrdFreq.Enabled = True
             Me.cmbComPaperCurrPro.Enabled = True
@@ -86,8 +84,7 @@ Partial Public Class ClientInfoForm3
     Private Sub chkbCopyPaper_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Same pattern as chkbComPaper_Click, for the copy paper group. Setting Checked from code
         ' does not raise Click, so these combos follow the box only after a user click.
-        Dim iResult As Boolean = True
-        If Me.chkbCopyPaper.Checked = iResult Then
+        If Me.chkbCopyPaper.Checked Then
             Me.cmbCopyPaperOrderValue.Enabled = True
             Me.cmbCopyPaperOrdFreq.Enabled = True
             Me.cmbCopyPaperCurrPro.Enabled = True
@@ -107,8 +104,7 @@ Partial Public Class ClientInfoForm3
     Private Sub chkbGelInkPen_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Same enable-or-reset pattern for the gel ink pen group. Unticking leaves the value at
         ' "0" and blanks frequency and provider.
-        Dim iResult As Boolean = True
-        If Me.chkbGelInkPen.Checked = iResult Then
+        If Me.chkbGelInkPen.Checked Then
             Me.cmbGelInkPenOrderValue.Enabled = True
             Me.cmbGelInkPenOrdFreq.Enabled = True
             Me.cmbGelInkPenCurrPro.Enabled = True
@@ -127,8 +123,7 @@ Partial Public Class ClientInfoForm3
     '***********************************************************************************************
     Private Sub chkbHighLighter_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Same enable-or-reset pattern for the highlighter group.
-        Dim iResult As Boolean = True
-        If Me.chkbHighLighter.Checked = iResult Then
+        If Me.chkbHighLighter.Checked Then
             Me.cmbHighLighterOrderValue.Enabled = True
             Me.cmbHighLighterOrdFreq.Enabled = True
             Me.cmbHighLighterCurrPro.Enabled = True
@@ -147,8 +142,7 @@ Partial Public Class ClientInfoForm3
     '***********************************************************************************************
     Private Sub chkbScotchTape_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Same enable-or-reset pattern for the scotch tape group.
-        Dim iResult As Boolean = True
-        If Me.chkbScotchTape.Checked = iResult Then
+        If Me.chkbScotchTape.Checked Then
             Me.cmbScotchTapeOrderValue.Enabled = True
             Me.cmbScotchTapeOrdFreq.Enabled = True
             Me.cmbScotchTapeCurrPro.Enabled = True
@@ -167,8 +161,7 @@ Partial Public Class ClientInfoForm3
     '***********************************************************************************************
     Private Sub chkbGlueStic_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Same enable-or-reset pattern for the glue stick group.
-        Dim iResult As Boolean = True
-        If Me.chkbGlueStic.Checked = iResult Then
+        If Me.chkbGlueStic.Checked Then
             Me.cmbGlueSticOrderValue.Enabled = True
             Me.cmbGlueSticOrdFreq.Enabled = True
             Me.cmbGlueSticCurrPro.Enabled = True

@@ -34,18 +34,16 @@ Partial Public Class DocumentOptionsForm
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim bln As Boolean
-        bln = True
 
         ' The three radio buttons share one group box, so at most one of these calls runs. With
         ' none checked, Proceed does nothing.
-        If radbAnalysis.Checked = bln Then
+        If radbAnalysis.Checked Then
             AnalysisReport()
         End If
-        If radbProposal.Checked = bln Then
+        If radbProposal.Checked Then
             ProposalCreation()
         End If
-        If radbPresentation.Checked = bln Then
+        If radbPresentation.Checked Then
             PresentationCreation()
         End If
 

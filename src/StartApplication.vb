@@ -157,8 +157,6 @@ Public Class StartApplication
     ''' </summary>
     Private Sub btnUpdate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
         'This Update button is for updating the Sales Representative table
-        Dim myOkFlag As Boolean
-        myOkFlag = True
         Dim cn As New ADODB.Connection
         Dim rs As New ADODB.Recordset
         Try
@@ -176,7 +174,7 @@ Public Class StartApplication
         ' "N" edits the recordset's current row, which is the first one. Any other value adds a
         ' new row.
         If checkFirstTime = "N" Then
-            If ValidateFields() = myOkFlag Then
+            If ValidateFields() Then
                 rs("SalesRep_Name").Value = Trim(editName.Text)
                 rs("SalesRep_Title").Value = editTitle.Text
                 rs("Address_Line1").Value = editAddress_Line1.Text
@@ -193,7 +191,7 @@ Public Class StartApplication
                 MsgBox("Record Saved Successfully.", 64, "Record Saved")
             End If
         Else
-            If ValidateFields() = myOkFlag Then
+            If ValidateFields() Then
                 ' Nothing is written unless ValidateFields passes; only the four required fields
                 ' are trimmed before they are stored.
                 rs.AddNew()
