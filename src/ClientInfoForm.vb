@@ -77,7 +77,7 @@ Public Class ClientInfoForm
     ''' </summary>
     Private Sub cmbComPaperOrderValue_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If IsNumeric(cmbComPaperOrderValue.Text) = False Then
-            MsgBox("Enter a Numeric Value", 0 + 16, "Incorrect DataType")
+            MsgBox("Enter a Numeric Value", MsgBoxStyle.Critical, "Incorrect DataType")
             e.Cancel = True
         End If
     End Sub
@@ -157,33 +157,33 @@ Public Class ClientInfoForm
     ''' </summary>
     Private Sub cmbCopyPaperOrderValue_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If IsNumeric(cmbCopyPaperOrderValue.Text) = False Then
-            MsgBox("Enter a Numeric Value", 0 + 16, "Incorrect DataType")
+            MsgBox("Enter a Numeric Value", MsgBoxStyle.Critical, "Incorrect DataType")
             e.Cancel = True
         End If
     End Sub
     Private Sub cmbGelInkPenOrderValue_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If IsNumeric(cmbGelInkPenOrderValue.Text) = False Then
-            MsgBox("Enter a Numeric Value", 0 + 16, "Incorrect DataType")
+            MsgBox("Enter a Numeric Value", MsgBoxStyle.Critical, "Incorrect DataType")
             e.Cancel = True
         End If
     End Sub
 
     Private Sub cmbHighLighterOrderValue_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If IsNumeric(cmbHighLighterOrderValue.Text) = False Then
-            MsgBox("Enter a Numeric Value", 0 + 16, "Incorrect DataType")
+            MsgBox("Enter a Numeric Value", MsgBoxStyle.Critical, "Incorrect DataType")
             e.Cancel = True
         End If
     End Sub
     Private Sub cmbScotchTapeOrderValue_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If IsNumeric(cmbScotchTapeOrderValue.Text) = False Then
-            MsgBox("Enter a Numeric Value", 0 + 16, "Incorrect DataType")
+            MsgBox("Enter a Numeric Value", MsgBoxStyle.Critical, "Incorrect DataType")
             e.Cancel = True
         End If
     End Sub
 
     Private Sub cmbGlueSticOrderValue_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If IsNumeric(cmbGlueSticOrderValue.Text) = False Then
-            MsgBox("Enter a Numeric Value", 0 + 16, "Incorrect DataType")
+            MsgBox("Enter a Numeric Value", MsgBoxStyle.Critical, "Incorrect DataType")
             e.Cancel = True
         End If
     End Sub
@@ -193,7 +193,7 @@ Public Class ClientInfoForm
     ''' </summary>
     Private Sub cmbAnnualTurnOver_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If IsNumeric(cmbAnnualTurnOver.Text) = False Then
-            MsgBox("Enter a Numeric Value", 0 + 16, "Incorrect DataType")
+            MsgBox("Enter a Numeric Value", MsgBoxStyle.Critical, "Incorrect DataType")
             e.Cancel = True
         End If
     End Sub
@@ -204,11 +204,11 @@ Public Class ClientInfoForm
     ''' </summary>
     Private Sub editZipCode_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
         If Len(editZipCode.Text) > 6 Then
-            MsgBox("Enter only 6 digits", 0 + 16, "Incorrect DataType")
+            MsgBox("Enter only 6 digits", MsgBoxStyle.Critical, "Incorrect DataType")
             e.Cancel = True
         End If
         If IsNumeric(editZipCode.Text) = False Then
-            MsgBox("Enter Numeric Values Only.", 0 + 16, "Incorrect DataType")
+            MsgBox("Enter Numeric Values Only.", MsgBoxStyle.Critical, "Incorrect DataType")
             e.Cancel = True
         End If
     End Sub

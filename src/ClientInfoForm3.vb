@@ -72,8 +72,7 @@ Partial Public Class ClientInfoForm3
         ' Like the other order-value checks, this one warns and sets e.Cancel. IsNumeric("") is
         ' False, so a cleared box also triggers the warning.
         If Not IsNumeric(Me.cmbComPaperOrderValue.Text) Then
-            ' Style 16 is MsgBoxStyle.Critical, which shows the error icon with an OK button.
-            MsgBox("Enter a Numeric Value", 16, "Incorrect DataType")
+            MsgBox("Enter a Numeric Value", MsgBoxStyle.Critical, "Incorrect DataType")
             e.Cancel = True
         End If
     End Sub
@@ -182,7 +181,7 @@ Partial Public Class ClientInfoForm3
         ' Every list entry, from "2000" to "10000", and the starting "0" pass this test, so only
         ' typed text or a cleared box can fail it.
         If Not IsNumeric(Me.cmbCopyPaperOrderValue.Text) Then
-            MsgBox("Enter a Numeric Value", 16, "Incorrect DataType")
+            MsgBox("Enter a Numeric Value", MsgBoxStyle.Critical, "Incorrect DataType")
             ' Cancelling keeps focus in this combo. With text such as "2k", the user cannot move
             ' on until it holds a number.
             e.Cancel = True
@@ -196,7 +195,7 @@ Partial Public Class ClientInfoForm3
         ' Same numeric check as the copy paper value, with cancellation, for the gel ink pen
         ' group.
         If Not IsNumeric(Me.cmbGelInkPenOrderValue.Text) Then
-            MsgBox("Enter a Numeric Value", 16, "Incorrect DataType")
+            MsgBox("Enter a Numeric Value", MsgBoxStyle.Critical, "Incorrect DataType")
             e.Cancel = True
         End If
     End Sub
@@ -207,7 +206,7 @@ Partial Public Class ClientInfoForm3
     Private Sub cmbHighLighterOrderValue_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         ' Same numeric check with cancellation for the highlighter order value.
         If Not IsNumeric(Me.cmbHighLighterOrderValue.Text) Then
-            MsgBox("Enter a Numeric Value", 16, "Incorrect DataType")
+            MsgBox("Enter a Numeric Value", MsgBoxStyle.Critical, "Incorrect DataType")
             e.Cancel = True
         End If
     End Sub
@@ -218,7 +217,7 @@ Partial Public Class ClientInfoForm3
     Private Sub cmbScotchTapeOrderValue_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         ' Same numeric check with cancellation for the scotch tape order value.
         If Not IsNumeric(Me.cmbScotchTapeOrderValue.Text) Then
-            MsgBox("Enter a Numeric Value", 16, "Incorrect DataType")
+            MsgBox("Enter a Numeric Value", MsgBoxStyle.Critical, "Incorrect DataType")
             e.Cancel = True
         End If
     End Sub
@@ -229,7 +228,7 @@ Partial Public Class ClientInfoForm3
     Private Sub cmbGlueSticOrderValue_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         ' Same numeric check with cancellation for the glue stick order value.
         If Not IsNumeric(Me.cmbGlueSticOrderValue.Text) Then
-            MsgBox("Enter a Numeric Value", 16, "Incorrect DataType")
+            MsgBox("Enter a Numeric Value", MsgBoxStyle.Critical, "Incorrect DataType")
             e.Cancel = True
         End If
     End Sub
@@ -241,7 +240,7 @@ Partial Public Class ClientInfoForm3
         ' This combo is never disabled, so the check applies whenever it loses focus. Its list
         ' runs from "1000000" to "60000000" and starts at "0", all of which pass.
         If Not IsNumeric(Me.cmbAnnualTurnOver.Text) Then
-            MsgBox("Enter a Numeric Value", 16, "Incorrect DataType")
+            MsgBox("Enter a Numeric Value", MsgBoxStyle.Critical, "Incorrect DataType")
             e.Cancel = True
         End If
     End Sub
@@ -254,13 +253,13 @@ Partial Public Class ClientInfoForm3
         ' test, "12a" only the numeric test, and "12345ab" shows both messages. Len counts every
         ' character, so spaces count toward the six.
         If Len(Me.editZipCode.Text) > 6 Then
-            MsgBox("Enter only 6 digits", 16, "Incorrect DataType")
+            MsgBox("Enter only 6 digits", MsgBoxStyle.Critical, "Incorrect DataType")
             e.Cancel = True
         End If
         ' An empty box passes the length test but fails here. Once focus has entered the zip code,
         ' it cannot be left blank.
         If Not (IsNumeric(Me.editZipCode.Text)) Then
-            MsgBox("Enter Numeric Values Only.", 16, "Incorrect DataType")
+            MsgBox("Enter Numeric Values Only.", MsgBoxStyle.Critical, "Incorrect DataType")
             e.Cancel = True
         End If
     End Sub

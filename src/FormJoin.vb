@@ -34,7 +34,7 @@ Module FormJoin
                 command.ExecuteNonQuery()
             Next
             connection.Close()
-            MsgBox("Record Saved Successfully.", 64, "Record Saved")
+            MsgBox("Record Saved Successfully.", MsgBoxStyle.Information, "Record Saved")
         Catch
             connection.Close()
             MsgBox(Err.Description)

@@ -92,7 +92,7 @@ Public Class StartApplication
         Try
             'Check if the name is selected
             If ShareClass.SharedValue = "" Then
-                MsgBox("Select a Customer Name from the List.", 48, "No Customer Selected")
+                MsgBox("Select a Customer Name from the List.", MsgBoxStyle.Exclamation, "No Customer Selected")
             Else
                 Dim msg As Integer
                 msg = MsgBox("Do you Really want to Delete this Record?", MsgBoxStyle.YesNo, "Confirmation")
@@ -163,7 +163,7 @@ Public Class StartApplication
             ' On failure the End statement stops the whole application, not just this handler.
             cn.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\EasySelling\EasySelling.mdb;Persist Security Info=False")
         Catch
-            MsgBox("Could not open database", 16, "Problem with Database Open")
+            MsgBox("Could not open database", MsgBoxStyle.Critical, "Problem with Database Open")
             End
         End Try
 
@@ -188,7 +188,7 @@ Public Class StartApplication
                 rs("EmailAddress").Value = Trim(editEmailAddress.Text)
                 rs("CompanyName").Value = Trim(editCompany.Text)
                 rs.Update()
-                MsgBox("Record Saved Successfully.", 64, "Record Saved")
+                MsgBox("Record Saved Successfully.", MsgBoxStyle.Information, "Record Saved")
             End If
         Else
             If ValidateFields() Then
@@ -208,7 +208,7 @@ Public Class StartApplication
                 rs("EmailAddress").Value = Trim(editEmailAddress.Text)
                 rs("CompanyName").Value = Trim(editCompany.Text)
                 rs.Update()
-                MsgBox("Record Saved Successfully.", 64, "Record Saved")
+                MsgBox("Record Saved Successfully.", MsgBoxStyle.Information, "Record Saved")
                 ' There is no WHERE clause, so every row of tblInstallDecide gets 'N', and later
                 ' saves go down the edit branch.
                 strSqlStatement = "UPDATE tblInstallDecide SET First_time = 'N'"
@@ -240,7 +240,7 @@ Public Class StartApplication
                 checkFirstTime = clientDataReader.Item(0)
             End While
             If checkFirstTime = "Y" Then
-                MsgBox("The Sales Representative's details are required to generate documents." + "Please fill in your details.", 64, "Welcome to EasySelling")
+                MsgBox("The Sales Representative's details are required to generate documents." + "Please fill in your details.", MsgBoxStyle.Information, "Welcome to EasySelling")
             End If
             clientDataReader.Close()
             clientConnection.Close()
@@ -253,22 +253,22 @@ Public Class StartApplication
     ''' </summary>
     Private Function ValidateFields() As Boolean
         If Trim(editName.Text) = "" Then
-            MsgBox("Sales Representative's Name cannot be empty.", 16, "Information Missing")
+            MsgBox("Sales Representative's Name cannot be empty.", MsgBoxStyle.Critical, "Information Missing")
             editName.Focus()
             Return (False)
         End If
         If Trim(editPhoneNumber.Text) = "" Then
-            MsgBox("Phone Number for Sales Representative cannot be empty.", 16, "Information Missing")
+            MsgBox("Phone Number for Sales Representative cannot be empty.", MsgBoxStyle.Critical, "Information Missing")
             editPhoneNumber.Focus()
             Return (False)
         End If
         If Trim(editEmailAddress.Text) = "" Then
-            MsgBox("Email Address for Sales Representative cannot be empty.", 16, "Information Missing")
+            MsgBox("Email Address for Sales Representative cannot be empty.", MsgBoxStyle.Critical, "Information Missing")
             editEmailAddress.Focus()
             Return (False)
         End If
         If Trim(editCompany.Text) = "" Then
-            MsgBox("Parent Company for Sales Representative cannot be empty.", 16, "Information Missing")
+            MsgBox("Parent Company for Sales Representative cannot be empty.", MsgBoxStyle.Critical, "Information Missing")
             editCompany.Focus()
             Return (False)
         End If
