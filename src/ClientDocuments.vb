@@ -29,7 +29,7 @@ Public Class ClientDocuments
     End Sub
 
     ''' <summary>
-    ''' The methods below read the shared members SharedValue and SharedClientID through the type
+    ''' The methods below read the shared members SharedClientName and SharedClientID through the type
     ''' name, not through this instance.
     ''' </summary>
     Dim varCompanyName As New StartApplication.ShareClass
@@ -112,7 +112,7 @@ Public Class ClientDocuments
             xlWorkSheet = xlWorkBook.Worksheets(1)
 
             '**add a title for column A
-            xlWorkSheet.Cells(1, 1) = "This is Competitor Analysis Report for Customer: " & StartApplication.ShareClass.SharedValue & "  Customer ID: " & StartApplication.ShareClass.SharedClientID
+            xlWorkSheet.Cells(1, 1) = "This is Competitor Analysis Report for Customer: " & StartApplication.ShareClass.SharedClientName & "  Customer ID: " & StartApplication.ShareClass.SharedClientID
 
             'connecting to database
             clientConnection.Open()
@@ -488,7 +488,7 @@ Public Class ClientDocuments
         Try
             pptApp = CreateObject("PowerPoint.Application")
             pptPresentation = pptApp.Presentations.Add()
-            pptPresentation.Slides.Add("Presentation for Review", StartApplication.ShareClass.SharedValue)
+            pptPresentation.Slides.Add("Presentation for Review", StartApplication.ShareClass.SharedClientName)
 
             pptPresentation.Slides.Add("Issues Discussed", SelectedLines("SELECT Expectation FROM tblClientExpectations WHERE selected = True AND Client_ID = ?"))
             pptPresentation.Slides.Add("Suggested Solutions", SelectedLines("SELECT solution FROM tblClientSolutions WHERE selected = True AND Client_ID = ?"))

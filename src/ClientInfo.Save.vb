@@ -125,7 +125,7 @@ Partial Public Class ClientInfo
                 MsgBox("New Customer Record Saved Successfully.", MsgBoxStyle.Information, "New Record Saved")
                 ' Passes the trimmed client name through StartApplication.ShareClass and sets
                 ' SharedClientID to 0.
-                StartApplication.ShareClass.SharedValue = Trim(editClientName.Text)
+                StartApplication.ShareClass.SharedClientName = Trim(editClientName.Text)
                 StartApplication.ShareClass.SharedClientID = 0
             End If
         Catch

@@ -29,10 +29,10 @@ Partial Public Class ClientInfo
     Private Sub ClientInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Uses Or, not OrElse, so both tests always run; a blank or all-space name, or an ID of 0,
         ' leaves the form empty for a new client.
-        If Trim$(StartApplication.ShareClass.SharedValue) = "" Or StartApplication.ShareClass.SharedClientID = 0 Then
+        If Trim$(StartApplication.ShareClass.SharedClientName) = "" Or StartApplication.ShareClass.SharedClientID = 0 Then
             Exit Sub
         Else
-            ShowRecord(StartApplication.ShareClass.SharedValue)
+            ShowRecord(StartApplication.ShareClass.SharedClientName)
             ' Locked for an existing record because every lookup here matches on Client_Name, so
             ' editing the name would break the link to the stored row.
             editClientName.Enabled = False
@@ -162,7 +162,7 @@ Partial Public Class ClientInfo
 
         ' A blank shared name means the form was opened for a new client, so the record is added;
         ' otherwise the existing record is edited.
-        If Trim(StartApplication.ShareClass.SharedValue) = "" Then
+        If Trim(StartApplication.ShareClass.SharedClientName) = "" Then
             AddNewCustomer()
         Else
             EditCustomerRecord()

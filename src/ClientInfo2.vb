@@ -29,16 +29,16 @@ Partial Public Class ClientInfo2
         Me.Close()
 	End Sub
 	''' <summary>
-	''' The form fills itself only when both shared values are present. A SharedValue of "   " trims
+	''' The form fills itself only when both shared values are present. A SharedClientName of "   " trims
 	''' to "" and leaves the form blank for a new entry, and so does a SharedClientID of 0. VB's Or
 	''' evaluates both sides either way. When it loads an existing record, the client name is
 	''' disabled so that it cannot be changed.
 	''' </summary>
 	Private Sub ClientInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-		If Trim(StartApplication.ShareClass.SharedValue) = "" Or StartApplication.ShareClass.SharedClientID = 0 Then
+		If Trim(StartApplication.ShareClass.SharedClientName) = "" Or StartApplication.ShareClass.SharedClientID = 0 Then
 		Else
 			' this code is enabled only when edit button is enabled
-			ShowRecord(StartApplication.ShareClass.SharedValue)
+			ShowRecord(StartApplication.ShareClass.SharedClientName)
 			editClientName.Enabled = False
 		End If
 	End Sub

@@ -38,14 +38,14 @@ Public Class ClientInfoForm
     End Sub
     ''' <summary>
     ''' Both shared values must be set before a record is loaded. A blank or whitespace-only
-    ''' SharedValue, or a SharedClientID equal to Nothing (its type's default), leaves the form
+    ''' SharedClientName, or a SharedClientID equal to Nothing (its type's default), leaves the form
     ''' empty for a new entry. Or does not short-circuit, so both values are read either way.
     ''' </summary>
     Private Sub ClientInfoForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If Trim(StartApplication.ShareClass.SharedValue) = "" Or StartApplication.ShareClass.SharedClientID = Nothing Then
+        If Trim(StartApplication.ShareClass.SharedClientName) = "" Or StartApplication.ShareClass.SharedClientID = Nothing Then
             Exit Sub
         End If
-        Call ShowRecord(StartApplication.ShareClass.SharedValue)
+        Call ShowRecord(StartApplication.ShareClass.SharedClientName)
         ' Locking the name only after ShowRecord means a loaded client keeps its name, while the
         ' early exit above leaves the name editable for a new client.
         editClientName.Enabled = False

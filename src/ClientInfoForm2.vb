@@ -39,12 +39,12 @@ Partial Public Class ClientInfoForm2
 		' Or evaluates both sides. A blank or whitespace-only shared value, or a client ID of 0,
 		' leaves every field at its designer default and the client name editable. For example, a
 		' value of " " with ID 5 still exits here.
-		If Trim(StartApplication.ShareClass.SharedValue) = "" Or StartApplication.ShareClass.SharedClientID = 0 Then
+		If Trim(StartApplication.ShareClass.SharedClientName) = "" Or StartApplication.ShareClass.SharedClientID = 0 Then
 			Exit Sub
 		End If
 		' The shared value string is passed here, not SharedClientID. The name box is disabled
 		' only after the record is shown, and only when a client was selected.
-		Call ShowRecord(StartApplication.ShareClass.SharedValue)
+		Call ShowRecord(StartApplication.ShareClass.SharedClientName)
 		editClientName.Enabled = False
 	End Sub
 	''' <summary>

@@ -36,8 +36,8 @@ Partial Public Class ClientInfoForm3
         ' VB's Or evaluates both sides, so SharedClientID is read even when the value is blank. A
         ' blank or whitespace-only value, or a client ID of 0, ends the load here: every field
         ' keeps its designer default and the client name stays editable.
-        If Trim(StartApplication.ShareClass.SharedValue) = "" Or StartApplication.ShareClass.SharedClientID = 0 Then Exit Sub
-        Me.ShowRecord(StartApplication.ShareClass.SharedValue)
+        If Trim(StartApplication.ShareClass.SharedClientName) = "" Or StartApplication.ShareClass.SharedClientID = 0 Then Exit Sub
+        Me.ShowRecord(StartApplication.ShareClass.SharedClientName)
         ' The name is locked only after ShowRecord has run, so a loaded client's name cannot be
         ' edited on this form.
         Me.editClientName.Enabled = False

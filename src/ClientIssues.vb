@@ -1,5 +1,5 @@
 ' Fills the issue checklist for the customer whose name is held in
-' StartApplication.ShareClass.SharedValue. Load opens the connection and looks up that name's
+' StartApplication.ShareClass.SharedClientName. Load opens the connection and looks up that name's
 ' Client_ID in tblClients. It then lists each Expectation row for that ID and ticks the rows whose
 ' selected column is true.
 Option Strict Off
@@ -44,7 +44,7 @@ Public Class ClientIssues
             ' appending an empty string turns a missing name into an empty one.
             strSqlStatement = "SELECT Client_ID FROM tblClients WHERE Client_Name = ?"
             clientCommand = New OleDbCommand(strSqlStatement, clientConnection)
-            clientCommand.Parameters.AddWithValue("?", StartApplication.ShareClass.SharedValue & "")
+            clientCommand.Parameters.AddWithValue("?", StartApplication.ShareClass.SharedClientName & "")
             clientDataReader = clientCommand.ExecuteReader
             ' If several clients share the name, the last row's ID is kept; with no match,
             ' varClientID keeps its earlier value, which is 0 on a new form.

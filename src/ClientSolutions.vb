@@ -1,5 +1,5 @@
 ' Loads the saved solutions for one client when the form opens and shows them as a checklist. It
-' first looks up the client's ID by the name held in ShareClass.SharedValue. It then uses that ID
+' first looks up the client's ID by the name held in ShareClass.SharedClientName. It then uses that ID
 ' to read the client's solution rows, and each row's selected flag sets its tick. Both queries
 ' share one connection and reader field, and each reader is closed before the next command runs.
 Option Strict Off
@@ -37,7 +37,7 @@ Public Class ClientSolutions
             strSqlStatement = "SELECT Client_ID FROM tblClients WHERE Client_Name = ?"
             clientCommand = New OleDb.OleDbCommand(strSqlStatement, clientConnection)
             ' Appending an empty string turns a Nothing shared value into "".
-            clientCommand.Parameters.AddWithValue("@ClientName", ShareClass.SharedValue & "")
+            clientCommand.Parameters.AddWithValue("@ClientName", ShareClass.SharedClientName & "")
             clientDataReader = clientCommand.ExecuteReader
 
             While clientDataReader.Read()

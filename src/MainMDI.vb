@@ -68,7 +68,7 @@ Public Class MainMDI
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         ' Or evaluates both sides, and the screen opens only when the customer name is not blank
         ' and the ID is not zero; for example, a name with ID 0 is still refused.
-        If Trim(StartApplication.ShareClass.SharedValue) = "" Or StartApplication.ShareClass.SharedClientID = 0 Then
+        If Trim(StartApplication.ShareClass.SharedClientName) = "" Or StartApplication.ShareClass.SharedClientID = 0 Then
             MsgBox("Select a Customer from the List", MsgBoxStyle.Information, "No Customer Selected")
             Exit Sub
         End If
@@ -84,7 +84,7 @@ Public Class MainMDI
     End Sub
 
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
-        If Trim(StartApplication.ShareClass.SharedValue) = "" Or StartApplication.ShareClass.SharedClientID = 0 Then
+        If Trim(StartApplication.ShareClass.SharedClientName) = "" Or StartApplication.ShareClass.SharedClientID = 0 Then
             MsgBox("Select a Customer from the List", MsgBoxStyle.Information, "No Customer Selected")
             Exit Sub
         End If
@@ -100,7 +100,7 @@ Public Class MainMDI
     End Sub
 
     Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
-        If Trim(StartApplication.ShareClass.SharedValue) = "" Or StartApplication.ShareClass.SharedClientID = 0 Then
+        If Trim(StartApplication.ShareClass.SharedClientName) = "" Or StartApplication.ShareClass.SharedClientID = 0 Then
             MsgBox("Select a Customer from the List", MsgBoxStyle.Information, "No Customer Selected")
             Exit Sub
         End If

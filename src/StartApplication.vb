@@ -16,11 +16,11 @@ Public Class StartApplication
     End Sub
 
     ''' <summary>
-    ''' Shared fields, so the selected name and ID outlive any single handler call; SharedValue
+    ''' Shared fields, so the selected name and ID outlive any single handler call; SharedClientName
     ''' holds the selected customer name and SharedClientID holds its Client_ID.
     ''' </summary>
     Public Class ShareClass
-        Public Shared SharedValue As String
+        Public Shared SharedClientName As String
         Public Shared SharedClientID As Long
     End Class
     Dim ourConn As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\EasySelling\EasySelling.mdb;Persist Security Info=False"
@@ -91,7 +91,7 @@ Public Class StartApplication
         ' treated as no selection.
         Try
             'Check if the name is selected
-            If ShareClass.SharedValue = "" Then
+            If ShareClass.SharedClientName = "" Then
                 MsgBox("Select a Customer Name from the List.", MsgBoxStyle.Exclamation, "No Customer Selected")
             Else
                 Dim msg As Integer
@@ -140,7 +140,7 @@ Public Class StartApplication
                     End While
                     ' Resets the selection marker so that a second click cannot delete again until
                     ' a customer is picked.
-                    ShareClass.SharedValue = ""
+                    ShareClass.SharedClientName = ""
                     clientConnection.Close()
                 Else
                 End If
@@ -284,11 +284,11 @@ Public Class StartApplication
 
     ''' <summary>
     ''' Stores the selected name, then looks up its Client_ID for the delete button. With nothing
-    ''' selected, SharedValue becomes Nothing and "" is the search value, so no row matches and
+    ''' selected, SharedClientName becomes Nothing and "" is the search value, so no row matches and
     ''' SharedClientID keeps its old value.
     ''' </summary>
     Private Sub lstExistingCustomers_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstExistingCustomers.SelectedValueChanged
-        ShareClass.SharedValue = lstExistingCustomers.SelectedItem
+        ShareClass.SharedClientName = lstExistingCustomers.SelectedItem
         clientConnection.Open()
         strSqlStatement = "SELECT Client_ID FROM tblClients WHERE Client_Name = ?"
         clientCommand = New OleDb.OleDbCommand(strSqlStatement, clientConnection)

@@ -125,7 +125,7 @@ Module Tests
         Click(start, "btnRefreshList")
         Check(list.Items.Count = 1 AndAlso list.Items(0) = "Acme", "the refreshed customer list shows the new customer")
         list.SelectedIndex = 0
-        Check(Project1.StartApplication.ShareClass.SharedValue = "Acme" AndAlso Project1.StartApplication.ShareClass.SharedClientID = Scalar("SELECT Client_ID FROM tblClients"), "selecting a customer shares its name and ID")
+        Check(Project1.StartApplication.ShareClass.SharedClientName = "Acme" AndAlso Project1.StartApplication.ShareClass.SharedClientID = Scalar("SELECT Client_ID FROM tblClients"), "selecting a customer shares its name and ID")
 
         Scalar("UPDATE tblProductUsageAndCompAnalysis SET Is_CopyPaper_Used = NULL, CopyPaperOrdValue = NULL")
         captions.Clear()
