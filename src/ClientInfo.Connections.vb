@@ -42,7 +42,7 @@ Partial Public Class ClientInfo
     ''' <summary>
     ''' The recordset is created unopened and is tied to no connection yet.
     ''' </summary>
-    Dim rsSalesRep As New ADODB.Recordset 'ADO Recordset object
+    Dim rsClient As New ADODB.Recordset 'ADO Recordset object
 
 #Region " Windows Form Designer generated code "
 

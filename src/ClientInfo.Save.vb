@@ -1,6 +1,6 @@
 ' Saves the customer form to a local Access database, either as a new client or as changes to the
 ' client whose ID is held in clientID. AddNewCustomer writes the contact row through the ADODB
-' recordset rsSalesRep on adoConn. It then reads back the new Client_ID over the OLE DB connection
+' recordset rsClient on adoConn. It then reads back the new Client_ID over the OLE DB connection
 ' clientConnection, writes the product-usage row, and calls PrepareIssuesSolutions to copy the
 ' standard expectation and solution rows for that ID. EditCustomerRecord rewrites the same two
 ' rows in place. The checkbox handlers keep each product's order fields blank or zero while that
@@ -22,30 +22,30 @@ Partial Public Class ClientInfo
                 strSqlStatement = "SELECT * FROM tblClients"
                 ' adoConn must already be open on entry. The dynamic cursor with optimistic
                 ' locking lets AddNew and Update append a row through the recordset.
-                rsSalesRep.Open(strSqlStatement, adoConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+                rsClient.Open(strSqlStatement, adoConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 
-                rsSalesRep.AddNew()
+                rsClient.AddNew()
 
                 ' Client name, remarks, phone and email are trimmed; the other contact fields are
                 ' stored exactly as typed.
-                rsSalesRep.Fields("Client_Name").Value = Trim(editClientName.Text)
-                rsSalesRep.Fields("Contact_Person").Value = editContactPerson.Text
-                rsSalesRep.Fields("Title").Value = editTitle.Text
-                rsSalesRep.Fields("Address_Line1").Value = editAddressLine1.Text
-                rsSalesRep.Fields("Address_Line2").Value = editAddressLine2.Text
-                rsSalesRep.Fields("city").Value = editCity.Text
-                rsSalesRep.Fields("state").Value = editState.Text
-                rsSalesRep.Fields("zipcode").Value = editZipCode.Text
-                rsSalesRep.Fields("Remarks").Value = Trim(editRemarks.Text)
-                rsSalesRep.Fields("CellPhoneNumber").Value = editCellPhoneNumber.Text
-                rsSalesRep.Fields("PhoneNumber").Value = Trim(editPhoneNumber.Text)
-                rsSalesRep.Fields("Fax").Value = editFax.Text
-                rsSalesRep.Fields("EmailAddress").Value = Trim(editEmailAddress.Text)
+                rsClient.Fields("Client_Name").Value = Trim(editClientName.Text)
+                rsClient.Fields("Contact_Person").Value = editContactPerson.Text
+                rsClient.Fields("Title").Value = editTitle.Text
+                rsClient.Fields("Address_Line1").Value = editAddressLine1.Text
+                rsClient.Fields("Address_Line2").Value = editAddressLine2.Text
+                rsClient.Fields("city").Value = editCity.Text
+                rsClient.Fields("state").Value = editState.Text
+                rsClient.Fields("zipcode").Value = editZipCode.Text
+                rsClient.Fields("Remarks").Value = Trim(editRemarks.Text)
+                rsClient.Fields("CellPhoneNumber").Value = editCellPhoneNumber.Text
+                rsClient.Fields("PhoneNumber").Value = Trim(editPhoneNumber.Text)
+                rsClient.Fields("Fax").Value = editFax.Text
+                rsClient.Fields("EmailAddress").Value = Trim(editEmailAddress.Text)
                 ' Update commits the new client row so that the database assigns its Client_ID
                 ' before the lookup below.
-                rsSalesRep.Update()
+                rsClient.Update()
 
-                rsSalesRep.Close()
+                rsClient.Close()
                 ' adoConn is closed here and reopened before the usage row is written, so the ID
                 ' lookup runs on clientConnection alone.
                 adoConn.Close()
@@ -70,55 +70,55 @@ Partial Public Class ClientInfo
                 ' A filter on a brand-new ID normally returns no rows; the query serves only as a
                 ' target for AddNew on this table.
                 strSqlStatement = "SELECT * FROM tblProductUsageAndCompAnalysis WHERE Client_ID = " & clientID
-                rsSalesRep.Open(strSqlStatement, adoConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
-                rsSalesRep.AddNew()
+                rsClient.Open(strSqlStatement, adoConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+                rsClient.AddNew()
 
                 ' The usage row is linked to the client through the ID that was just read back.
-                rsSalesRep.Fields("Client_ID").Value = Convert.ToInt32(clientID)
-                rsSalesRep.Fields("Type_Of_Industry").Value = cmbIndustryType.Text
+                rsClient.Fields("Client_ID").Value = Convert.ToInt32(clientID)
+                rsClient.Fields("Type_Of_Industry").Value = cmbIndustryType.Text
                 ' Each product stores its checkbox state plus three fields: order frequency, order
                 ' value and current provider.
-                rsSalesRep.Fields("Is_ComputerPaper_Used").Value = chkbComPaper.Checked
-                rsSalesRep.Fields("ComPaperOrdFreq").Value = cmbComPaperOrdFreq.Text
+                rsClient.Fields("Is_ComputerPaper_Used").Value = chkbComPaper.Checked
+                rsClient.Fields("ComPaperOrdFreq").Value = cmbComPaperOrdFreq.Text
                 ' The order value is converted to Decimal, and empty text is stored as 0. When the
                 ' product is unticked, its checkbox handler has set the text to "0", which converts
                 ' to 0. Text that cannot be converted throws, and the Catch then ends the save with
                 ' the usage row unwritten.
-                rsSalesRep.Fields("ComPaperOrdValue").Value = If(cmbComPaperOrderValue.Text = "", 0, Convert.ToDecimal(cmbComPaperOrderValue.Text))
-                rsSalesRep.Fields("ComPaperCurrProvider").Value = cmbComPaperCurrPro.Text
+                rsClient.Fields("ComPaperOrdValue").Value = If(cmbComPaperOrderValue.Text = "", 0, Convert.ToDecimal(cmbComPaperOrderValue.Text))
+                rsClient.Fields("ComPaperCurrProvider").Value = cmbComPaperCurrPro.Text
 
-                rsSalesRep.Fields("Is_CopyPaper_Used").Value = chkbCopyPaper.Checked
-                rsSalesRep.Fields("CopyPaperOrdFreq").Value = cmbCopyPaperOrdFreq.Text
-                rsSalesRep.Fields("CopyPaperOrdValue").Value = If(cmbCopyPaperOrderValue.Text = "", 0, Convert.ToDecimal(cmbCopyPaperOrderValue.Text))
-                rsSalesRep.Fields("CopyPaperCurrProvider").Value = cmbCopyPaperCurrPro.Text
+                rsClient.Fields("Is_CopyPaper_Used").Value = chkbCopyPaper.Checked
+                rsClient.Fields("CopyPaperOrdFreq").Value = cmbCopyPaperOrdFreq.Text
+                rsClient.Fields("CopyPaperOrdValue").Value = If(cmbCopyPaperOrderValue.Text = "", 0, Convert.ToDecimal(cmbCopyPaperOrderValue.Text))
+                rsClient.Fields("CopyPaperCurrProvider").Value = cmbCopyPaperCurrPro.Text
 
-                rsSalesRep.Fields("Is_GelInkPen_Used").Value = chkbGelInkPen.Checked
-                rsSalesRep.Fields("GelInkPenOrdFreq").Value = cmbGelInkPenOrdFreq.Text
-                rsSalesRep.Fields("GelInkPenOrdValue").Value = If(cmbGelInkPenOrderValue.Text = "", 0, Convert.ToDecimal(cmbGelInkPenOrderValue.Text))
-                rsSalesRep.Fields("GelInkPenCurrProvider").Value = cmbGelInkPenCurrPro.Text
+                rsClient.Fields("Is_GelInkPen_Used").Value = chkbGelInkPen.Checked
+                rsClient.Fields("GelInkPenOrdFreq").Value = cmbGelInkPenOrdFreq.Text
+                rsClient.Fields("GelInkPenOrdValue").Value = If(cmbGelInkPenOrderValue.Text = "", 0, Convert.ToDecimal(cmbGelInkPenOrderValue.Text))
+                rsClient.Fields("GelInkPenCurrProvider").Value = cmbGelInkPenCurrPro.Text
 
-                rsSalesRep.Fields("Is_HighLighter_Used").Value = chkbHighLighter.Checked
-                rsSalesRep.Fields("HighLighterOrdFreq").Value = cmbHighLighterOrdFreq.Text
-                rsSalesRep.Fields("HighLighterOrdValue").Value = If(cmbHighLighterOrderValue.Text = "", 0, Convert.ToDecimal(cmbHighLighterOrderValue.Text))
-                rsSalesRep.Fields("HighLighterCurrProvider").Value = cmbHighLighterCurrPro.Text
+                rsClient.Fields("Is_HighLighter_Used").Value = chkbHighLighter.Checked
+                rsClient.Fields("HighLighterOrdFreq").Value = cmbHighLighterOrdFreq.Text
+                rsClient.Fields("HighLighterOrdValue").Value = If(cmbHighLighterOrderValue.Text = "", 0, Convert.ToDecimal(cmbHighLighterOrderValue.Text))
+                rsClient.Fields("HighLighterCurrProvider").Value = cmbHighLighterCurrPro.Text
 
-                rsSalesRep.Fields("Is_ScotchTape_Used").Value = chkbScotchTape.Checked
-                rsSalesRep.Fields("ScotchTapeOrdFreq").Value = cmbScotchTapeOrdFreq.Text
-                rsSalesRep.Fields("ScotchTapeOrdValue").Value = If(cmbScotchTapeOrderValue.Text = "", 0, Convert.ToDecimal(cmbScotchTapeOrderValue.Text))
-                rsSalesRep.Fields("ScotchTapeCurrProvider").Value = cmbScotchTapeCurrPro.Text
+                rsClient.Fields("Is_ScotchTape_Used").Value = chkbScotchTape.Checked
+                rsClient.Fields("ScotchTapeOrdFreq").Value = cmbScotchTapeOrdFreq.Text
+                rsClient.Fields("ScotchTapeOrdValue").Value = If(cmbScotchTapeOrderValue.Text = "", 0, Convert.ToDecimal(cmbScotchTapeOrderValue.Text))
+                rsClient.Fields("ScotchTapeCurrProvider").Value = cmbScotchTapeCurrPro.Text
 
-                rsSalesRep.Fields("Is_GlueStics_Used").Value = chkbGlueStic.Checked
-                rsSalesRep.Fields("GlueSticsOrdFreq").Value = cmbGlueSticOrdFreq.Text
-                rsSalesRep.Fields("GlueSticsOrdValue").Value = If(cmbGlueSticOrderValue.Text = "", 0, Convert.ToDecimal(cmbGlueSticOrderValue.Text))
-                rsSalesRep.Fields("GlueSticsCurrProvider").Value = cmbGlueSticCurrPro.Text
+                rsClient.Fields("Is_GlueStics_Used").Value = chkbGlueStic.Checked
+                rsClient.Fields("GlueSticsOrdFreq").Value = cmbGlueSticOrdFreq.Text
+                rsClient.Fields("GlueSticsOrdValue").Value = If(cmbGlueSticOrderValue.Text = "", 0, Convert.ToDecimal(cmbGlueSticOrderValue.Text))
+                rsClient.Fields("GlueSticsCurrProvider").Value = cmbGlueSticCurrPro.Text
 
-                rsSalesRep.Fields("General_Comments").Value = txtGeneralComments.Text
-                rsSalesRep.Fields("UsedOurProductsBefore").Value = txtPastExp.Text
+                rsClient.Fields("General_Comments").Value = txtGeneralComments.Text
+                rsClient.Fields("UsedOurProductsBefore").Value = txtPastExp.Text
                 ' Annual turnover is stored as the combo's text, not as a number.
-                rsSalesRep.Fields("AnnualTurnOver").Value = cmbAnnualTurnOver.Text
+                rsClient.Fields("AnnualTurnOver").Value = cmbAnnualTurnOver.Text
 
-                rsSalesRep.Update()
-                rsSalesRep.Close()
+                rsClient.Update()
+                rsClient.Close()
                 adoConn.Close()
                 '*****************Functions To enter Expectations And Solutions of that particular client into the table********
                 PrepareIssuesSolutions()
@@ -129,7 +129,7 @@ Partial Public Class ClientInfo
                 StartApplication.ShareClass.SharedClientID = 0
             End If
         Catch
-            If rsSalesRep.State = 1 Then rsSalesRep.CancelUpdate() : rsSalesRep.Close()
+            If rsClient.State = 1 Then rsClient.CancelUpdate() : rsClient.Close()
             If adoConn.State = 1 Then adoConn.Close()
             clientConnection.Close()
             MsgBox(Err.Description)
@@ -147,72 +147,72 @@ Partial Public Class ClientInfo
 
             ' clientID is concatenated straight into the filter, so it must hold a numeric ID.
             strSqlStatement = "SELECT * FROM tblClients WHERE Client_ID=" & clientID
-            rsSalesRep.Open(strSqlStatement, adoConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
-            rsSalesRep.Fields("Client_Name").Value = Trim(editClientName.Text)
-            rsSalesRep.Fields("Contact_Person").Value = editContactPerson.Text
-            rsSalesRep.Fields("Title").Value = editTitle.Text
-            rsSalesRep.Fields("Address_Line1").Value = editAddressLine1.Text
-            rsSalesRep.Fields("Address_Line2").Value = editAddressLine2.Text
-            rsSalesRep.Fields("city").Value = editCity.Text
-            rsSalesRep.Fields("state").Value = editState.Text
-            rsSalesRep.Fields("zipcode").Value = editZipCode.Text
-            rsSalesRep.Fields("Remarks").Value = Trim(editRemarks.Text)
-            rsSalesRep.Fields("CellPhoneNumber").Value = editCellPhoneNumber.Text
-            rsSalesRep.Fields("PhoneNumber").Value = Trim(editPhoneNumber.Text)
-            rsSalesRep.Fields("Fax").Value = editFax.Text
-            rsSalesRep.Fields("EmailAddress").Value = Trim(editEmailAddress.Text)
+            rsClient.Open(strSqlStatement, adoConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+            rsClient.Fields("Client_Name").Value = Trim(editClientName.Text)
+            rsClient.Fields("Contact_Person").Value = editContactPerson.Text
+            rsClient.Fields("Title").Value = editTitle.Text
+            rsClient.Fields("Address_Line1").Value = editAddressLine1.Text
+            rsClient.Fields("Address_Line2").Value = editAddressLine2.Text
+            rsClient.Fields("city").Value = editCity.Text
+            rsClient.Fields("state").Value = editState.Text
+            rsClient.Fields("zipcode").Value = editZipCode.Text
+            rsClient.Fields("Remarks").Value = Trim(editRemarks.Text)
+            rsClient.Fields("CellPhoneNumber").Value = editCellPhoneNumber.Text
+            rsClient.Fields("PhoneNumber").Value = Trim(editPhoneNumber.Text)
+            rsClient.Fields("Fax").Value = editFax.Text
+            rsClient.Fields("EmailAddress").Value = Trim(editEmailAddress.Text)
             ' The client row is committed before the usage row is opened, so a failure in the
             ' second part leaves the contact changes saved.
-            rsSalesRep.Update()
-            rsSalesRep.Close()
+            rsClient.Update()
+            rsClient.Close()
 
             ' Rewrites the product-usage row for the same client with the same field mapping that
             ' AddNewCustomer uses.
             strSqlStatement = "SELECT * FROM tblProductUsageAndCompAnalysis WHERE Client_ID = " & clientID
-            rsSalesRep.Open(strSqlStatement, adoConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+            rsClient.Open(strSqlStatement, adoConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 
-            rsSalesRep.Fields("Type_Of_Industry").Value = cmbIndustryType.Text
-            rsSalesRep.Fields("Is_ComputerPaper_Used").Value = chkbComPaper.Checked
-            rsSalesRep.Fields("ComPaperOrdFreq").Value = cmbComPaperOrdFreq.Text
+            rsClient.Fields("Type_Of_Industry").Value = cmbIndustryType.Text
+            rsClient.Fields("Is_ComputerPaper_Used").Value = chkbComPaper.Checked
+            rsClient.Fields("ComPaperOrdFreq").Value = cmbComPaperOrdFreq.Text
             ' Uses the same Decimal conversion as when adding a client. An unticked product holds
             ' "0" here, and empty text is stored as 0.
-            rsSalesRep.Fields("ComPaperOrdValue").Value = If(cmbComPaperOrderValue.Text = "", 0, Convert.ToDecimal(cmbComPaperOrderValue.Text))
-            rsSalesRep.Fields("ComPaperCurrProvider").Value = cmbComPaperCurrPro.Text
+            rsClient.Fields("ComPaperOrdValue").Value = If(cmbComPaperOrderValue.Text = "", 0, Convert.ToDecimal(cmbComPaperOrderValue.Text))
+            rsClient.Fields("ComPaperCurrProvider").Value = cmbComPaperCurrPro.Text
 
-            rsSalesRep.Fields("Is_CopyPaper_Used").Value = chkbCopyPaper.Checked
-            rsSalesRep.Fields("CopyPaperOrdFreq").Value = cmbCopyPaperOrdFreq.Text
-            rsSalesRep.Fields("CopyPaperOrdValue").Value = If(cmbCopyPaperOrderValue.Text = "", 0, Convert.ToDecimal(cmbCopyPaperOrderValue.Text))
-            rsSalesRep.Fields("CopyPaperCurrProvider").Value = cmbCopyPaperCurrPro.Text
+            rsClient.Fields("Is_CopyPaper_Used").Value = chkbCopyPaper.Checked
+            rsClient.Fields("CopyPaperOrdFreq").Value = cmbCopyPaperOrdFreq.Text
+            rsClient.Fields("CopyPaperOrdValue").Value = If(cmbCopyPaperOrderValue.Text = "", 0, Convert.ToDecimal(cmbCopyPaperOrderValue.Text))
+            rsClient.Fields("CopyPaperCurrProvider").Value = cmbCopyPaperCurrPro.Text
 
-            rsSalesRep.Fields("Is_GelInkPen_Used").Value = chkbGelInkPen.Checked
-            rsSalesRep.Fields("GelInkPenOrdFreq").Value = cmbGelInkPenOrdFreq.Text
-            rsSalesRep.Fields("GelInkPenOrdValue").Value = If(cmbGelInkPenOrderValue.Text = "", 0, Convert.ToDecimal(cmbGelInkPenOrderValue.Text))
-            rsSalesRep.Fields("GelInkPenCurrProvider").Value = cmbGelInkPenCurrPro.Text
+            rsClient.Fields("Is_GelInkPen_Used").Value = chkbGelInkPen.Checked
+            rsClient.Fields("GelInkPenOrdFreq").Value = cmbGelInkPenOrdFreq.Text
+            rsClient.Fields("GelInkPenOrdValue").Value = If(cmbGelInkPenOrderValue.Text = "", 0, Convert.ToDecimal(cmbGelInkPenOrderValue.Text))
+            rsClient.Fields("GelInkPenCurrProvider").Value = cmbGelInkPenCurrPro.Text
 
-            rsSalesRep.Fields("Is_HighLighter_Used").Value = chkbHighLighter.Checked
-            rsSalesRep.Fields("HighLighterOrdFreq").Value = cmbHighLighterOrdFreq.Text
-            rsSalesRep.Fields("HighLighterOrdValue").Value = If(cmbHighLighterOrderValue.Text = "", 0, Convert.ToDecimal(cmbHighLighterOrderValue.Text))
-            rsSalesRep.Fields("HighLighterCurrProvider").Value = cmbHighLighterCurrPro.Text
+            rsClient.Fields("Is_HighLighter_Used").Value = chkbHighLighter.Checked
+            rsClient.Fields("HighLighterOrdFreq").Value = cmbHighLighterOrdFreq.Text
+            rsClient.Fields("HighLighterOrdValue").Value = If(cmbHighLighterOrderValue.Text = "", 0, Convert.ToDecimal(cmbHighLighterOrderValue.Text))
+            rsClient.Fields("HighLighterCurrProvider").Value = cmbHighLighterCurrPro.Text
 
-            rsSalesRep.Fields("Is_ScotchTape_Used").Value = chkbScotchTape.Checked
-            rsSalesRep.Fields("ScotchTapeOrdFreq").Value = cmbScotchTapeOrdFreq.Text
-            rsSalesRep.Fields("ScotchTapeOrdValue").Value = If(cmbScotchTapeOrderValue.Text = "", 0, Convert.ToDecimal(cmbScotchTapeOrderValue.Text))
-            rsSalesRep.Fields("ScotchTapeCurrProvider").Value = cmbScotchTapeCurrPro.Text
+            rsClient.Fields("Is_ScotchTape_Used").Value = chkbScotchTape.Checked
+            rsClient.Fields("ScotchTapeOrdFreq").Value = cmbScotchTapeOrdFreq.Text
+            rsClient.Fields("ScotchTapeOrdValue").Value = If(cmbScotchTapeOrderValue.Text = "", 0, Convert.ToDecimal(cmbScotchTapeOrderValue.Text))
+            rsClient.Fields("ScotchTapeCurrProvider").Value = cmbScotchTapeCurrPro.Text
 
-            rsSalesRep.Fields("Is_GlueStics_Used").Value = chkbGlueStic.Checked
-            rsSalesRep.Fields("GlueSticsOrdFreq").Value = cmbGlueSticOrdFreq.Text
-            rsSalesRep.Fields("GlueSticsOrdValue").Value = If(cmbGlueSticOrderValue.Text = "", 0, Convert.ToDecimal(cmbGlueSticOrderValue.Text))
-            rsSalesRep.Fields("GlueSticsCurrProvider").Value = cmbGlueSticCurrPro.Text
+            rsClient.Fields("Is_GlueStics_Used").Value = chkbGlueStic.Checked
+            rsClient.Fields("GlueSticsOrdFreq").Value = cmbGlueSticOrdFreq.Text
+            rsClient.Fields("GlueSticsOrdValue").Value = If(cmbGlueSticOrderValue.Text = "", 0, Convert.ToDecimal(cmbGlueSticOrderValue.Text))
+            rsClient.Fields("GlueSticsCurrProvider").Value = cmbGlueSticCurrPro.Text
 
-            rsSalesRep.Fields("General_Comments").Value = txtGeneralComments.Text
-            rsSalesRep.Fields("UsedOurProductsBefore").Value = txtPastExp.Text
-            rsSalesRep.Fields("AnnualTurnOver").Value = cmbAnnualTurnOver.Text
-            rsSalesRep.Update()
-            rsSalesRep.Close()
+            rsClient.Fields("General_Comments").Value = txtGeneralComments.Text
+            rsClient.Fields("UsedOurProductsBefore").Value = txtPastExp.Text
+            rsClient.Fields("AnnualTurnOver").Value = cmbAnnualTurnOver.Text
+            rsClient.Update()
+            rsClient.Close()
             adoConn.Close()
             MsgBox("Record Saved Successfully.", MsgBoxStyle.Information, "Record Saved")
         Catch
-            If rsSalesRep.State = 1 Then rsSalesRep.CancelUpdate() : rsSalesRep.Close()
+            If rsClient.State = 1 Then rsClient.CancelUpdate() : rsClient.Close()
             adoConn.Close()
             MsgBox(Err.Description)
         End Try
