@@ -278,14 +278,14 @@ Public Class ClientDocuments
 
             Dim doc As Word.Document
             Dim documents As Word.Documents
-            Dim strCurrentDirectory As String
-            strCurrentDirectory = "c:\easyselling\ProposalTemplate.doc"
+            Dim strTemplatePath As String
+            strTemplatePath = "c:\easyselling\ProposalTemplate.doc"
 
 
             'Open the existing template document and get the reference of the already opened document
             With docApp
                 documents = .Application.Documents
-                documents.Open(strCurrentDirectory)
+                documents.Open(strTemplatePath)
 
                 ' Add method by default take the template document which is the normal.dot
                 'If the template already opened then select all and copy it !

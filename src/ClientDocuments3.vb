@@ -13,10 +13,10 @@ Partial Public Class ClientDocuments3
     Dim wdapp As Word.Application
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim fnew As MainMDI = If(MdiParent, New MainMDI)
+        Dim objMDI As MainMDI = If(MdiParent, New MainMDI)
 
-        fnew.Show()
-        fnew.Activate()
+        objMDI.Show()
+        objMDI.Activate()
         Me.Close()
     End Sub
 

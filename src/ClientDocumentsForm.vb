@@ -19,9 +19,9 @@ Partial Public Class ClientDocumentsForm
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' The main window that holds this form, or a new one when there is none, is shown and
         ' activated, so it stays visible when this form closes.
-        Dim C As MainMDI = If(MdiParent, New MainMDI)
-        C.Show()
-        C.Activate()
+        Dim objMDI As MainMDI = If(MdiParent, New MainMDI)
+        objMDI.Show()
+        objMDI.Activate()
         Me.Close()
     End Sub
 #End Region

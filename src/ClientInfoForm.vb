@@ -30,9 +30,9 @@ Public Class ClientInfoForm
     ''' moves focus to the button and closes this form; nothing on the form is saved here.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim M As MainMDI = If(MdiParent, New MainMDI)
-        M.Show()
-        M.Activate()
+        Dim objMDI As MainMDI = If(MdiParent, New MainMDI)
+        objMDI.Show()
+        objMDI.Activate()
         Button1.Focus()
         Me.Close()
     End Sub

@@ -29,9 +29,9 @@ Partial Public Class ClientInfoForm2
 	''' Only then does this form close.
 	''' </summary>
 	Private Sub Button1_Click_Event(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
-		Dim F As MainMDI = If(MdiParent, New MainMDI)
-		F.Show()
-		F.Activate()
+		Dim objMDI As MainMDI = If(MdiParent, New MainMDI)
+		objMDI.Show()
+		objMDI.Activate()
 		Me.Close()
 	End Sub
 

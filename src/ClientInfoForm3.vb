@@ -25,9 +25,9 @@ Partial Public Class ClientInfoForm3
     ''' this form, or a new one when there is none, and then closes this form.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim newcl As MainMDI = If(MdiParent, New MainMDI)
-        newcl.Show()
-        newcl.Activate()
+        Dim objMDI As MainMDI = If(MdiParent, New MainMDI)
+        objMDI.Show()
+        objMDI.Activate()
         Me.Close()
 
     End Sub

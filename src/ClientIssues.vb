@@ -35,7 +35,7 @@ Public Class ClientIssues
     End Sub
 
     Private Sub ClientIssues_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim X As Integer = 0
+        Dim lstvCount As Integer = 0
 
         Try
             clientConnection.Open()
@@ -57,14 +57,14 @@ Public Class ClientIssues
             clientCommand = New OleDbCommand(strSqlStatement, clientConnection)
             clientDataReader = clientCommand.ExecuteReader
             While clientDataReader.Read
-                ' X is both the image index passed to Add and the index of the item just added;
-                ' for example, the third row is added at X = 2, and Items(2) is the item that gets
-                ' ticked.
-                lstvIssues.Items.Add(clientDataReader.Item(0), X)
+                ' lstvCount is both the image index passed to Add and the index of the item just
+                ' added; for example, the third row is added at lstvCount = 2, and Items(2) is the
+                ' item that gets ticked.
+                lstvIssues.Items.Add(clientDataReader.Item(0), lstvCount)
                 If clientDataReader.Item(1) = True Then
-                    lstvIssues.Items(X).Checked = True
+                    lstvIssues.Items(lstvCount).Checked = True
                 End If
-                X = X + 1
+                lstvCount = lstvCount + 1
             End While
             clientDataReader.Close()
             clientConnection.Close()

@@ -23,11 +23,11 @@ Partial Public Class DocumentOptionsForm
 
         ' The main window that holds this form is reused; a new one is created only when there is
         ' none.
-        Dim FormFrm As MainMDI = If(MdiParent, New MainMDI())
+        Dim objMDI As MainMDI = If(MdiParent, New MainMDI())
 
-        FormFrm.Show()
+        objMDI.Show()
 
-        FormFrm.Activate()
+        objMDI.Activate()
 
         Me.Close()
 

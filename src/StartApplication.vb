@@ -227,7 +227,7 @@ Public Class StartApplication
     ''' Runs when a page of the tab strip is selected, by mouse or keyboard, and acts only when the
     ''' "About You" page (index 1) is selected.
     ''' </summary>
-    Private Sub TabStart_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabStart.SelectedIndexChanged
+    Private Sub TabStart_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabStart.SelectedIndexChanged
         'This Message Box is to capture data from SalesRepresentative table only if and Only if he/she 
         'is a first time User.That is we are using EasySelling only on First Run
         If TabStart.SelectedIndex = 1 Then
