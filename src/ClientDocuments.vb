@@ -324,13 +324,13 @@ Public Class ClientDocuments
                     ' document.
                     findandreplace("<<CLIENT BUSINESS NAME>>", IIf(IsDBNull(clientDataReader.Item(1)), "NA", clientDataReader.Item(1)))
 
-                    ' Chr(13) is a paragraph mark in Word, so the fields land on separate lines,
+                    ' vbCr is a paragraph mark in Word, so the fields land on separate lines,
                     ' and a null field becomes NA.
-                    findandreplace("<<ADDRESS LINE>>", IIf(IsDBNull(clientDataReader.Item(4)), "NA", clientDataReader.Item(4)) + Chr(13) + _
+                    findandreplace("<<ADDRESS LINE>>", IIf(IsDBNull(clientDataReader.Item(4)), "NA", clientDataReader.Item(4)) + vbCr + _
                     IIf(IsDBNull(clientDataReader.Item(5)), "NA", clientDataReader.Item(5)))
 
                     findandreplace("<<CITY>>", IIf(IsDBNull(clientDataReader.Item(6)), "NA", clientDataReader.Item(6)) + _
-                    Chr(13) + IIf(IsDBNull(clientDataReader.Item(7)), "NA", clientDataReader.Item(7)) + Chr(13) + _
+                    vbCr + IIf(IsDBNull(clientDataReader.Item(7)), "NA", clientDataReader.Item(7)) + vbCr + _
                     IIf(IsDBNull(clientDataReader.Item(8)), "NA", clientDataReader.Item(8)))
 
                 Loop
@@ -355,11 +355,11 @@ Public Class ClientDocuments
 
                     findandreplace("<<SALESREP>>", IIf(IsDBNull(clientDataReader.Item(1)), "NA", clientDataReader.Item(1)))
 
-                    findandreplace("<<OUR ADDRESS LINE>>", IIf(IsDBNull(clientDataReader.Item(3)), "NA", clientDataReader.Item(3)) + Chr(13) + _
+                    findandreplace("<<OUR ADDRESS LINE>>", IIf(IsDBNull(clientDataReader.Item(3)), "NA", clientDataReader.Item(3)) + vbCr + _
                     IIf(IsDBNull(clientDataReader.Item(4)), "NA", clientDataReader.Item(4)))
 
-                    findandreplace("<<OURCITY>>", IIf(IsDBNull(clientDataReader.Item(5)), "NA", clientDataReader.Item(5)) + Chr(13) + _
-                    IIf(IsDBNull(clientDataReader.Item(6)), "NA", clientDataReader.Item(6)) + Chr(13) + _
+                    findandreplace("<<OURCITY>>", IIf(IsDBNull(clientDataReader.Item(5)), "NA", clientDataReader.Item(5)) + vbCr + _
+                    IIf(IsDBNull(clientDataReader.Item(6)), "NA", clientDataReader.Item(6)) + vbCr + _
                     IIf(IsDBNull(clientDataReader.Item(7)), "NA", clientDataReader.Item(7)))
 
                 Loop
@@ -378,14 +378,14 @@ Public Class ClientDocuments
                 clientDataReader = clientCommand.ExecuteReader()
 
                 '***Get the data which are selected by the user 
-                Dim strIssuesMentioned As String = "The Following Issues were discussed:" & Chr(13) & Chr(13)
+                Dim strIssuesMentioned As String = "The Following Issues were discussed:" & vbCr & vbCr
 
                 ' Each selected expectation is followed by a blank line. With rows A and B the
                 ' text is the heading, a blank line, A, a blank line, B, a blank line; with no
                 ' rows only the heading is inserted.
                 Do While clientDataReader.Read = True
 
-                    strIssuesMentioned = strIssuesMentioned + clientDataReader.Item(0) + Chr(13) + Chr(13)
+                    strIssuesMentioned = strIssuesMentioned + clientDataReader.Item(0) + vbCr + vbCr
 
                 Loop
 
@@ -407,13 +407,13 @@ Public Class ClientDocuments
                 clientDataReader = clientCommand.ExecuteReader()
 
                 '***Get the data which are selected by the user 
-                Dim strSuggestedSolutions As String = "The Following Solutions are Suggested:" & Chr(13) & Chr(13)
+                Dim strSuggestedSolutions As String = "The Following Solutions are Suggested:" & vbCr & vbCr
 
                 ' Built the same way as the issues text, from the selected solutions of this
                 ' client.
                 Do While clientDataReader.Read = True
 
-                    strSuggestedSolutions = strSuggestedSolutions + clientDataReader.Item(0) + Chr(13) + Chr(13)
+                    strSuggestedSolutions = strSuggestedSolutions + clientDataReader.Item(0) + vbCr + vbCr
 
                 Loop
 
@@ -424,33 +424,33 @@ Public Class ClientDocuments
                 findandreplace("<<SUGGESTEDSOLUTIONS>>", strSuggestedSolutions)
 
                 'Manual selection of product(s) which need to be included in this proposal
-                Dim strProducts As String = "This Proposal is offered for following product(s):" & Chr(13)
+                Dim strProducts As String = "This Proposal is offered for following product(s):" & vbCr
 
                 ' For example, with Copy Paper and Glue Stic checked the text is the heading, an
                 ' empty paragraph, Copy Paper, then Glue Stic; with nothing checked only the
                 ' heading remains.
                 If chkbCompPaper.Checked Then
-                    strProducts = strProducts & Chr(13) & "Computer Paper"
+                    strProducts = strProducts & vbCr & "Computer Paper"
                 End If
 
                 If chkbCopyPaper.Checked Then
-                    strProducts = strProducts & Chr(13) & "Copy Paper"
+                    strProducts = strProducts & vbCr & "Copy Paper"
                 End If
 
                 If chkbGelInkPen.Checked Then
-                    strProducts = strProducts & Chr(13) & "Gel Ink Pen"
+                    strProducts = strProducts & vbCr & "Gel Ink Pen"
                 End If
 
                 If chkbHighlighter.Checked Then
-                    strProducts = strProducts & Chr(13) & "HighLighter"
+                    strProducts = strProducts & vbCr & "HighLighter"
                 End If
 
                 If chkbScotchTape.Checked Then
-                    strProducts = strProducts & Chr(13) & "Scotch Tape"
+                    strProducts = strProducts & vbCr & "Scotch Tape"
                 End If
 
                 If chkbGlueStic.Checked Then
-                    strProducts = strProducts & Chr(13) & "Glue Stic"
+                    strProducts = strProducts & vbCr & "Glue Stic"
                 End If
 
                 findandreplace("<<PRODUCTS>>", strProducts)
@@ -512,7 +512,7 @@ Public Class ClientDocuments
         clientCommand.Parameters.AddWithValue("?", StartApplication.ShareClass.SharedClientID)
         clientDataReader = clientCommand.ExecuteReader()
         Do While clientDataReader.Read = True
-            SelectedLines = SelectedLines + clientDataReader.Item(0) + Chr(13)
+            SelectedLines = SelectedLines + clientDataReader.Item(0) + vbCr
         Loop
         clientDataReader.Close()
         clientConnection.Close()
