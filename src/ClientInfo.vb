@@ -11,10 +11,6 @@ Imports ADODB
 
 Partial Public Class ClientInfo
     Inherits System.Windows.Forms.Form
-#Region " Windows Form Designer generated code "
-
-#End Region
-
     ''' <summary>
     ''' Shows and activates the main window that holds this form, or a new one when there is
     ''' none, and then closes this form.
