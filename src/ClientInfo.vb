@@ -2,10 +2,11 @@
 ' name and ID shared through StartApplication.ShareClass. On load, a non-blank shared name with a
 ' non-zero shared ID makes ShowRecord fill the contact boxes and the product-usage controls, and
 ' the name box is then locked. Otherwise the form stays empty for a new entry. Update opens the
-' ADODB connection and calls AddNewCustomer when the shared name is blank, or EditCustomerRecord
-' when it is not. ValidateFields rejects a blank or already stored client name and closes that
-' ADODB connection whenever it fails. The OleDb connection, command, reader and SQL string are
-' form-level fields that every query overwrites, so they only ever hold the latest query.
+' ADODB connection and calls AddNewCustomer when the shared name is blank or clientID is 0, or
+' EditCustomerRecord when neither is. ValidateFields rejects a blank or already stored client
+' name and closes that ADODB connection whenever it fails. The OleDb connection, command, reader
+' and SQL string are form-level fields that every query overwrites, so they only ever hold the
+' latest query.
 Imports System.Data.OleDb
 Imports ADODB
 
@@ -156,9 +157,9 @@ Partial Public Class ClientInfo
             Exit Sub
         End Try
 
-        ' A blank shared name means the form was opened for a new client, so the record is added;
-        ' otherwise the existing record is edited.
-        If Trim(StartApplication.ShareClass.SharedClientName) = "" Then
+        ' A blank shared name, or a clientID of 0 because this form has neither shown nor added a
+        ' record, means a new client, so the record is added; otherwise that record is edited.
+        If Trim(StartApplication.ShareClass.SharedClientName) = "" Or clientID = 0 Then
             AddNewCustomer()
         Else
             EditCustomerRecord()

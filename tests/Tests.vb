@@ -120,10 +120,15 @@ Module Tests
         Click(info, "btnUpdate")
         Check(Shown("New Record Saved") AndAlso Scalar("SELECT ComPaperOrdValue FROM tblProductUsageAndCompAnalysis") = 250 AndAlso Scalar("SELECT count(*) FROM tblClientExpectations") = 3 AndAlso Scalar("SELECT count(*) FROM tblClientSolutions") = 3, "a new customer is saved with its usage, expectation and solution rows")
         info.Close()
+        info = Open("PictureBox2")
+        Ctl(info, "editClientName").Text = "Heron"
+        Click(info, "btnUpdate")
+        Check(Shown("New Record Saved") AndAlso Scalar("SELECT count(*) FROM tblClientExpectations JOIN tblClients USING (Client_ID) WHERE Client_Name = 'Heron'") = 3, "after an add, the next blank customer form adds its own customer")
+        info.Close()
 
         Dim list As ListBox = Ctl(start, "lstExistingCustomers")
         Click(start, "btnRefreshList")
-        Check(list.Items.Count = 1 AndAlso list.Items(0) = "Acme", "the refreshed customer list shows the new customer")
+        Check(list.Items.Count = 2 AndAlso list.Items(0) = "Acme", "the refreshed customer list shows the new customer")
         list.SelectedIndex = 0
         Check(Project1.StartApplication.ShareClass.SharedClientName = "Acme" AndAlso Project1.StartApplication.ShareClass.SharedClientID = Scalar("SELECT Client_ID FROM tblClients"), "selecting a customer shares its name and ID")
 
@@ -185,17 +190,17 @@ Module Tests
         Click(start, "btnDeselectAll")
         Check(list.SelectedIndex = -1 AndAlso Open("PictureBox3") Is Nothing AndAlso Shown("No Customer Selected"), "with no customer selected the issues screen does not open")
         Click(start, "btnDeleteCust")
-        Check(Shown("No Customer Selected") AndAlso Scalar("SELECT count(*) FROM tblClients") = 1, "delete asks for a customer first")
+        Check(Shown("No Customer Selected") AndAlso Scalar("SELECT count(*) FROM tblClients") = 2, "delete asks for a customer first")
         Dim info As Form = Open("PictureBox2")
         Ctl(info, "editClientName").Text = "Acme "
         Click(info, "btnUpdate")
-        Check(Shown("Duplicate Record") AndAlso Scalar("SELECT count(*) FROM tblClients") = 1, "a customer's name cannot be added twice, with a trailing space either")
+        Check(Shown("Duplicate Record") AndAlso Scalar("SELECT count(*) FROM tblClients") = 2, "a customer's name cannot be added twice, with a trailing space either")
         Ctl(info, "editClientName").Text = "Beta "
         Click(info, "btnUpdate")
         Check(Shown("New Record Saved") AndAlso Scalar("SELECT count(*) FROM tblClientExpectations JOIN tblClients USING (Client_ID) WHERE Client_Name = 'Beta'") = 3, "a name typed with a trailing space gets its own rows")
         info.Close()
         Click(start, "btnRefreshList")
-        list.SelectedIndex = 1
+        list.SelectedIndex = 2
         Scalar("DELETE FROM tblProductUsageAndCompAnalysis WHERE Client_ID = " & Project1.StartApplication.ShareClass.SharedClientID)
         info = Open("PictureBox2")
         Click(info, "btnUpdate")
@@ -206,11 +211,11 @@ Module Tests
         list.SelectedIndex = 0
         answers.Enqueue(DialogResult.No)
         Click(start, "btnDeleteCust")
-        Check(Scalar("SELECT count(*) FROM tblClients") = 2, "a delete that is not confirmed keeps the customer")
+        Check(Scalar("SELECT count(*) FROM tblClients") = 3, "a delete that is not confirmed keeps the customer")
         captions.Clear()
         answers.Enqueue(DialogResult.Yes)
         Click(start, "btnDeleteCust")
-        Check(OnlyShown("Confirmation") AndAlso list.Items.Count = 1 AndAlso list.Items(0) = "Beta" AndAlso Scalar("SELECT (SELECT count(*) FROM tblClients WHERE Client_ID = " & acme & ") + (SELECT count(*) FROM tblClientExpectations WHERE Client_ID = " & acme & ") + (SELECT count(*) FROM tblClientSolutions WHERE Client_ID = " & acme & ") + (SELECT count(*) FROM tblProductUsageAndCompAnalysis WHERE Client_ID = " & acme & ")") = 0, "a confirmed delete removes the customer and its rows and lists the others")
+        Check(OnlyShown("Confirmation") AndAlso list.Items.Count = 2 AndAlso list.Items(1) = "Beta" AndAlso Scalar("SELECT (SELECT count(*) FROM tblClients WHERE Client_ID = " & acme & ") + (SELECT count(*) FROM tblClientExpectations WHERE Client_ID = " & acme & ") + (SELECT count(*) FROM tblClientSolutions WHERE Client_ID = " & acme & ") + (SELECT count(*) FROM tblProductUsageAndCompAnalysis WHERE Client_ID = " & acme & ")") = 0, "a confirmed delete removes the customer and its rows and lists the others")
     End Sub
 
 End Module
